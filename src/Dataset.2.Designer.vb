@@ -5,7 +5,7 @@ Partial Public Class Dataset
     Inherits Global.System.Data.DataSet
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-    Friend Sub InitVars(ByVal initTable As Boolean)
+    Friend Overloads Sub InitVars(ByVal initTable As Boolean)
         Me.tableView_Studentbalance = CType(MyBase.Tables("View_Studentbalance"),View_StudentbalanceDataTable)
         If (initTable = true) Then
             If (Not (Me.tableView_Studentbalance) Is Nothing) Then

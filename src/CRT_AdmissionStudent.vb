@@ -1,0 +1,4 @@
+' Report on the AdmissionStudent table. Its .rpt layout is not in the project; the viewer shows the data given.
+Public Class CRT_AdmissionStudent
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+End Class
