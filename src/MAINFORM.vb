@@ -29,6 +29,22 @@ Public Class MAINFORM
     End Function
 
     Private Sub MAINFORM_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        MNUMasters.DropDownItems.Add("Class", Nothing, Sub() ShowList(New frmClassmaster))
+        MNUMasters.DropDownItems.Add("Section", Nothing, AddressOf Section_Click)
+        MNUMasters.DropDownItems.Add("Bus", Nothing, Sub() ShowList(New frmBusmaster))
+        MNUMasters.DropDownItems.Add("Hostel Room", Nothing, Sub() ShowList(New frmhostelmaster))
+        MNUStudents.DropDownItems.Add("Promotion", Nothing, AddressOf Promotion_Click)
+        MNUStudents.DropDownItems.Add("Section Change", Nothing, AddressOf Sectionchange_Click)
+        MNUStudents.DropDownItems.Add("TC Entry", Nothing, Sub() ShowWork(New frmTCEntry))
+        MNUFees.DropDownItems.Add("Fees Settings", Nothing, Sub() ShowList(New frmFeessettings))
+        MNUFees.DropDownItems.Add("Fees Master", Nothing, AddressOf Feesmaster_Click)
+        MNUFees.DropDownItems.Add("Cash Receipt", Nothing, Sub() ShowWork(New frmCASHRECEIPT))
+        MNUFees.DropDownItems.Add("Opening Balance Voucher", Nothing, Sub() ShowWork(New frmVoucherpayment))
+        MNUFees.DropDownItems.Add("Advance Receipt", Nothing, Sub() ShowWork(New frmAdvance))
+        MNUExams.DropDownItems.Add("Exam Settings", Nothing, AddressOf Exam_Click)
+        MNUActivities.DropDownItems.Add("Daily Activities", Nothing, AddressOf Dailyactivities_Click)
+        MNUActivities.DropDownItems.Add("Student Activities", Nothing, AddressOf Studentactivities_Click)
+        MNUTransport.DropDownItems.Add("Bus Members", Nothing, Sub() ShowWork(New frmBusMembers))
         Do Until Username.Tag IsNot Nothing
             Dim Name As String = InputBox("User Name", "Sign in")
             If Name = "" Then Close() : Exit Sub
@@ -37,5 +53,93 @@ Public Class MAINFORM
                 If Not SignIn(Name, PWD.TextBox1.Text) Then MsgBox("Wrong Password!")
             End Using
         Loop
+    End Sub
+
+    Private Sub ShowList(ByVal F As Form)
+        Using F
+            F.ShowDialog()
+        End Using
+    End Sub
+
+    Private Sub ShowWork(ByVal F As Form)
+        F.WindowState = FormWindowState.Maximized
+        F.Show()
+    End Sub
+
+    ''' <summary>Asks for one row of Query through frmSEARCH into Target's Text and Tag; False when cancelled.</summary>
+    Private Function Pick(ByVal Query As String, ByVal Target As Control) As Boolean
+        Using F As New frmSEARCH
+            F.Query = Query
+            If F.ShowDialog() <> Windows.Forms.DialogResult.OK Then Return False
+            Target.Text = F.LName.Text
+            Target.Tag = F.LName.Tag
+        End Using
+        Return True
+    End Function
+
+    Private Function PickClass(ByVal Target As Control) As Boolean
+        Return Pick("Select ID,Name From Master_Class Where Name Like '#values#%' Order By Name", Target)
+    End Function
+
+    ''' <summary>Asks for a day through frmDate: Tag MM/dd/yyyy, Text dd/MM/yyyy, as the forms keep dates.</summary>
+    Private Function PickDate(ByVal Target As Control) As Boolean
+        Using F As New frmDate
+            If F.ShowDialog() <> Windows.Forms.DialogResult.OK Then Return False
+            Target.Tag = Format(F.MCalender.SelectionStart.Date, "MM/dd/yyyy")
+            Target.Text = Format(F.MCalender.SelectionStart.Date, "dd/MM/yyyy")
+        End Using
+        Return True
+    End Function
+
+    Private Sub Section_Click(ByVal sender As Object, ByVal e As EventArgs)
+        Dim F As New frmSectionmaster
+        If PickClass(F.LClass) Then ShowList(F) Else F.Dispose()
+    End Sub
+
+    Private Sub Promotion_Click(ByVal sender As Object, ByVal e As EventArgs)
+        Dim F As New frmClasschange
+        Dim OldClass As New Label
+        If PickClass(OldClass) AndAlso PickClass(F.LClass) Then
+            F.OldClassid = Val(OldClass.Tag)
+            F.OldClassname = OldClass.Text
+            F.Classname = F.LClass.Text
+            ShowList(F)
+        Else
+            F.Dispose()
+        End If
+    End Sub
+
+    Private Sub Sectionchange_Click(ByVal sender As Object, ByVal e As EventArgs)
+        Dim F As New frmSectionchange
+        If PickClass(F.LClass) Then ShowList(F) Else F.Dispose()
+    End Sub
+
+    Private Sub Feesmaster_Click(ByVal sender As Object, ByVal e As EventArgs)
+        Dim F As New frmFEESMASTER
+        If Pick("With T as (Select 'CLASSFEES' as Groupname Union All Select 'BOOKFEES' Union All Select 'BUSFEES' Union All Select 'HOSTELFEES' Union All Select 'COMMONFEES' Union All Select 'INDIVIDUAL' Union All Select 'APPLICATIONFEES') Select 0 as ID,Groupname From T Where Groupname Like '#values#%'", F.LGroupname) Then
+            F.LClass.Tag = "NULL"
+            Select Case F.LGroupname.Text
+                Case "BUSFEES", "HOSTELFEES", "COMMONFEES", "INDIVIDUAL", "APPLICATIONFEES"
+                    ShowWork(F)
+                    Exit Sub
+            End Select
+            If PickClass(F.LClass) Then ShowWork(F) : Exit Sub
+        End If
+        F.Dispose()
+    End Sub
+
+    Private Sub Exam_Click(ByVal sender As Object, ByVal e As EventArgs)
+        Dim F As New frmExammaster
+        If Pick("Select ID,Name From Master_Exam Where Name Like '#values#%' Order By ID", F.LExamname) Then ShowWork(F) Else F.Dispose()
+    End Sub
+
+    Private Sub Dailyactivities_Click(ByVal sender As Object, ByVal e As EventArgs)
+        Dim F As New frmDialyactivitis
+        If PickDate(F.LDate) Then ShowList(F) Else F.Dispose()
+    End Sub
+
+    Private Sub Studentactivities_Click(ByVal sender As Object, ByVal e As EventArgs)
+        Dim F As New frmMasterstudentactivitis
+        If PickDate(F.LDate) AndAlso Pick("Select ID,Name,AdmissionNo,RollNo From Master_Student Where Name Like '#values#%' Or AdmissionNo Like '#values#%' Order By Name", F.LStudent) Then ShowList(F) Else F.Dispose()
     End Sub
 End Class
