@@ -90,7 +90,6 @@ Partial Class frmAdmbus
         '
         'TRoute
         '
-        Me.TRoute.DrawMode = System.Windows.Forms.DrawMode.OwnerDrawVariable
         Me.TRoute.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.TRoute.Font = New System.Drawing.Font("Arial Rounded MT Bold", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TRoute.FormattingEnabled = True

@@ -64,6 +64,22 @@ Partial Public Class frmSTUDENTDATA
                     buschk.CheckState = CheckState.Checked
                 End If
             End If
+        ElseIf Val(busroutetxt.Tag) = 0 Then
+            ' Ticking bus for a student without a route is the bus admission: frmAdmbus picks the
+            ' route and the joining date.
+            Using frm As New frmAdmbus
+                frm.DTS = Get_Datatable("select ID, Name,(Select Name from Master_Bus Where M.BusNo=ID) as Bus,Distance,Amount from Master_Busroute M")
+                frm.Label2.Text = Nametxt.Text
+                frm.TRoute.DisplayMember = "Name"
+                frm.TRoute.ValueMember = "ID"
+                frm.TRoute.DataSource = frm.DTS
+                If frm.ShowDialog = Windows.Forms.DialogResult.OK Then
+                    busroutetxt.Text = frm.TRoute.Text
+                    busroutetxt.Tag = frm.TRoute.SelectedValue
+                    Busjoindatetxt.Tag = Format(frm.TDate.Value, "MM/dd/yyyy")
+                    Busjoindatetxt.Text = Format(frm.TDate.Value, "dd/MM/yyyy")
+                End If
+            End Using
         End If
     End Sub
 
