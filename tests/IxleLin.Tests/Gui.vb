@@ -34,6 +34,7 @@ Public Module Gui
                      Try
                          Pending.Clear() : Messages.Clear()
                          If Ticker Is Nothing Then
+                             UseProgramSettings()
                              Ticker = New System.Windows.Forms.Timer With {.Interval = 50}
                              AddHandler Ticker.Tick, AddressOf Tick
                              Ticker.Start()
@@ -45,8 +46,20 @@ Public Module Gui
                          Done.Set()
                      End Try
                  End Sub)
-        If Not Done.Wait(TimeSpan.FromMinutes(3)) Then Throw New TimeoutException("the UI thread did not finish")
+        If Not Done.Wait(TimeSpan.FromSeconds(60)) Then Throw New TimeoutException("the UI thread did not finish")
         If Failure IsNot Nothing Then Throw New Exception(Failure.Message, Failure)
+    End Sub
+
+    ''' <summary>
+    ''' The test host is the entry assembly here, so the settings provider would not read the
+    ''' program's IxleLin.exe.config: its values are applied as the program would read them.
+    ''' </summary>
+    Private Sub UseProgramSettings()
+        Dim Config = Configuration.ConfigurationManager.OpenExeConfiguration(GetType(MAINFORM).Assembly.Location)
+        Dim Section = DirectCast(Config.GetSection("applicationSettings/IxleLin.My.MySettings"), Configuration.ClientSettingsSection)
+        For Each S As Configuration.SettingElement In Section.Settings
+            IxleLin.My.MySettings.Default(S.Name) = S.Value.ValueXml.InnerText
+        Next
     End Sub
 
     ''' <summary>Main form, signed in as the seed ADMIN user.</summary>
@@ -79,7 +92,8 @@ Public Module Gui
     ''' <summary>The next VB InputBox gets Text and OK.</summary>
     Public Sub AnswerInputBox(ByVal Text As String)
         Pending.Add(Function(F As Form)
-                        If Not F.GetType.Name.ToLower.Contains("inputbox") Then Return False
+                        ' The run-time's InputBox is a plain Form with one TextBox and an OK AcceptButton.
+                        If F.GetType IsNot GetType(Form) OrElse F.AcceptButton Is Nothing Then Return False
                         F.Controls.OfType(Of TextBox).First().Text = Text
                         F.AcceptButton.PerformClick()
                         Return True

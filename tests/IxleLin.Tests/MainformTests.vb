@@ -1,0 +1,23 @@
+Public Class MainformTests
+    <Fact>
+    Public Sub StartsWithSignInAndOpensAFormFromItsMenu()
+        Gui.Run(Sub()
+                    Dim F = IxleLin.My.MyProject.Forms.MAINFORM
+                    Gui.AnswerInputBox("ADMIN")
+                    Gui.Answer(Of PASSWORDFORM)(Sub(P)
+                                                    P.TextBox1.Text = Gui.AdminPassword
+                                                    P.DialogResult = DialogResult.OK
+                                                End Sub)
+                    F.Show()
+                    Assert.Equal("ADMIN", F.Usertype.Text)
+                    Assert.NotEqual("", F.Financialyear)
+                    Dim Opened As Form = Nothing
+                    Gui.Answer(Of frmClassmaster)(Sub(C)
+                                                      Opened = C
+                                                      C.DialogResult = DialogResult.Cancel
+                                                  End Sub)
+                    F.MNUMasters.DropDownItems.Cast(Of ToolStripItem).First(Function(I) I.Text = "Class").PerformClick()
+                    Assert.NotNull(Opened)
+                End Sub)
+    End Sub
+End Class
