@@ -33,6 +33,8 @@ Public Class MAINFORM
         MNUMasters.DropDownItems.Add("Section", Nothing, AddressOf Section_Click)
         MNUMasters.DropDownItems.Add("Bus", Nothing, Sub() ShowList(New frmBusmaster))
         MNUMasters.DropDownItems.Add("Hostel Room", Nothing, Sub() ShowList(New frmhostelmaster))
+        MNUMasters.DropDownItems.Add("Bus Route", Nothing, Sub() ShowList(New frmRoutemaster))
+        MNUStudents.DropDownItems.Add("Student Master", Nothing, Sub() ShowList(New frmStudentmaster))
         MNUStudents.DropDownItems.Add("Promotion", Nothing, AddressOf Promotion_Click)
         MNUStudents.DropDownItems.Add("Section Change", Nothing, AddressOf Sectionchange_Click)
         MNUStudents.DropDownItems.Add("TC Entry", Nothing, Sub() ShowWork(New frmTCEntry))
@@ -45,6 +47,8 @@ Public Class MAINFORM
         MNUActivities.DropDownItems.Add("Daily Activities", Nothing, AddressOf Dailyactivities_Click)
         MNUActivities.DropDownItems.Add("Student Activities", Nothing, AddressOf Studentactivities_Click)
         MNUTransport.DropDownItems.Add("Bus Members", Nothing, Sub() ShowWork(New frmBusMembers))
+        MNUReports.DropDownItems.Add("Student Report", Nothing, Sub() ShowWork(New frmStudentform))
+        MNUReports.DropDownItems.Add("Fees Balance", Nothing, Sub() ShowWork(New frmfeesbalancereport))
         Do Until Username.Tag IsNot Nothing
             Dim Name As String = InputBox("User Name", "Sign in")
             If Name = "" Then Close() : Exit Sub
