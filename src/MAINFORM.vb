@@ -51,9 +51,10 @@ Public Class MAINFORM
         MNUReports.DropDownItems.Add("Fees Balance", Nothing, Sub() ShowWork(New frmfeesbalancereport))
         Do Until Username.Tag IsNot Nothing
             Dim Name As String = InputBox("User Name", "Sign in")
-            If Name = "" Then Close() : Exit Sub
+            ' Normal first: Mono's Show fails on a maximized form closed while it loads.
+            If Name = "" Then WindowState = FormWindowState.Normal : Close() : Exit Sub
             Using PWD As New PASSWORDFORM
-                If PWD.ShowDialog() <> Windows.Forms.DialogResult.OK Then Close() : Exit Sub
+                If PWD.ShowDialog() <> Windows.Forms.DialogResult.OK Then WindowState = FormWindowState.Normal : Close() : Exit Sub
                 If Not SignIn(Name, PWD.TextBox1.Text) Then MsgBox("Wrong Password!")
             End Using
         Loop

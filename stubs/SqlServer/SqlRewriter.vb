@@ -208,8 +208,8 @@ Public Module SqlRewriter
         Return r
     End Function
 
-    ' '' written to or compared with a number or date column: SQL Server reads it as 0 / 1900-01-01, here it is
-    ' stored as NULL (and = '' finds NULL). ISNULL(x, '') and ISNULL(text, 0) keep the type of x, as in SQL Server.
+    ' '' written to or compared with a number or date column: SQL Server reads it as 0 / 1900-01-01, and so does this.
+    ' ISNULL(x, '') and ISNULL(text, 0) keep the type of x, as in SQL Server.
     Private Function EmptyStrings(s As String, lits As System.Collections.Generic.List(Of String)) As String
         Dim rels As New System.Collections.Generic.HashSet(Of String)(StringComparer.OrdinalIgnoreCase)
         For Each w As System.Text.RegularExpressions.Match In System.Text.RegularExpressions.Regex.Matches(s, "\w+")
@@ -217,6 +217,7 @@ Public Module SqlRewriter
         Next
         Dim empty = Function(v As String) System.Text.RegularExpressions.Regex.IsMatch(v, "^\s*\x01(\d+)\x02\s*$") AndAlso lits(CInt(System.Text.RegularExpressions.Regex.Match(v, "\d+").Value)) = "''"
         Dim numOrDate = Function(t As String, c As String) Kinds.ContainsKey(t) AndAlso Kinds(t).ContainsKey(c) AndAlso Kinds(t)(c) <> "T"
+        Dim base = Function(k As String) If(k = "D", "'1900-01-01'", "0")
         ' INSERT INTO t (cols) VALUES (..), (..)
         Dim ri As New System.Text.RegularExpressions.Regex("\bINSERT\s+INTO\s+(\w+)\s*\(([^()]*)\)\s*VALUES\s*", RxOpt)
         Dim m = ri.Match(s)
@@ -226,7 +227,7 @@ Public Module SqlRewriter
                 Dim e = Close(s, p), vals = SplitTop(s.Substring(p + 1, e - p - 1))
                 If e = s.Length Then Exit While
                 For i = 0 To Math.Min(cols.Count, vals.Count) - 1
-                    If empty(vals(i)) AndAlso numOrDate(m.Groups(1).Value, cols(i).Trim()) Then vals(i) = "NULL"
+                    If empty(vals(i)) AndAlso numOrDate(m.Groups(1).Value, cols(i).Trim()) Then vals(i) = base(Kinds(m.Groups(1).Value)(cols(i).Trim()))
                 Next
                 Dim t = "(" & String.Join(",", vals) & ")"
                 s = s.Substring(0, p) & t & s.Substring(e + 1)
@@ -244,7 +245,7 @@ Public Module SqlRewriter
             Dim items = SplitTop(s.Substring(p, e - p))
             For i = 0 To items.Count - 1
                 Dim a = System.Text.RegularExpressions.Regex.Match(items(i), "^(\s*(?:\w+\.)?(\w+)\s*=\s*)(.*)$", RxOpt)
-                If a.Success AndAlso empty(a.Groups(3).Value) AndAlso numOrDate(m.Groups(1).Value, a.Groups(2).Value) Then items(i) = a.Groups(1).Value & "NULL "
+                If a.Success AndAlso empty(a.Groups(3).Value) AndAlso numOrDate(m.Groups(1).Value, a.Groups(2).Value) Then items(i) = a.Groups(1).Value & base(Kinds(m.Groups(1).Value)(a.Groups(2).Value)) & " "
             Next
             Dim t = String.Join(",", items)
             s = s.Substring(0, p) & t & s.Substring(e)
@@ -253,7 +254,7 @@ Public Module SqlRewriter
         s = System.Text.RegularExpressions.Regex.Replace(s, "((?:\w+\.)?(\w+))\s*(<>|!=|(?<![<>!])=)\s*(\x01\d+\x02)", Function(a)
                 Dim k = Kind(a.Groups(2).Value, rels)
                 If Not empty(a.Groups(4).Value) OrElse (k <> "N" AndAlso k <> "D") Then Return a.Value
-                Return a.Groups(1).Value & If(a.Groups(3).Value = "=", " IS NULL", " IS NOT NULL")
+                Return a.Groups(1).Value & " " & a.Groups(3).Value & " " & base(k)
             End Function)
         Return System.Text.RegularExpressions.Regex.Replace(s, "(\bISNULL\s*\(\s*((?:\w+\.)?(\w+))\s*,\s*)(\x01\d+\x02|-?\d+(?:\.\d+)?)(\s*\))", Function(a)
                 Dim k = Kind(a.Groups(3).Value, rels), v = a.Groups(4).Value

@@ -298,8 +298,11 @@ Public Class TdsSession
             End Select
             Dim col = i
             If kind(i) = "str" Then
+                ' Table and column names read from INFORMATION_SCHEMA come as the schema spells them, as SQL Server keeps them.
+                Dim spell = Regex.IsMatch(tsqlNoLiterals, "\bINFORMATION_SCHEMA\b", RegexOptions.IgnoreCase) AndAlso Regex.IsMatch(r.GetName(i), "^(table|column)_name$")
                 For Each row In rows
                     If Not IsDBNull(row(i)) Then row(i) = ToText(row(i))
+                    If spell AndAlso Not IsDBNull(row(i)) Then row(i) = ColumnName(CStr(row(i)), "")
                 Next
                 If rows.Any(Function(row) Not IsDBNull(row(col)) AndAlso CStr(row(col)).Length > 4000) Then kind(i) = "max"
             End If
