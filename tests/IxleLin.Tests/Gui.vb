@@ -62,10 +62,13 @@ Public Module Gui
         Next
     End Sub
 
-    ''' <summary>Main form, signed in as the seed ADMIN user.</summary>
+    ''' <summary>Main form, signed in as the seed ADMIN user and shown with its menu.</summary>
     Public Function Main() As MAINFORM
         Dim F = IxleLin.My.MyProject.Forms.MAINFORM
-        If F.Username.Tag Is Nothing Then Assert.True(F.SignIn("ADMIN", AdminPassword))
+        If F.Username.Tag Is Nothing Then
+            Assert.True(F.SignIn("ADMIN", AdminPassword))
+            F.Show()
+        End If
         Return F
     End Function
 
