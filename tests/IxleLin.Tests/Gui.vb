@@ -102,8 +102,17 @@ Public Module Gui
 
     Private Sub Tick(ByVal sender As Object, ByVal e As EventArgs)
         If Pending.Count = 0 Then Exit Sub
+        ' The first queued answer that fits the form, so one left unused (the sign-in prompts of a main
+        ' form that an earlier test signed in) holds up none after it. It is taken off the queue before it
+        ' runs, so dialogs it opens in turn are not answered by it again.
         For Each F As Form In Application.OpenForms.Cast(Of Form).ToList()
-            If F.Visible AndAlso F.Modal AndAlso Pending(0)(F) Then Pending.RemoveAt(0) : Exit Sub
+            If Not (F.Visible AndAlso F.Modal) Then Continue For
+            For I As Integer = 0 To Pending.Count - 1
+                Dim Answer = Pending(I)
+                Pending.RemoveAt(I)
+                If Answer(F) Then Exit Sub
+                Pending.Insert(I, Answer)
+            Next
         Next
     End Sub
 
