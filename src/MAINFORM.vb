@@ -77,7 +77,7 @@ Public Class MAINFORM
             F.Query = Query
             If F.ShowDialog() <> Windows.Forms.DialogResult.OK Then Return False
             Target.Text = F.LName.Text
-            Target.Tag = F.LName.Tag
+            Target.Tag = F.LName.Tag & ""
         End Using
         Return True
     End Function
