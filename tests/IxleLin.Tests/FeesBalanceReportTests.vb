@@ -1,7 +1,7 @@
 ''' <summary>Jobs 68-72: the reports of Reports › Fees Balance (frmfeesbalancereport).</summary>
 Public Class FeesBalanceReportTests
     Private Shared Function Open() As frmfeesbalancereport
-        Return ReportData.Open(Of frmfeesbalancereport)("Fees Balance")
+        Return Gui.Open(Of frmfeesbalancereport)("Fees Balance")
     End Function
 
     ''' <summary>A fee head (Fees Settings) of type Feestype named Name.</summary>
@@ -15,7 +15,7 @@ Public Class FeesBalanceReportTests
     <Fact>
     Public Sub TotalBalanceShowsWhatIsLeftAfterReceiptsAndDropsPaidFees()
         Gui.Run(Sub()
-                    Dim P As New Pupil
+                    Dim P As New ReportPupil
                     Dim Full = Gui.Unique("A")
                     AddStudent(Full, P.ClsID, P.SecID)
                     Pay(Full, 1000)
@@ -31,7 +31,7 @@ Public Class FeesBalanceReportTests
     <Fact>
     Public Sub FeeTypeBalanceListsOnlyTheChosenTypes()
         Gui.Run(Sub()
-                    Dim P As New Pupil
+                    Dim P As New ReportPupil
                     Using F = Open()
                         Dim V = F.CrystalReportViewer1
                         Tick(P.Sec) : F.ToolStripMenuItem6.PerformClick()
@@ -49,7 +49,7 @@ Public Class FeesBalanceReportTests
     <Fact>
     Public Sub FeeTypeBalanceTurnsLandscapeBeyondTwelveHeadsTimesYears()
         Gui.Run(Sub()
-                    Dim P As New Pupil("Uniform Fees")
+                    Dim P As New ReportPupil("Uniform Fees")
                     Do While SingleInteger("Select Count(*) From Generalfees_Settings Where Feestype='Uniform Fees'", False) < 13
                         AddHead("Uniform Fees", Gui.Unique("H"))
                     Loop
@@ -64,7 +64,7 @@ Public Class FeesBalanceReportTests
     <Fact>
     Public Sub TermBalanceListsTheChosenTermOfTheChosenClasses()
         Gui.Run(Sub()
-                    Dim P As New Pupil("Uniform Fees")
+                    Dim P As New ReportPupil("Uniform Fees")
                     AddHead("Uniform Fees", P.Fee)
                     Using F = Open()
                         Tick("Uniform Fees-" & P.Fee) : Tick(P.Cls) : F.TermFees.PerformClick()
@@ -78,7 +78,7 @@ Public Class FeesBalanceReportTests
     <Fact>
     Public Sub FeesSummaryTotalsFeesPaidAndBalancePerStudent()
         Gui.Run(Sub()
-                    Dim P As New Pupil
+                    Dim P As New ReportPupil
                     Using F = Open()
                         Tick(P.Cls) : F.BTN_Feessummary.PerformClick()
                         Dim R = Shown(F.CrystalReportViewer1, "Feessummary").Rows.Cast(Of DataRow).Single()

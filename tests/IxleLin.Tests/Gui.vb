@@ -119,6 +119,17 @@ Public Module Gui
         Next
     End Sub
 
+    ''' <summary>Clicks MAINFORM's menu item Text and returns the form of type T that it showed.</summary>
+    Public Function Open(Of T As Form)(ByVal Text As String) As T
+        Main().MENU.Items.OfType(Of ToolStripMenuItem).SelectMany(Function(Top) Top.DropDownItems.OfType(Of ToolStripItem)).First(Function(I) I.Text = Text).PerformClick()
+        Return Application.OpenForms.OfType(Of T).Last()
+    End Function
+
+    ''' <summary>Raises Click as the user's click does (most of the forms' buttons are labels).</summary>
+    Public Sub Click(ByVal C As Control)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(C, {EventArgs.Empty})
+    End Sub
+
     ''' <summary>A name no earlier run used.</summary>
     Public Function Unique(ByVal Prefix As String) As String
         Return Prefix & Guid.NewGuid.ToString("N").Substring(0, 6).ToUpper

@@ -39,23 +39,11 @@ Public Module Fees
         Return SingleInteger("Select Balance From Master_StudentClassfees Where ID=" & P.FeesRow, True)
     End Function
 
-    ''' <summary>Opens Text from MAINFORM's Fees menu and returns the work form it showed.</summary>
-    Public Function Open(Of T As Form)(ByVal Text As String) As T
-        Dim M = Gui.Main()
-        M.Show()
-        M.MNUFees.DropDownItems.Cast(Of ToolStripItem).First(Function(I) I.Text = Text).PerformClick()
-        Return Application.OpenForms.OfType(Of T).Last()
-    End Function
-
     Public Function Find(Of T As Control)(ByVal F As Form, ByVal Name As String) As T
         Return F.Controls.Find(Name, True).Cast(Of T).First()
     End Function
 
     ''' <summary>A click on a label the forms use as a button.</summary>
-    Public Sub Click(ByVal C As Control)
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(C, {EventArgs.Empty})
-    End Sub
-
     Public Sub Press(ByVal C As Control, ByVal K As Keys)
         GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(C, {New KeyEventArgs(K)})
     End Sub

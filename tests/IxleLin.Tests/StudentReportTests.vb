@@ -1,13 +1,13 @@
 ''' <summary>Jobs 42-67: the reports of Reports › Student Report (frmStudentform).</summary>
 Public Class StudentReportTests
     Private Shared Function Open() As frmStudentform
-        Return ReportData.Open(Of frmStudentform)("Student Report")
+        Return Gui.Open(Of frmStudentform)("Student Report")
     End Function
 
     <Fact>
     Public Sub StudentProfileShowsRecordLedgerBalanceAndShortAttendance()
         Gui.Run(Sub()
-                    Dim P As New Pupil
+                    Dim P As New ReportPupil
                     Attend(P.ID, #6/2/2026#, 0) : Attend(P.ID, #6/3/2026#, 1)
                     Using F = Open()
                         PickStudent(P.Adm) : F.BTN_Student_With_Photo.PerformClick()
@@ -24,7 +24,7 @@ Public Class StudentReportTests
     <Fact>
     Public Sub SectionDiscountAndCommunityListsHoldTheirStudent()
         Gui.Run(Sub()
-                    Dim P As New Pupil
+                    Dim P As New ReportPupil
                     Sql("Update Master_StudentClassfees Set ReasonofDiscount=@P0 Where Student=@P1", "D" & P.Adm, P.ID)
                     Using F = Open()
                         Dim V = F.CrystalReportViewer1
@@ -42,7 +42,7 @@ Public Class StudentReportTests
     <Fact>
     Public Sub NewAdmissionListsAndStrengthTakeOnlyThisYearsNewAdmissions()
         Gui.Run(Sub()
-                    Dim P As New Pupil
+                    Dim P As New ReportPupil
                     Dim Old = Gui.Unique("A")
                     AddStudent(Old, P.ClsID, P.SecID)
                     ' No screen marks a student as a new admission.
@@ -63,7 +63,7 @@ Public Class StudentReportTests
     <Fact>
     Public Sub AbsenteeAndBirthdayListsMatchTheDay()
         Gui.Run(Sub()
-                    Dim P As New Pupil
+                    Dim P As New ReportPupil
                     Attend(P.ID, #6/2/2026#, 0) : Attend(P.ID, #6/3/2026#, 1)
                     Using F = Open()
                         Dim V = F.CrystalReportViewer1
@@ -83,7 +83,7 @@ Public Class StudentReportTests
     <Fact>
     Public Sub AdmissionReportsCountWhoPaidThatDay()
         Gui.Run(Sub()
-                    Dim P As New Pupil
+                    Dim P As New ReportPupil
                     ' By Admission Date lists only the section named NEWADMISSION (made once, in a class of its own).
                     Dim NCls = AddClass(Gui.Unique("C"))
                     AddFee(NCls, Gui.Unique("F"), P.Feestype)
@@ -110,7 +110,7 @@ Public Class StudentReportTests
     <Fact>
     Public Sub StrengthAndCommunityCountsLeaveOutClassLeftOnlyByGender()
         Gui.Run(Sub()
-                    Dim P As New Pupil
+                    Dim P As New ReportPupil
                     Dim Left = AddSection(Gui.Unique("S"), AddClass("left"))
                     Dim Gone = Gui.Unique("A")
                     AddStudent(Gone, SingleInteger("Select Class From Master_Section Where ID=" & Left, False), Left)
@@ -132,7 +132,7 @@ Public Class StudentReportTests
     <Fact>
     Public Sub MarkListsShowTheMarkItsTotalAndGrades()
         Gui.Run(Sub()
-                    Dim P As New Pupil
+                    Dim P As New ReportPupil
                     Dim Exam = "E" & P.Adm, Code = "RPT9"
                     Using X As New frmExammaster
                         X.LClass.Tag = P.ClsID
@@ -163,7 +163,7 @@ Public Class StudentReportTests
     <Fact>
     Public Sub MonthlyAttendanceGivesEachDayAndThePresentAbsentTotalCounts()
         Gui.Run(Sub()
-                    Dim P As New Pupil
+                    Dim P As New ReportPupil
                     Attend(P.ID, #6/2/2026#, 0) : Attend(P.ID, #6/3/2026#, 1) : Attend(P.ID, #6/4/2026#, 1)
                     Using F = Open()
                         PickDate(#6/20/2026#) : Tick(P.Sec) : F.ByContactToolStripMenuItem.PerformClick()
@@ -177,7 +177,7 @@ Public Class StudentReportTests
     <Fact>
     Public Sub CertificatesFillInTheStudentAndYear()
         Gui.Run(Sub()
-                    Dim P As New Pupil
+                    Dim P As New ReportPupil
                     Attend(P.ID, #6/2/2026#, 1) : Attend(P.ID, #6/3/2026#, 1)
                     ' The conduct and attendance certificates take the student's own current year.
                     Sql("Update Master_Student Set CurrentACYear='2025-2026' Where ID=@P0", P.ID)
@@ -198,7 +198,7 @@ Public Class StudentReportTests
     <Fact>
     Public Sub GeneralListShowsTheSectionsStudents()
         Gui.Run(Sub()
-                    Dim P As New Pupil
+                    Dim P As New ReportPupil
                     Using F = Open()
                         Tick(P.Sec) : F.ByGenerallistToolStripMenuItem.PerformClick()
                         Assert.IsType(Of Studentdata)(F.CrystalReportViewer1.ReportSource)
@@ -210,7 +210,7 @@ Public Class StudentReportTests
     <Fact>
     Public Sub TransferCertificatesFindTheTCStudentByStudentSerialOrRegister()
         Gui.Run(Sub()
-                    Dim P As New Pupil
+                    Dim P As New ReportPupil
                     Using T As New frmTCEntry
                         PickStudent(P.Adm) : Gui.AnswerMsgBox(DialogResult.Yes)
                         T.BTN_AddClass.PerformClick()
@@ -238,7 +238,7 @@ Public Class StudentReportTests
     <Fact>
     Public Sub CustomTCTakesTheSchoolSetByItsSettings()
         Gui.Run(Sub()
-                    Dim P As New Pupil
+                    Dim P As New ReportPupil
                     Using F = Open()
                         Gui.AnswerInputBox("SCH" & P.Adm) : Gui.AnswerInputBox("ADDR") : Gui.AnswerInputBox("DIST")
                         F.BySettingsToolStripMenuItem.PerformClick()
@@ -268,7 +268,7 @@ Public Class StudentReportTests
 End Class
 
 ''' <summary>A class with one section, one fee of 1000 and a girl in that section who paid 300 of it.</summary>
-Friend Class Pupil
+Friend Class ReportPupil
     Public Cls, Sec, Adm, Fee, Feestype As String
     Public ClsID, SecID, ID As Integer
 
@@ -297,11 +297,6 @@ Friend Module ReportData
             Return C.ExecuteScalar()
         End Using
     End Function
-
-    ''' <summary>Raises Click as the user's click does (most of the forms' buttons are labels).</summary>
-    Sub Click(ByVal C As Control)
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(C, {EventArgs.Empty})
-    End Sub
 
     ''' <summary>The class named Name (Masters › Class; an existing name is kept).</summary>
     Function AddClass(ByVal Name As String) As Integer
@@ -368,14 +363,6 @@ Friend Module ReportData
     Sub Attend(ByVal Student As Integer, ByVal Day As Date, ByVal Status As Integer)
         Sql("Insert Into Studentattendance_Body(Student,Date,Status) Values(@P0,@P1,@P2)", Student, Day, Status)
     End Sub
-
-    ''' <summary>The report form opened from MAINFORM's Reports menu.</summary>
-    Function Open(Of T As Form)(ByVal Menu As String) As T
-        Dim M = Gui.Main()
-        M.Show()
-        M.MNUReports.DropDownItems.Cast(Of ToolStripItem).First(Function(I) I.Text = Menu).PerformClick()
-        Return Application.OpenForms.OfType(Of T).Last
-    End Function
 
     ''' <summary>The next frmClasssearch gets Names ticked and OK.</summary>
     Sub Tick(ByVal ParamArray Names() As String)
