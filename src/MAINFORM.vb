@@ -49,6 +49,27 @@ Public Class MAINFORM
         MNUTransport.DropDownItems.Add("Bus Members", Nothing, Sub() ShowWork(New frmBusMembers))
         MNUReports.DropDownItems.Add("Student Report", Nothing, Sub() ShowWork(New frmStudentform))
         MNUReports.DropDownItems.Add("Fees Balance", Nothing, Sub() ShowWork(New frmfeesbalancereport))
+        AddReport("Student Record", "M10_1_5", Function(R) PickInto(R, StudentClassSection))
+        AddReport("Student List", "M10_1_6", Function(R) PickInto(R, ClassSection))
+        AddReport("Income Summary", "M10_9_1", AddressOf AskPeriod)
+        AddReport("Income Statement", "M10_9_2", AddressOf AskPeriod)
+        AddReport("Expense Summary", "M10_9_3", AddressOf AskPeriod)
+        AddReport("Expense Statement", "M10_9_4", AddressOf AskPeriod)
+        AddReport("Transfer Certificate (10th)", "M10_4_2", AddressOf AskTC)
+        AddReport("Transfer Certificate (12th)", "M10_4_15", AddressOf AskTC)
+        AddReport("Admission Register", "M10_4_3", Function(R) AskText("Academic Year", R.textname1))
+        AddReport("Class Attendance", "M10_4_5", Function(R) AskDate(Sql:=R.fromdate) AndAlso PickText(Sections, R.textname1))
+        AddReport("Student Attendance", "M10_4_6", Function(R) AskStudent(R.textname1))
+        AddReport("Fees Pending", "M10_4_7", Function(R) PickText("Select 0 as ID,'' as Class Union All Select ID,Name From Master_Class Where Name Like '#values#%'", R.textname1) AndAlso PickText("Select Distinct 0 as ID,Feestype From Master_Classfees Where Feestype Like '#values#%'", R.textname2))
+        AddReport("Bonafide Certificate", "M10_4_8", Function(R) AskStudent(R.textname1) AndAlso AskText(AcademicYear, R.textname3, False))
+        AddReport("Attendance Certificate", "M10_4_16", Function(R) AskStudent(R.textname1, True) AndAlso AskText(AcademicYear, R.textname3, False))
+        AddReport("Conduct Certificate", "M10_4_17", Function(R) AskStudent(R.textname1, True) AndAlso AskText(AcademicYear, R.textname3, False) AndAlso AskText("Conduct and character", R.textname2))
+        AddReport("Daily Activities Report", "M10_4_9", AddressOf AskPeriod)
+        AddReport("Student Activities Report", "M10_4_10", Function(R) AskStudent(R.textname1))
+        AddReport("Exam Mark List", "M10_4_11", Function(R) PickText("Select ID,Name From Master_Exam Where Name Like '#values#%' Order By ID", R.textname1) AndAlso PickText(Sections, R.textname2))
+        AddReport("Student Mark List", "M10_4_12", Function(R) AskStudent(R.textname1))
+        AddReport("Staff Salary", "M10_4_13", Function(R) AskDate(Sql:=R.fromdate) AndAlso AskText("Month", R.frommonth))
+        AddReport("Staff Attendance", "M10_4_14", Function(R) AskDate(Sql:=R.fromdate) AndAlso AskText("Month", R.frommonth))
         Do Until Username.Tag IsNot Nothing
             Dim Name As String = InputBox("User Name", "Sign in")
             If Name = "" Then Close() : Exit Sub
@@ -146,4 +167,66 @@ Public Class MAINFORM
         Dim F As New frmMasterstudentactivitis
         If PickDate(F.LDate) AndAlso Pick("Select ID,Name,AdmissionNo,RollNo From Master_Student Where Name Like '#values#%' Or AdmissionNo Like '#values#%' Order By Name", F.LStudent) Then ShowList(F) Else F.Dispose()
     End Sub
+
+#Region "Reports"
+    ' CrystalReport's reports by student, class or section match any one of textname1, 2, 3 (by class or section:
+    ' textname1, 2); the ID of the picked row says which one takes its name.
+    Private Const StudentClassSection As String = "Select 1 as ID,AdmissionNo as Name,Name as Detail From Master_Student Where AdmissionNo Like '#values#%' Union All Select 2,Name,'Class' From Master_Class Where Name Like '#values#%' Union All Select 3,Name,'Section' From Master_Section Where Name Like '#values#%'"
+    Private Const ClassSection As String = "Select 1 as ID,Name,'Class' as Detail From Master_Class Where Name Like '#values#%' Union All Select 2,Name,'Section' From Master_Section Where Name Like '#values#%'"
+    Private Const Sections As String = "Select ID,Name From Master_Section Where Name Like '#values#%' Order By Name"
+    Private Const AcademicYear As String = "Academic Year (blank for the current one)"
+
+    ''' <summary>A Reports entry: CrystalReport with report Code opens once Ask has set what that code reads; a cancelled dialog opens nothing.</summary>
+    Private Sub AddReport(ByVal Text As String, ByVal Code As String, ByVal Ask As Func(Of CrystalReport, Boolean))
+        MNUReports.DropDownItems.Add(Text, Nothing, Sub()
+                                                        Dim R As New CrystalReport With {.datareport = Code, .reportname = Text, .reportid = Code}
+                                                        If Ask(R) Then Hide() : R.Show() Else R.Dispose()
+                                                    End Sub)
+    End Sub
+
+    Private Function PickInto(ByVal R As CrystalReport, ByVal Query As String) As Boolean
+        Dim L As New Label
+        If Not Pick(Query, L) Then Return False
+        CallByName(R, "textname" & L.Tag, CallType.Let, L.Text)
+        Return True
+    End Function
+
+    Private Function PickText(ByVal Query As String, ByRef Value As String) As Boolean
+        Dim L As New Label
+        If Not Pick(Query, L) Then Return False
+        Value = L.Text
+        Return True
+    End Function
+
+    ''' <summary>A day: Sql as the reports' SQL reads it (MM/dd/yyyy), Shown as they print it (dd/MM/yyyy).</summary>
+    Private Function AskDate(Optional ByRef Sql As String = "", Optional ByRef Shown As String = "") As Boolean
+        Dim L As New Label
+        If Not PickDate(L) Then Return False
+        Sql = L.Tag : Shown = L.Text
+        Return True
+    End Function
+
+    Private Function AskPeriod(ByVal R As CrystalReport) As Boolean
+        Return AskDate(R.fromdate, R.vfromdate) AndAlso AskDate(R.todate, R.vtodate)
+    End Function
+
+    Private Function AskStudent(ByRef AdmissionNo As String, Optional ByVal WithTC As Boolean = False) As Boolean
+        AdmissionNo = Studentsearch(WithTC)
+        Return AdmissionNo <> ""
+    End Function
+
+    ''' <summary>Free text; a blank (or cancelled) answer stops the report unless the report has its own default.</summary>
+    Private Function AskText(ByVal Prompt As String, ByRef Value As String, Optional ByVal Required As Boolean = True) As Boolean
+        Value = InputBox(Prompt)
+        Return Value <> "" Or Not Required
+    End Function
+
+    ''' <summary>The certificate date, the student, class or section, and an optional register-number range "101-150".</summary>
+    Private Function AskTC(ByVal R As CrystalReport) As Boolean
+        If Not (AskDate(Shown:=R.vfromdate) AndAlso PickInto(R, StudentClassSection)) Then Return False
+        Dim Range() As String = (InputBox("Register No. like 101-150 (blank for none)") & "-").Split("-"c)
+        R.textname4 = Range(0) : R.textname5 = Range(1)
+        Return True
+    End Function
+#End Region
 End Class

@@ -73,7 +73,8 @@ Public Module Gui
     Public Sub Answer(Of T As Form)(ByVal Act As Action(Of T))
         Pending.Add(Function(F As Form)
                         If TypeOf F IsNot T Then Return False
-                        Act(DirectCast(F, T))
+                        ' Run after this tick (Mono does not re-enter a timer's Tick), so the dialogs Act opens are answered too.
+                        F.BeginInvoke(Sub() Act(DirectCast(F, T)))
                         Return True
                     End Function)
     End Sub
