@@ -134,7 +134,9 @@ Public Class MAINFORM
 
     Private Sub Exam_Click(ByVal sender As Object, ByVal e As EventArgs)
         Dim F As New frmExammaster
-        If Pick("Select ID,Name From Master_Exam Where Name Like '#values#%' Order By ID", F.LExamname) Then ShowWork(F) Else F.Dispose()
+        ' The screen opens without an exam too: its own "add Exam" is where a school enters the first one.
+        Pick("Select ID,Name From Master_Exam Where Name Like '#values#%' Order By ID", F.LExamname)
+        ShowWork(F)
     End Sub
 
     Private Sub Dailyactivities_Click(ByVal sender As Object, ByVal e As EventArgs)

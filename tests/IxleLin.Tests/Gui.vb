@@ -66,6 +66,8 @@ Public Module Gui
     Public Function Main() As MAINFORM
         Dim F = IxleLin.My.MyProject.Forms.MAINFORM
         If F.Username.Tag Is Nothing Then Assert.True(F.SignIn("ADMIN", AdminPassword))
+        ' Shown once, so its Load builds the menus.
+        If Not F.Visible Then F.Show()
         Return F
     End Function
 
@@ -102,9 +104,21 @@ Public Module Gui
 
     Private Sub Tick(ByVal sender As Object, ByVal e As EventArgs)
         If Pending.Count = 0 Then Exit Sub
-        For Each F As Form In Application.OpenForms.Cast(Of Form).ToList()
-            If F.Visible AndAlso F.Modal AndAlso Pending(0)(F) Then Pending.RemoveAt(0) : Exit Sub
-        Next
+        Dim Shown = Application.OpenForms.Cast(Of Form).Where(Function(F) F.Visible AndAlso F.Modal).ToList()
+        If Shown.Count = 0 Then Exit Sub
+        ' The answer runs on a timer of its own: Mono does not tick a timer again while its Tick
+        ' runs, and an answer may open the next dialog (a list form's add dialog, an InputBox).
+        Dim Act = Pending(0)
+        Pending.RemoveAt(0)
+        Dim Once As New System.Windows.Forms.Timer With {.Interval = 1}
+        AddHandler Once.Tick, Sub()
+                                  Once.Dispose()
+                                  For Each F In Shown
+                                      If Act(F) Then Exit Sub
+                                  Next
+                                  Pending.Insert(0, Act)
+                              End Sub
+        Once.Start()
     End Sub
 
     ''' <summary>A name no earlier run used.</summary>
