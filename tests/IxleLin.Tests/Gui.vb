@@ -13,6 +13,7 @@ Public Module Gui
     Private UiThread As Thread
     Private ReadOnly Pending As New List(Of Func(Of Form, Boolean))
     Private Ticker As System.Windows.Forms.Timer
+    Private ActFailure As Exception
     ''' <summary>The text of every message box the program showed in this test.</summary>
     Public ReadOnly Messages As New List(Of String)
     Public Const AdminPassword As String = "admin"
@@ -32,7 +33,7 @@ Public Module Gui
         Dim Done As New ManualResetEventSlim
         Work.Add(Sub()
                      Try
-                         Pending.Clear() : Messages.Clear()
+                         Pending.Clear() : Messages.Clear() : ActFailure = Nothing
                          If Ticker Is Nothing Then
                              UseProgramSettings()
                              Ticker = New System.Windows.Forms.Timer With {.Interval = 50}
@@ -40,8 +41,9 @@ Public Module Gui
                              Ticker.Start()
                          End If
                          body()
+                         Failure = ActFailure
                      Catch ex As Exception
-                         Failure = ex
+                         Failure = If(ActFailure, ex)
                      Finally
                          Done.Set()
                      End Try
@@ -73,7 +75,17 @@ Public Module Gui
     Public Sub Answer(Of T As Form)(ByVal Act As Action(Of T))
         Pending.Add(Function(F As Form)
                         If TypeOf F IsNot T Then Return False
-                        Act(DirectCast(F, T))
+                        ' Run after the timer's Tick returns: Mono fires no Tick while one runs, so a dialog that Act
+                        ' opens would never be answered.
+                        ' A failure there closes the dialog and fails the test.
+                        F.BeginInvoke(Sub()
+                                          Try
+                                              Act(DirectCast(F, T))
+                                          Catch ex As Exception
+                                              If ActFailure Is Nothing Then ActFailure = ex
+                                              F.DialogResult = DialogResult.Cancel
+                                          End Try
+                                      End Sub)
                         Return True
                     End Function)
     End Sub
