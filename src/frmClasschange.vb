@@ -184,6 +184,8 @@ Public Class frmClasschange
     Private Sub DGV_CellValueChanged(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DGV.CellValueChanged
         Try
 
+            ' Mono raises CellValueChanged again for an equal value, so a cell already holding a CheckState is left alone.
+            If TypeOf Me.DGV.CurrentRow.Cells(e.ColumnIndex).Value Is CheckState Then Exit Sub
             ' This keeps Promote and section cells holding CheckState values, so the checks
             ' against CheckState.Checked hold.
             If e.ColumnIndex >= 2 Then

@@ -115,7 +115,14 @@ Partial Public Class frmSTUDENTDATA
                 End Try
             Next
             ' Runs only when at least one fee entry was moved.
-            If B_IsInsert = True Then CMD_CLASSFEES_INSERT(StudID)
+            If B_IsInsert = True Then
+                ' The student takes the new route first, as ChangeClass sets the class, so that the insert
+                ' does not give back the old route's fees.
+                Dim CMD As New SqlCommand("UPDATE Master_Student SET BusRoute=@Route WHERE ID=@ID", Con_Open)
+                CMD.Parameters.AddWithValue("@Route", NewRouteID) : CMD.Parameters.AddWithValue("@ID", StudID)
+                CMD.ExecuteNonQuery()
+                CMD_CLASSFEES_INSERT(StudID)
+            End If
         Catch ex As Exception
         End Try
     End Sub

@@ -96,7 +96,7 @@ Public Class frmSectionchange
             For i As Integer = 3 To DGV.Columns.Count - 1
                 ' The first ticked column wins, since CheckIn already requires exactly one per
                 ' row.
-                If DGV.Rows(i1).Cells(i).Value = CheckState.Checked Then
+                If CBool(DGV.Rows(i1).Cells(i).Value) Then
                     NEWSTITEMID = DGV.Columns(i).Tag : Exit For
                 End If
             Next
@@ -119,7 +119,8 @@ Public Class frmSectionchange
         For i1 As Integer = 0 To DGV.Rows.Count - 1
             Dim Validation As Boolean = False : Dim SccessCnt As Integer = 0
             For i As Integer = 3 To DGV.Columns.Count - 1
-                If DGV.Rows(i1).Cells(i).Value = CheckState.Checked Then
+                ' A click leaves True in the cell and the load leaves CheckState.Checked; both count as ticked.
+                If CBool(DGV.Rows(i1).Cells(i).Value) Then
                     Validation = True : SccessCnt += 1
                 End If
             Next

@@ -164,7 +164,8 @@ Public Class frmStudentmaster
                     End If
                 Next
                 If Not IsDBNull(R("Images")) Then FRM.TImage.Image = Image.FromStream(New IO.MemoryStream(CType(R("Images"), Byte())))
-                If FRM.ShowDialog = Windows.Forms.DialogResult.OK Then Save(FRM, ID)
+                ' A new class, route or room brings its fee rows, as for a new student.
+                If FRM.ShowDialog = Windows.Forms.DialogResult.OK Then CMD_CLASSFEES_INSERT(Save(FRM, ID))
                 ' Reloads even when the dialog is cancelled.
                 LoadSUBPRODUCT()
             End Using
