@@ -1,4 +1,5 @@
 Public Class ActivitiesTests
+    Inherits UserActs
     Private Shared Sub AnswerDate(ByVal Day As Date)
         Gui.Answer(Of frmDate)(Sub(D)
                                    D.MCalender.SetDate(Day)
@@ -29,7 +30,7 @@ Public Class ActivitiesTests
                     Gui.Answer(Of frmDialyactivitis)(Sub(L)
                                                          Shown = L.LDate.Text
                                                          AnswerEntry(Of frmADDActivities)(Head, "Sports day")
-                                                         Clk(L.BTNNew)
+                                                         Click(L.BTNNew)
                                                          AnswerEntry(Of frmADDActivities)(Head, "Sports day moved")
                                                          CellDoubleClick(L.DGV, 1, Rows(L.DGV, "Head", Head).Single.Index)
                                                          L.DialogResult = DialogResult.Cancel
@@ -71,7 +72,7 @@ Public Class ActivitiesTests
                     AnswerDate(Day)
                     Gui.Answer(Of frmDialyactivitis)(Sub(L)
                                                          AnswerEntry(Of frmADDActivities)(Nothing, Nothing)
-                                                         Clk(L.BTNNew)
+                                                         Click(L.BTNNew)
                                                          AnswerEntry(Of frmADDActivities)(Nothing, Nothing)
                                                          CellDoubleClick(L.DGV, 1, Rows(L.DGV, "Head", Head).Single.Index)
                                                          L.DialogResult = DialogResult.Cancel
@@ -91,7 +92,7 @@ Public Class ActivitiesTests
                     Gui.Answer(Of frmSEARCH)(Sub(D) Choose(D, Stu))
                     Gui.Answer(Of frmMasterstudentactivitis)(Sub(L)
                                                                  AnswerEntry(Of frmSTUDENTActivities)("Prize", "First in chess", Sub(T) Title = T)
-                                                                 Clk(L.BTNNew)
+                                                                 Click(L.BTNNew)
                                                                  AnswerEntry(Of frmSTUDENTActivities)("Prize", "Second in chess")
                                                                  CellDoubleClick(L.DGV, 1, Rows(L.DGV, "Head", "Prize").Single.Index)
                                                                  L.DialogResult = DialogResult.Cancel

@@ -3,10 +3,6 @@ Imports CrystalDecisions.CrystalReports.Engine
 
 ''' <summary>The reports of CrystalReport (jobs 73-91) opened from MAINFORM's Reports menu, and its Config item (job 92).</summary>
 Public Class CrystalReportTests
-    Private Shared Sub Click(ByVal C As Control)
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(C, {EventArgs.Empty})
-    End Sub
-
     Private Shared Sub Menu(ByVal Top As ToolStripMenuItem, ByVal Text As String)
         If Not Gui.Main().Visible Then Gui.Main().Show()
         Top.DropDownItems.Cast(Of ToolStripItem).First(Function(I) I.Text = Text).PerformClick()
@@ -44,16 +40,6 @@ Public Class CrystalReportTests
         Dim DS As DataSet = GetType(ReportDocument).GetField("DataSource", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Doc)
         Return DS.Tables(Name).Rows.Cast(Of DataRow).ToArray
     End Function
-
-    ''' <summary>Rows of the tables no screen writes (ledger postings, payroll, attendance, exams, marks, accounts).</summary>
-    Private Shared Sub Exec(ByVal Sql As String, ByVal ParamArray Values() As Object)
-        Using CMD As New SqlClient.SqlCommand(Sql, General_Class.Con_Open)
-            For I As Integer = 0 To Values.Length - 1
-                CMD.Parameters.AddWithValue("@P" & I, Values(I))
-            Next
-            CMD.ExecuteNonQuery()
-        End Using
-    End Sub
 
     Private Shared Function Id(ByVal Table As String, ByVal Name As String) As Integer
         Return SingleInteger("Select Max(ID) From " & Table & " Where Name='" & Name & "'", True)

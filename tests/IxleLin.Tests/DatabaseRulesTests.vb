@@ -96,8 +96,8 @@ Public Class DatabaseRulesTests
                     Dim Stud = SingleInteger("Select ID From Master_Student Where AdmissionNo='" & U & "'", False)
                     Cmd_Execute("Insert Into Master_Classfees(Name,Class,Groupname,Amount,Financialyear,Feestype,Feesterm) Values('" & U & "'," & Cls & ",'" & U & "',1000,'" & Year & "','School Fees','" & U & "')")
                     CMD_CLASSFEES_INSERT(Stud)
-                    Dim Line = SingleInteger("Select ID From Master_StudentClassfees Where Student=" & Stud, False)
-                    Dim Fee = SingleInteger("Select Classfees From Master_StudentClassfees Where ID=" & Line, False)
+                    Dim Fee = SingleInteger("Select ID From Master_Classfees Where Name='" & U & "'", False)
+                    Dim Line = SingleInteger("Select ID From Master_StudentClassfees Where Student=" & Stud & " And Classfees=" & Fee, False)
                     ' The lines as frmCASHRECEIPT.3.vb:185 and frmVoucherpayment.vb:201 write them (the voucher date as its picker gives it, M/d/yyyy).
                     Assert.True(Cmd_Execute("INSERT INTO Feesreceipt_Body ( VNo , Date , Studentfees , Amount ,  Time , Username , Type,Student,Classfees )VALUES('" & U & "','" & Format(Now, "MM/dd/yyyy") & "','" & Line & "','300','" & Format(Now, "hh:mm tt") & "',1,'','" & Stud & "','" & Fee & "' )"))
                     Assert.True(Cmd_Execute("INSERT INTO Voucher_Body ( VNo , Date , Studentfees , Amount ,  Time , Username , Type,Student,Classfees ,Remarks)VALUES('" & U & "','3/5/2024','" & Line & "','200','" & Format(Now, "hh:mm tt") & "',1,'','" & Stud & "','" & Fee & "','' )"))

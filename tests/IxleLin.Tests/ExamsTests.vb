@@ -1,65 +1,57 @@
 Imports System.Reflection
 
 ''' <summary>What the exam and activity tests do as the user: label clicks, typing into grids, menu entries; and their own rows.</summary>
-Friend Module UserActs
-    Private Sub Raise(ByVal C As Control, ByVal Handler As String, ByVal E As EventArgs)
-        C.GetType.GetMethod(Handler, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {E.GetType}, Nothing).Invoke(C, {E})
-    End Sub
-
-    ''' <summary>A mouse click on a label.</summary>
-    Sub Clk(ByVal C As Control)
-        Raise(C, "OnClick", EventArgs.Empty)
-    End Sub
-
-    Sub CellClick(ByVal G As DataGridView, ByVal Col As Integer, ByVal Row As Integer)
+Public Class UserActs
+    Public Shared Sub CellClick(ByVal G As DataGridView, ByVal Col As Integer, ByVal Row As Integer)
         Raise(G, "OnCellClick", New DataGridViewCellEventArgs(Col, Row))
     End Sub
 
-    Sub CellDoubleClick(ByVal G As DataGridView, ByVal Col As Integer, ByVal Row As Integer)
+    Public Shared Sub CellDoubleClick(ByVal G As DataGridView, ByVal Col As Integer, ByVal Row As Integer)
         G.CurrentCell = G.Rows(Row).Cells(Col)
         Raise(G, "OnCellDoubleClick", New DataGridViewCellEventArgs(Col, Row))
     End Sub
 
     ''' <summary>Keys typed into a grid (the search and list forms build their filter from them).</summary>
-    Sub Type(ByVal G As DataGridView, ByVal Text As String)
+    Public Shared Sub Type(ByVal G As DataGridView, ByVal Text As String)
         For Each C As Char In Text
             Raise(G, "OnKeyPress", New KeyPressEventArgs(C))
         Next
     End Sub
 
     ''' <summary>In frmSEARCH: types Text and takes the row it leaves current.</summary>
-    Sub Choose(ByVal D As frmSEARCH, ByVal Text As String)
+    Public Shared Sub Choose(ByVal D As frmSEARCH, ByVal Text As String)
         Type(D.DGV, Text)
         D.SelectRow()
     End Sub
 
-    Sub Menu(ByVal Top As ToolStripMenuItem, ByVal Entry As String)
+    Public Shared Sub Menu(ByVal Top As ToolStripMenuItem, ByVal Entry As String)
         Top.DropDownItems.Cast(Of ToolStripItem).First(Function(I) I.Text = Entry).PerformClick()
     End Sub
 
-    Function Rows(ByVal G As DataGridView, ByVal Col As String, ByVal Value As String) As List(Of DataGridViewRow)
+    Public Shared Function Rows(ByVal G As DataGridView, ByVal Col As String, ByVal Value As String) As List(Of DataGridViewRow)
         Return G.Rows.Cast(Of DataGridViewRow).Where(Function(R) R.Cells(Col).Value & "" = Value).ToList()
     End Function
 
     ''' <summary>Inserts a row and returns its ID (Name identifies it).</summary>
-    Function NewRow(ByVal Table As String, ByVal Name As String, ByVal Columns As String, ByVal Values As String) As Integer
+    Public Shared Function NewRow(ByVal Table As String, ByVal Name As String, ByVal Columns As String, ByVal Values As String) As Integer
         Assert.True(Cmd_Execute("Insert Into " & Table & "(Name," & Columns & ")Values('" & Name & "'," & Values & ")"))
         Return SingleInteger("Select Max(ID) From " & Table & " Where Name='" & Name & "'", False)
     End Function
 
     ''' <summary>A class with one section "SEC"; returns the class ID and sets SectionID.</summary>
-    Function NewClass(ByVal Name As String, ByRef SectionID As Integer) As Integer
+    Public Shared Function NewClass(ByVal Name As String, ByRef SectionID As Integer) As Integer
         Dim ID = NewRow("Master_Class", Name, "ControllerName,Remarks", "'',''")
         SectionID = NewRow("Master_Section", "SEC", "Class", "'" & ID & "'")
         Return ID
     End Function
 
-    Function NewStudent(ByVal Name As String, ByVal Cls As Integer, ByVal Section As Integer, Optional ByVal Bus As Integer = 0, Optional ByVal Route As Integer = 0) As Integer
+    Public Shared Function NewStudent(ByVal Name As String, ByVal Cls As Integer, ByVal Section As Integer, Optional ByVal Bus As Integer = 0, Optional ByVal Route As Integer = 0) As Integer
         Return NewRow("Master_Student", Name, "AdmissionNo,RollNo,Class,Section,Bus,BusRoute", "'A" & Name & "','1','" & Cls & "','" & Section & "','" & Bus & "','" & Route & "'")
     End Function
-End Module
+End Class
 
 Public Class ExamsTests
+    Inherits UserActs
     ''' <summary>Exams > Exam Settings, the exam typed in its search (Nothing cancels the search); the screen that opened.</summary>
     Private Shared Function ExamSettings(ByVal Exam As String) As frmExammaster
         Gui.Answer(Of frmSEARCH)(Sub(D)
@@ -73,7 +65,7 @@ Public Class ExamsTests
     Private Shared Sub PickClass(ByVal F As frmExammaster, ByVal Cls As String)
         Gui.Answer(Of frmSEARCH)(Sub(D) Choose(D, Cls))
         Gui.Answer(Of frmSEARCH)(Sub(D) Choose(D, "SEC"))
-        Clk(F.LClass)
+        Click(F.LClass)
     End Sub
 
     Private Shared Function Count(ByVal Sql As String) As Integer
@@ -87,7 +79,7 @@ Public Class ExamsTests
                     Dim F = ExamSettings(Nothing)
                     Gui.Answer(Of frmaddExamInfo)(Sub(D)
                                                       D.TGroupname.Text = Name
-                                                      Clk(D.BTN_addFees)
+                                                      Click(D.BTN_addFees)
                                                       D.DialogResult = DialogResult.OK
                                                   End Sub)
                     F.BTN_AddExam.PerformClick()
@@ -105,7 +97,7 @@ Public Class ExamsTests
                     Gui.Answer(Of frmaddExamInfo)(Sub(D)
                                                       For Each N In {Name, Name, "  "}
                                                           D.TGroupname.Text = N
-                                                          Clk(D.BTN_addFees)
+                                                          Click(D.BTN_addFees)
                                                       Next
                                                       D.DialogResult = DialogResult.OK
                                                   End Sub)
@@ -146,7 +138,7 @@ Public Class ExamsTests
                     Dim F = ExamSettings(Nothing)
                     Gui.Answer(Of frmGeneralSubject)(Sub(D)
                                                          D.TGroupname.Text = Old
-                                                         Clk(D.BTN_addFees)
+                                                         Click(D.BTN_addFees)
                                                          Gui.AnswerInputBox(NewName)
                                                          CellClick(D.DGV, D.Edit.Index, Rows(D.DGV, D.Particular.Name, Old).Single.Index)
                                                          D.DialogResult = DialogResult.OK
@@ -168,7 +160,7 @@ Public Class ExamsTests
                     Gui.Answer(Of frmGeneralSubject)(Sub(D)
                                                          For Each N In {Name, Name, "  "}
                                                              D.TGroupname.Text = N
-                                                             Clk(D.BTN_addFees)
+                                                             Click(D.BTN_addFees)
                                                          Next
                                                          Gui.AnswerInputBox(" ")
                                                          Gui.AnswerInputBox(NewName)
@@ -278,7 +270,7 @@ Public Class ExamsTests
                     Dim F = ExamSettings(Nothing)
                     PickClass(F, Cls)
                     Gui.Answer(Of frmSEARCH)(Sub(D) D.DialogResult = DialogResult.Cancel)
-                    Clk(F.LClass)
+                    Click(F.LClass)
                     Assert.Equal(Cls, F.LClass.Text)
                     F.BTNSubject.PerformClick()
                     Dim S = F.BodyPNL.Controls.OfType(Of frmshowSubject).Single

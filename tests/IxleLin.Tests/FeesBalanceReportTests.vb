@@ -1,5 +1,6 @@
 ''' <summary>Jobs 68-72: the reports of Reports › Fees Balance (frmfeesbalancereport).</summary>
 Public Class FeesBalanceReportTests
+    Inherits ReportData
     Private Shared Function Open() As frmfeesbalancereport
         Return Gui.Open(Of frmfeesbalancereport)("Fees Balance")
     End Function

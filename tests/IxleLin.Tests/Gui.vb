@@ -137,10 +137,25 @@ Public Module Gui
         Return Application.OpenForms.OfType(Of T).Last()
     End Function
 
+    ''' <summary>Raises an event as the user would, through the control's own OnX method: Raise(G, "OnKeyPress", args).</summary>
+    Public Sub Raise(ByVal Target As Object, ByVal Method As String, ByVal E As EventArgs)
+        Target.GetType.GetMethod(Method, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {E.GetType}, Nothing).Invoke(Target, {E})
+    End Sub
+
     ''' <summary>Raises Click as the user's click does (most of the forms' buttons are labels).</summary>
     Public Sub Click(ByVal C As Control)
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(C, {EventArgs.Empty})
+        Raise(C, "OnClick", EventArgs.Empty)
     End Sub
+
+    ''' <summary>Runs Sql on the program's connection with Values as @P0, @P1...; the first cell of its result.</summary>
+    Public Function Exec(ByVal Sql As String, ByVal ParamArray Values() As Object) As Object
+        Using CMD As New SqlClient.SqlCommand(Sql, General_Class.Con_Open)
+            For I As Integer = 0 To Values.Length - 1
+                CMD.Parameters.AddWithValue("@P" & I, Values(I))
+            Next
+            Return CMD.ExecuteScalar()
+        End Using
+    End Function
 
     ''' <summary>A name no earlier run used.</summary>
     Public Function Unique(ByVal Prefix As String) As String

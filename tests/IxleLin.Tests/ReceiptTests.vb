@@ -7,18 +7,9 @@ Public Class Pupil
 End Class
 
 ''' <summary>What the fees tests share: test students, and the user's clicks and keys on the fees forms.</summary>
-Public Module Fees
-    Public Sub Exec(ByVal Sql As String, ByVal ParamArray Values() As Object)
-        Using CMD As New SqlClient.SqlCommand(Sql, General_Class.Con_Open)
-            For I As Integer = 0 To Values.Length - 1
-                CMD.Parameters.AddWithValue("@P" & I, Values(I))
-            Next
-            CMD.ExecuteNonQuery()
-        End Using
-    End Sub
-
+Public Class Fees
     ''' <summary>A student as the student master stores one, with a fee master row of Group and its fee row.</summary>
-    Public Function NewStudent(Optional ByVal Group As String = "CLASSFEES", Optional ByVal Amount As Decimal = 1000) As Pupil
+    Public Shared Function NewStudent(Optional ByVal Group As String = "CLASSFEES", Optional ByVal Amount As Decimal = 1000) As Pupil
         Dim P As New Pupil With {.AdmNo = Gui.Unique("A"), .Name = Gui.Unique("STU"), .SectionName = Gui.Unique("SEC"), .Fee = Gui.Unique("FEE"),
                                  .ClassName = Gui.Unique("CLS"), .Phone = "9" & New Random().Next(100000000, 999999999)}
         Exec("Insert Into Master_Class(Name,ControllerName,Remarks) Values(@P0,'','')", P.ClassName)
@@ -35,21 +26,21 @@ Public Module Fees
         Return P
     End Function
 
-    Public Function Balance(ByVal P As Pupil) As Integer
+    Public Shared Function Balance(ByVal P As Pupil) As Integer
         Return SingleInteger("Select Balance From Master_StudentClassfees Where ID=" & P.FeesRow, True)
     End Function
 
-    Public Function Find(Of T As Control)(ByVal F As Form, ByVal Name As String) As T
+    Public Shared Function Find(Of T As Control)(ByVal F As Form, ByVal Name As String) As T
         Return F.Controls.Find(Name, True).Cast(Of T).First()
     End Function
 
     ''' <summary>A click on a label the forms use as a button.</summary>
-    Public Sub Press(ByVal C As Control, ByVal K As Keys)
+    Public Shared Sub Press(ByVal C As Control, ByVal K As Keys)
         GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(C, {New KeyEventArgs(K)})
     End Sub
 
     ''' <summary>Types Text into a grid cell as the user does: begin the edit, type, leave the cell.</summary>
-    Public Sub Type(ByVal G As DataGridView, ByVal Row As Integer, ByVal Col As String, ByVal Text As String)
+    Public Shared Sub Type(ByVal G As DataGridView, ByVal Row As Integer, ByVal Col As String, ByVal Text As String)
         G.CurrentCell = G.Rows(Row).Cells(Col)
         G.BeginEdit(True)
         If G.EditingControl Is Nothing Then
@@ -61,12 +52,12 @@ Public Module Fees
         G.EndEdit()
     End Sub
 
-    Public Function RowOf(ByVal G As DataGridView, ByVal Col As String, ByVal Value As String) As Integer
+    Public Shared Function RowOf(ByVal G As DataGridView, ByVal Col As String, ByVal Value As String) As Integer
         Return G.Rows.Cast(Of DataGridViewRow).First(Function(R) R.Cells(Col).Value & "" = Value).Index
     End Function
 
     ''' <summary>The next frmSEARCH gets Text typed into its filter and takes the first row.</summary>
-    Public Sub AnswerSearch(ByVal Text As String)
+    Public Shared Sub AnswerSearch(ByVal Text As String)
         Gui.Answer(Of frmSEARCH)(Sub(S)
                                      S.TITLELabel.Text = Text
                                      S.LoadData()
@@ -76,7 +67,7 @@ Public Module Fees
     End Sub
 
     ''' <summary>The next SEARCHDIALOG gets VNo typed and takes that number.</summary>
-    Public Sub AnswerNumber(ByVal VNo As String)
+    Public Shared Sub AnswerNumber(ByVal VNo As String)
         Gui.Answer(Of SEARCHDIALOG)(Sub(S)
                                         S.SEARCHTXT.Text = VNo
                                         S.DGV.CurrentCell = S.DGV.Rows(RowOf(S.DGV, "VNo", VNo)).Cells(0)
@@ -84,7 +75,7 @@ Public Module Fees
                                     End Sub)
     End Sub
 
-    Public Sub AnswerPassword(ByVal Password As String)
+    Public Shared Sub AnswerPassword(ByVal Password As String)
         Gui.Answer(Of PASSWORDFORM)(Sub(P)
                                         P.TextBox1.Text = Password
                                         P.DialogResult = DialogResult.OK
@@ -92,7 +83,7 @@ Public Module Fees
     End Sub
 
     ''' <summary>Waits for a new PDF in /root/PDF (from Since on) whose text holds all of Words; its text.</summary>
-    Public Function PrintedBill(ByVal Since As DateTime, ByVal ParamArray Words() As String) As String
+    Public Shared Function PrintedBill(ByVal Since As DateTime, ByVal ParamArray Words() As String) As String
         For N As Integer = 1 To 60
             For Each File In New IO.DirectoryInfo("/root/PDF").GetFiles("*.pdf").Where(Function(I) I.LastWriteTime >= Since.AddSeconds(-1))
                 Dim P = Diagnostics.Process.Start(New Diagnostics.ProcessStartInfo("pdftotext", "-layout """ & File.FullName & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
@@ -105,7 +96,7 @@ Public Module Fees
         Return ""
     End Function
 
-    Public Function SmsSent(ByVal Phone As String, ByVal VNo As String) As String
+    Public Shared Function SmsSent(ByVal Phone As String, ByVal VNo As String) As String
         For N As Integer = 1 To 20
             If IO.File.Exists("/var/tmp/ixlelin-sms.log") Then
                 Dim Line = IO.File.ReadAllLines("/var/tmp/ixlelin-sms.log").LastOrDefault(Function(L) L.StartsWith(Phone & vbTab) AndAlso L.Contains(VNo))
@@ -115,9 +106,10 @@ Public Module Fees
         Next
         Return ""
     End Function
-End Module
+End Class
 
 Public Class ReceiptTests
+    Inherits Fees
     ''' <summary>Picks P with F5, enters Amount on P's fee row and Cash, and returns the number the form shows.</summary>
     Private Function Enter(ByVal F As frmCASHRECEIPT, ByVal P As Pupil, ByVal Amount As String, ByVal Cash As String) As String
         AnswerSearch(P.AdmNo)

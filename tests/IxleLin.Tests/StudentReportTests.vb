@@ -1,5 +1,6 @@
 ''' <summary>Jobs 42-67: the reports of Reports › Student Report (frmStudentform).</summary>
 Public Class StudentReportTests
+    Inherits ReportData
     Private Shared Function Open() As frmStudentform
         Return Gui.Open(Of frmStudentform)("Student Report")
     End Function
@@ -25,7 +26,7 @@ Public Class StudentReportTests
     Public Sub SectionDiscountAndCommunityListsHoldTheirStudent()
         Gui.Run(Sub()
                     Dim P As New ReportPupil
-                    Sql("Update Master_StudentClassfees Set ReasonofDiscount=@P0 Where Student=@P1", "D" & P.Adm, P.ID)
+                    Exec("Update Master_StudentClassfees Set ReasonofDiscount=@P0 Where Student=@P1", "D" & P.Adm, P.ID)
                     Using F = Open()
                         Dim V = F.CrystalReportViewer1
                         Tick(P.Sec) : F.ToolStripMenuItem7.PerformClick()
@@ -46,7 +47,7 @@ Public Class StudentReportTests
                     Dim Old = Gui.Unique("A")
                     AddStudent(Old, P.ClsID, P.SecID)
                     ' No screen marks a student as a new admission.
-                    Sql("Update Master_Student Set AdmissionType='NEWADMISSION',CurrentACYear=@P0 Where ID=@P1", Gui.Main().Financialyear, P.ID)
+                    Exec("Update Master_Student Set AdmissionType='NEWADMISSION',CurrentACYear=@P0 Where ID=@P1", Gui.Main().Financialyear, P.ID)
                     Using F = Open()
                         Dim V = F.CrystalReportViewer1
                         F.BTN_Newadmission.PerformClick()
@@ -145,9 +146,9 @@ Public Class StudentReportTests
                     End Using
                     ' No screen writes exams, grade slabs or (outside the exam screen's grid) marks. Every total
                     ' grade looks at all slabs, so this one slab, far above the usual marks, is written once.
-                    Sql("Insert Into Master_Exam(Name) Values(@P0)", Exam)
-                    If SingleInteger("Select Count(*) From Marklist_Gradeslab Where Type='" & Code & "'", False) = 0 Then Sql("Insert Into Marklist_Gradeslab(Name,Type,Min,Max) Values('S9',@P0,900,999)", Code)
-                    Sql("Insert Into Exams_Marklist(Exam,Student,Subject,Mark) Values((Select ID From Master_Exam Where Name=@P0),@P1,(Select ID From Master_Examsubject Where Class=@P2),950)", Exam, P.ID, P.ClsID)
+                    Exec("Insert Into Master_Exam(Name) Values(@P0)", Exam)
+                    If SingleInteger("Select Count(*) From Marklist_Gradeslab Where Type='" & Code & "'", False) = 0 Then Exec("Insert Into Marklist_Gradeslab(Name,Type,Min,Max) Values('S9',@P0,900,999)", Code)
+                    Exec("Insert Into Exams_Marklist(Exam,Student,Subject,Mark) Values((Select ID From Master_Exam Where Name=@P0),@P1,(Select ID From Master_Examsubject Where Class=@P2),950)", Exam, P.ID, P.ClsID)
                     Using F = Open()
                         Dim V = F.CrystalReportViewer1
                         Tick(Exam) : Tick(P.Sec) : F.ClassMarkListToolStripMenuItem.PerformClick()
@@ -180,7 +181,7 @@ Public Class StudentReportTests
                     Dim P As New ReportPupil
                     Attend(P.ID, #6/2/2026#, 1) : Attend(P.ID, #6/3/2026#, 1)
                     ' The conduct and attendance certificates take the student's own current year.
-                    Sql("Update Master_Student Set CurrentACYear='2025-2026' Where ID=@P0", P.ID)
+                    Exec("Update Master_Student Set CurrentACYear='2025-2026' Where ID=@P0", P.ID)
                     Using F = Open()
                         Dim V = F.CrystalReportViewer1
                         PickStudent(P.Adm) : F.ByBonofideToolStripMenuItem.PerformClick()
@@ -217,7 +218,7 @@ Public Class StudentReportTests
                     End Using
                     Dim SN = SingleInteger("Select TCSerialNo From Master_Student Where ID=" & P.ID, False)
                     ' No screen writes the TC register number.
-                    Sql("Update Master_Student Set TCRegister=@P0 Where ID=@P1", 900000 + P.ID, P.ID)
+                    Exec("Update Master_Student Set TCRegister=@P0 Where ID=@P1", 900000 + P.ID, P.ID)
                     Using F = Open()
                         Dim V = F.CrystalReportViewer1
                         F.BTN_TCIssued.PerformClick()
@@ -269,6 +270,7 @@ End Class
 
 ''' <summary>A class with one section, one fee of 1000 and a girl in that section who paid 300 of it.</summary>
 Friend Class ReportPupil
+    Inherits ReportData
     Public Cls, Sec, Adm, Fee, Feestype As String
     Public ClsID, SecID, ID As Integer
 
@@ -287,19 +289,9 @@ End Class
 ''' writes (a fee's type and term, attendance, and in the tests a new admission, a discount reason, a TC
 ''' register number, exams, marks and grade slabs) gets plain SQL. Opens a report and answers its dialogs.
 ''' </summary>
-Friend Module ReportData
-    ''' <summary>Runs Text with Values as @P0, @P1...; the first cell of its result.</summary>
-    Function Sql(ByVal Text As String, ByVal ParamArray Values() As Object) As Object
-        Using C As New SqlClient.SqlCommand(Text, Con_Open)
-            For I = 0 To Values.Length - 1
-                C.Parameters.AddWithValue("@P" & I, Values(I))
-            Next
-            Return C.ExecuteScalar()
-        End Using
-    End Function
-
+Public Class ReportData
     ''' <summary>The class named Name (Masters › Class; an existing name is kept).</summary>
-    Function AddClass(ByVal Name As String) As Integer
+    Public Shared Function AddClass(ByVal Name As String) As Integer
         Using F As New frmClassmaster
             Gui.Answer(Of frmAddClass)(Sub(D)
                                            D.Nametxt.Text = Name : D.Controllertxt.Text = "9" : D.DialogResult = DialogResult.OK
@@ -310,7 +302,7 @@ Friend Module ReportData
     End Function
 
     ''' <summary>The section named Name (Masters › Section; an existing name is kept, with its class).</summary>
-    Function AddSection(ByVal Name As String, ByVal ClsID As Integer) As Integer
+    Public Shared Function AddSection(ByVal Name As String, ByVal ClsID As Integer) As Integer
         Using F As New frmSectionmaster
             F.LClass.Tag = ClsID
             Gui.Answer(Of frmADDSECTION)(Sub(D)
@@ -322,7 +314,7 @@ Friend Module ReportData
     End Function
 
     ''' <summary>A class fee of 1000 for June 2026 (Fees Master); no screen gives a fee its type and term.</summary>
-    Sub AddFee(ByVal ClsID As Integer, ByVal Name As String, ByVal Feestype As String)
+    Public Shared Sub AddFee(ByVal ClsID As Integer, ByVal Name As String, ByVal Feestype As String)
         Using F As New frmFEESMASTER
             F.LGroupname.Text = "CLASSFEES" : F.LClass.Tag = CStr(ClsID)
             Gui.Answer(Of frmADDFEES)(Sub(D)
@@ -331,11 +323,11 @@ Friend Module ReportData
                                       End Sub)
             Click(F.BTNNew)
         End Using
-        Sql("Update Master_Classfees Set Feestype=@P0,Feesterm=@P1 Where Name=@P1", Feestype, Name)
+        Exec("Update Master_Classfees Set Feestype=@P0,Feesterm=@P1 Where Name=@P1", Feestype, Name)
     End Sub
 
     ''' <summary>A girl named "P"+Adm, born 15 March 2015, caste "K"+Adm, father "F"+Adm (Student Master); she gets her class's fees.</summary>
-    Function AddStudent(ByVal Adm As String, ByVal ClsID As Integer, ByVal SecID As Integer) As Integer
+    Public Shared Function AddStudent(ByVal Adm As String, ByVal ClsID As Integer, ByVal SecID As Integer) As Integer
         Using F As New frmStudentmaster
             Gui.Answer(Of frmSTUDENTDATA)(Sub(D)
                                               D.Admissiontxt.Text = Adm : D.Nametxt.Text = "P" & Adm : D.Rollnotxt.Text = "1" : D.Gendertxt.Text = "female"
@@ -349,7 +341,7 @@ Friend Module ReportData
     End Function
 
     ''' <summary>A cash receipt of today paying Amount on the student's first fee line (F5 finds the student).</summary>
-    Sub Pay(ByVal Adm As String, ByVal Amount As Integer)
+    Public Shared Sub Pay(ByVal Adm As String, ByVal Amount As Integer)
         Using R As New frmCASHRECEIPT
             R.Show()
             PickStudent(Adm)
@@ -360,12 +352,12 @@ Friend Module ReportData
         End Using
     End Sub
 
-    Sub Attend(ByVal Student As Integer, ByVal Day As Date, ByVal Status As Integer)
-        Sql("Insert Into Studentattendance_Body(Student,Date,Status) Values(@P0,@P1,@P2)", Student, Day, Status)
+    Public Shared Sub Attend(ByVal Student As Integer, ByVal Day As Date, ByVal Status As Integer)
+        Exec("Insert Into Studentattendance_Body(Student,Date,Status) Values(@P0,@P1,@P2)", Student, Day, Status)
     End Sub
 
     ''' <summary>The next frmClasssearch gets Names ticked and OK.</summary>
-    Sub Tick(ByVal ParamArray Names() As String)
+    Public Shared Sub Tick(ByVal ParamArray Names() As String)
         Gui.Answer(Of frmClasssearch)(Sub(D)
                                           For I = 0 To D.CHKList.Items.Count - 1
                                               D.CHKList.SetItemChecked(I, Names.Contains(D.CHKList.Items(I).ToString))
@@ -374,7 +366,7 @@ Friend Module ReportData
                                       End Sub)
     End Sub
 
-    Sub PickDate(ByVal Day As Date)
+    Public Shared Sub PickDate(ByVal Day As Date)
         Gui.Answer(Of frmDate)(Sub(D)
                                    D.MCalender.SetDate(Day)
                                    Click(D.BTNOk)
@@ -382,7 +374,7 @@ Friend Module ReportData
     End Sub
 
     ''' <summary>The next frmSEARCH gets Adm typed and its first row taken.</summary>
-    Sub PickStudent(ByVal Adm As String)
+    Public Shared Sub PickStudent(ByVal Adm As String)
         Gui.Answer(Of frmSEARCH)(Sub(D)
                                      D.TITLELabel.Text = Adm : D.LoadData()
                                      D.DGV.CurrentCell = D.DGV.Rows(0).Cells(1)
@@ -391,16 +383,16 @@ Friend Module ReportData
     End Sub
 
     ''' <summary>The table the viewer shows under Name; an empty one when it shows none.</summary>
-    Function Shown(ByVal V As CrystalDecisions.Windows.Forms.CrystalReportViewer, ByVal Name As String) As DataTable
+    Public Shared Function Shown(ByVal V As CrystalDecisions.Windows.Forms.CrystalReportViewer, ByVal Name As String) As DataTable
         Assert.NotNull(V.ReportSource)
         Dim Grids = V.Controls.OfType(Of TableLayoutPanel).Single.Controls.OfType(Of DataGridView)
         Return If(Grids.Select(Function(G) CType(G.DataSource, DataTable)).FirstOrDefault(Function(T) String.Equals(T.TableName, Name, StringComparison.OrdinalIgnoreCase)), New DataTable)
     End Function
 
     ''' <summary>The shown rows of the student Adm (none when the table is not shown).</summary>
-    Function Listed(ByVal V As CrystalDecisions.Windows.Forms.CrystalReportViewer, ByVal Name As String, ByVal Adm As String) As DataRow()
+    Public Shared Function Listed(ByVal V As CrystalDecisions.Windows.Forms.CrystalReportViewer, ByVal Name As String, ByVal Adm As String) As DataRow()
         Dim T = Shown(V, Name)
         If Not T.Columns.Contains("AdmissionNo") Then Return {}
         Return T.Select("AdmissionNo='" & Adm & "'")
     End Function
-End Module
+End Class

@@ -1,25 +1,16 @@
 Imports System.Reflection
 
 ''' <summary>Steps the student tests share: the menu, events the user raises, search picks and rows to start from.</summary>
-Friend Module StudentSteps
-    Friend Sub Menu(ByVal Text As String)
+Public Class StudentSteps
+    Friend Shared Sub Menu(ByVal Text As String)
         ' The menu is built when MAINFORM loads.
         Dim F = Gui.Main()
         If Not F.Visible Then F.Show()
         F.MNUStudents.DropDownItems.Cast(Of ToolStripItem).First(Function(I) I.Text = Text).PerformClick()
     End Sub
 
-    ''' <summary>Raises an event as the user would (labels have no PerformClick): Raise(Label, "OnClick", EventArgs.Empty).</summary>
-    Friend Sub Raise(ByVal Target As Object, ByVal Method As String, ByVal Args As EventArgs)
-        Target.GetType.GetMethod(Method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Target, {Args})
-    End Sub
-
-    Friend Sub Click(ByVal C As Control)
-        Raise(C, "OnClick", EventArgs.Empty)
-    End Sub
-
     ''' <summary>The next frmSEARCH picks the first row starting with Text, as typing it and pressing Enter would.</summary>
-    Friend Sub PickRow(ByVal Text As String)
+    Friend Shared Sub PickRow(ByVal Text As String)
         Gui.Answer(Of frmSEARCH)(Sub(S)
                                      S.TITLELabel.Text = Text
                                      S.LoadData()
@@ -28,7 +19,7 @@ Friend Module StudentSteps
     End Sub
 
     ''' <summary>Inserts one row (column, value, column, value...) and returns its ID, found by the first column's value.</summary>
-    Friend Function Row(ByVal Table As String, ByVal ParamArray NameValues() As Object) As Integer
+    Friend Shared Function Row(ByVal Table As String, ByVal ParamArray NameValues() As Object) As Integer
         Dim Names = Enumerable.Range(0, NameValues.Length \ 2).Select(Function(I) CStr(NameValues(2 * I))).ToArray
         Using C As New SqlClient.SqlCommand("Insert Into " & Table & "(" & Join(Names, ",") & ")Values(@" & Join(Names, ",@") & ")", Con_Open)
             For I = 0 To Names.Length - 1
@@ -40,17 +31,17 @@ Friend Module StudentSteps
         End Using
     End Function
 
-    Friend Function Student(ByVal Name As String, ByVal ParamArray More() As Object) As Integer
+    Friend Shared Function Student(ByVal Name As String, ByVal ParamArray More() As Object) As Integer
         Return Row("Master_Student", {"AdmissionNo", Name, "Name", Name, "RollNo", "1", "AdmissionDate", #6/1/2026#}.Concat(More).ToArray)
     End Function
 
     ''' <summary>One value of the student's row.</summary>
-    Friend Function Field(ByVal ID As Integer, ByVal Column As String) As Object
+    Friend Shared Function Field(ByVal ID As Integer, ByVal Column As String) As Object
         Return Get_Datatable("Select " & Column & " From Master_Student Where ID=" & ID).Rows(0)(0)
     End Function
 
     ''' <summary>Opens the student master from the menu and adds a student with Act (which closes the dialog).</summary>
-    Friend Sub NewStudent(ByVal Act As Action(Of frmSTUDENTDATA))
+    Friend Shared Sub NewStudent(ByVal Act As Action(Of frmSTUDENTDATA))
         Gui.Answer(Of frmStudentmaster)(Sub(M)
                                             Gui.Answer(Of frmSTUDENTDATA)(Act)
                                             Click(M.BTNNew)
@@ -60,7 +51,7 @@ Friend Module StudentSteps
     End Sub
 
     ''' <summary>Opens the student master from the menu and edits the student named Name with Act (which closes the dialog).</summary>
-    Friend Sub EditStudent(ByVal Name As String, ByVal Act As Action(Of frmSTUDENTDATA))
+    Friend Shared Sub EditStudent(ByVal Name As String, ByVal Act As Action(Of frmSTUDENTDATA))
         Gui.Answer(Of frmStudentmaster)(Sub(M)
                                             M.TITLELabel.Text = Name
                                             M.LoadSUBPRODUCT()
@@ -71,9 +62,10 @@ Friend Module StudentSteps
                                         End Sub)
         Menu("Student Master")
     End Sub
-End Module
+End Class
 
 Public Class StudentsTests
+    Inherits StudentSteps
     ''' <summary>Letters only (G..V), for names that the section pre-ticking reads digits out of.</summary>
     Private Shared Function Letters() As String
         Return String.Concat(Guid.NewGuid.ToString("N").Take(8).Select(Function(C) ChrW(AscW("G"c) + Convert.ToInt32(C.ToString, 16))))

@@ -1,4 +1,5 @@
 Public Class TCTests
+    Inherits StudentSteps
     ''' <summary>TC Entry from the menu (a plain form that stays open); Act drives it, then it is closed.</summary>
     Private Shared Sub TCEntry(ByVal Act As Action(Of frmTCEntry))
         Menu("TC Entry")

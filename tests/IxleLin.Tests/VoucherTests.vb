@@ -1,4 +1,5 @@
 Public Class VoucherTests
+    Inherits Fees
     ''' <summary>Opens the voucher form, picks P with F5 and types Date and Amount on P's INDIVIDUAL fee row.</summary>
     Private Function Enter(ByVal P As Pupil, ByVal VDate As String, ByVal Amount As String) As frmVoucherpayment
         Dim F = Open(Of frmVoucherpayment)("Opening Balance Voucher")
