@@ -111,6 +111,12 @@ Public Class frmStudentmaster
         Next
         ' The photo is written only when one was chosen (TImage.Tag holds its file).
         If F.TImage.Tag & "" <> "" Then P("Images") = IO.File.ReadAllBytes(F.TImage.Tag)
+        If ID = 0 Then
+            ' A new student is a new admission of the current year, as the promotion (frmClasschange) and
+            ' the new-admission reports read it.
+            P("AdmissionType") = "NEWADMISSION"
+            P("CurrentACYear") = MAINFORM.Financialyear
+        End If
         Dim Names() As String = P.Keys.ToArray
         If ID = 0 Then
             Command("Insert Into Master_Student(" & Join(Names, ",") & ")Values(@" & Join(Names, ",@") & ")", P).ExecuteNonQuery()

@@ -89,7 +89,7 @@ Public Class StudentsTests
                                    Click(D.BTNOk)
                                End Sub)
                     Dim R = Get_Datatable("Select * From Master_Student Where AdmissionNo='" & N & "'").Rows(0)
-                    Assert.Equal({N, "7", C & "", S & "", FY}, {R("Name"), R("RollNo"), R("Class") & "", R("Section") & "", R("AcademicYear")})
+                    Assert.Equal({N, "7", C & "", S & "", FY, "NEWADMISSION", FY}, {R("Name"), R("RollNo"), R("Class") & "", R("Section") & "", R("AcademicYear"), R("AdmissionType"), R("CurrentACYear")})
                     Assert.Equal(#6/15/2026#, CDate(R("AdmissionDate")))
                     Assert.Equal(500, SingleInteger("Select Sum(Amount) From Studentclassfees_Data Where Student=" & R("ID") & " And Classfees=" & Fee, False))
                 End Sub)
