@@ -127,7 +127,8 @@ Public Class MAINFORM
                     ShowWork(F)
                     Exit Sub
             End Select
-            If PickClass(F.LClass) Then ShowWork(F) : Exit Sub
+            ' frmFEESMASTER compares its class Tag with the text "NULL", so the picked ID goes in as text.
+            If PickClass(F.LClass) Then F.LClass.Tag = CStr(F.LClass.Tag) : ShowWork(F) : Exit Sub
         End If
         F.Dispose()
     End Sub

@@ -112,9 +112,9 @@ Public Class frmFEESMASTER
             Dim Str2 As String = Me.DGV.CurrentRow.Cells(2).Value
             Dim Str3 As String = Me.DGV.CurrentRow.Cells(3).Value
             Dim Str4 As String = Me.DGV.CurrentRow.Cells(4).Value
-            Dim Str5 As String = Me.DGV.CurrentRow.Cells(5).Value
+            Dim Str5 As String = Me.DGV.CurrentRow.Cells(5).Value & ""
             Dim Str6 As String = Me.DGV.CurrentRow.Cells(6).Value
-            Dim Str7 As String = Me.DGV.CurrentRow.Cells(7).Value
+            Dim Str7 As String = Me.DGV.CurrentRow.Cells(7).Value & ""
             Dim Str8 As Date = Me.DGV.CurrentRow.Cells(8).Value
             Dim Str9 As Date = Me.DGV.CurrentRow.Cells(9).Value
             Dim Code As Integer = Me.DGV.CurrentRow.Cells(0).Value
