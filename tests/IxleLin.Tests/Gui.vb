@@ -12,7 +12,10 @@ Public Module Gui
     Private ReadOnly Work As New BlockingCollection(Of Action)
     Private UiThread As Thread
     Private ReadOnly Pending As New List(Of Func(Of Form, Boolean))
+    ' The forms already given their answer, which a later tick must not answer again.
+    Private ReadOnly Answered As New List(Of Form)
     Private Ticker As System.Windows.Forms.Timer
+    Private Thrown As Exception
     ''' <summary>The text of every message box the program showed in this test.</summary>
     Public ReadOnly Messages As New List(Of String)
     Public Const AdminPassword As String = "admin"
@@ -32,14 +35,18 @@ Public Module Gui
         Dim Done As New ManualResetEventSlim
         Work.Add(Sub()
                      Try
-                         Pending.Clear() : Messages.Clear()
+                         Pending.Clear() : Messages.Clear() : Answered.Clear()
                          If Ticker Is Nothing Then
                              UseProgramSettings()
                              Ticker = New System.Windows.Forms.Timer With {.Interval = 50}
                              AddHandler Ticker.Tick, AddressOf Tick
+                             ' Mono ends the application on an exception no handler caught; the test fails with it instead.
+                             AddHandler Application.ThreadException, Sub(s, ev) Thrown = ev.Exception
                              Ticker.Start()
                          End If
+                         Thrown = Nothing
                          body()
+                         If Thrown IsNot Nothing Then Throw Thrown
                      Catch ex As Exception
                          Failure = ex
                      Finally
@@ -66,6 +73,8 @@ Public Module Gui
     Public Function Main() As MAINFORM
         Dim F = IxleLin.My.MyProject.Forms.MAINFORM
         If F.Username.Tag Is Nothing Then Assert.True(F.SignIn("ADMIN", AdminPassword))
+        ' Shown once, so its Load builds the menus.
+        If Not F.Visible Then F.Show()
         Return F
     End Function
 
@@ -73,7 +82,8 @@ Public Module Gui
     Public Sub Answer(Of T As Form)(ByVal Act As Action(Of T))
         Pending.Add(Function(F As Form)
                         If TypeOf F IsNot T Then Return False
-                        Act(DirectCast(F, T))
+                        ' Run after this tick (Mono does not re-enter a timer's Tick), so the dialogs Act opens are answered too.
+                        F.BeginInvoke(Sub() Act(DirectCast(F, T)))
                         Return True
                     End Function)
     End Sub
@@ -103,7 +113,7 @@ Public Module Gui
     Private Sub Tick(ByVal sender As Object, ByVal e As EventArgs)
         If Pending.Count = 0 Then Exit Sub
         For Each F As Form In Application.OpenForms.Cast(Of Form).ToList()
-            If F.Visible AndAlso F.Modal AndAlso Pending(0)(F) Then Pending.RemoveAt(0) : Exit Sub
+            If F.Visible AndAlso F.Modal AndAlso Not Answered.Contains(F) AndAlso Pending(0)(F) Then Answered.Add(F) : Pending.RemoveAt(0) : Exit Sub
         Next
     End Sub
 

@@ -2,7 +2,8 @@ Public Class MainformTests
     <Fact>
     Public Sub StartsWithSignInAndOpensAFormFromItsMenu()
         Gui.Run(Sub()
-                    Dim F = IxleLin.My.MyProject.Forms.MAINFORM
+                    ' A fresh main form: the shared one is already signed in and shown by Gui.Main in other tests.
+                    Dim F As New MAINFORM
                     Gui.AnswerInputBox("ADMIN")
                     Gui.Answer(Of PASSWORDFORM)(Sub(P)
                                                     P.TextBox1.Text = Gui.AdminPassword
@@ -18,6 +19,7 @@ Public Class MainformTests
                                                   End Sub)
                     F.MNUMasters.DropDownItems.Cast(Of ToolStripItem).First(Function(I) I.Text = "Class").PerformClick()
                     Assert.NotNull(Opened)
+                    F.Close()
                 End Sub)
     End Sub
 End Class
