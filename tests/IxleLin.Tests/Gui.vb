@@ -12,8 +12,11 @@ Public Module Gui
     Private ReadOnly Work As New BlockingCollection(Of Action)
     Private UiThread As Thread
     Private ReadOnly Pending As New List(Of Func(Of Form, Boolean))
+    ' The forms already given their answer, which a later tick must not answer again.
+    Private ReadOnly Answered As New List(Of Form)
     Private Ticker As System.Windows.Forms.Timer
     Private ActFailure As Exception
+    Private Thrown As Exception
     ''' <summary>The text of every message box the program showed in this test.</summary>
     Public ReadOnly Messages As New List(Of String)
     Public Const AdminPassword As String = "admin"
@@ -33,14 +36,18 @@ Public Module Gui
         Dim Done As New ManualResetEventSlim
         Work.Add(Sub()
                      Try
-                         Pending.Clear() : Messages.Clear() : ActFailure = Nothing
+                         Pending.Clear() : Messages.Clear() : Answered.Clear() : ActFailure = Nothing
                          If Ticker Is Nothing Then
                              UseProgramSettings()
                              Ticker = New System.Windows.Forms.Timer With {.Interval = 50}
                              AddHandler Ticker.Tick, AddressOf Tick
+                             ' Mono ends the application on an exception no handler caught; the test fails with it instead.
+                             AddHandler Application.ThreadException, Sub(s, ev) Thrown = ev.Exception
                              Ticker.Start()
                          End If
+                         Thrown = Nothing
                          body()
+                         If Thrown IsNot Nothing Then Throw Thrown
                          Failure = ActFailure
                      Catch ex As Exception
                          Failure = If(ActFailure, ex)
@@ -67,10 +74,9 @@ Public Module Gui
     ''' <summary>Main form, signed in as the seed ADMIN user and shown with its menu.</summary>
     Public Function Main() As MAINFORM
         Dim F = IxleLin.My.MyProject.Forms.MAINFORM
-        If F.Username.Tag Is Nothing Then
-            Assert.True(F.SignIn("ADMIN", AdminPassword))
-            F.Show()
-        End If
+        If F.Username.Tag Is Nothing Then Assert.True(F.SignIn("ADMIN", AdminPassword))
+        ' Shown once, so its Load builds the menus.
+        If Not F.Visible Then F.Show()
         Return F
     End Function
 
@@ -121,11 +127,11 @@ Public Module Gui
         ' form that an earlier test signed in) holds up none after it. It is taken off the queue before it
         ' runs, so dialogs it opens in turn are not answered by it again.
         For Each F As Form In Application.OpenForms.Cast(Of Form).ToList()
-            If Not (F.Visible AndAlso F.Modal) Then Continue For
+            If Not (F.Visible AndAlso F.Modal) OrElse Answered.Contains(F) Then Continue For
             For I As Integer = 0 To Pending.Count - 1
                 Dim Answer = Pending(I)
                 Pending.RemoveAt(I)
-                If Answer(F) Then Exit Sub
+                If Answer(F) Then Answered.Add(F) : Exit Sub
                 Pending.Insert(I, Answer)
             Next
         Next
