@@ -46,8 +46,8 @@ Public Class StudentReportTests
                     Dim P As New ReportPupil
                     Dim Old = Gui.Unique("A")
                     AddStudent(Old, P.ClsID, P.SecID)
-                    ' No screen marks a student as a new admission.
-                    Exec("Update Master_Student Set AdmissionType='NEWADMISSION',CurrentACYear=@P0 Where ID=@P1", Gui.Main().Financialyear, P.ID)
+                    ' The student master adds new admissions; Old stands for one promoted from the year before (frmClasschange clears AdmissionType).
+                    Exec("Update Master_Student Set AdmissionType='' Where AdmissionNo=@P0", Old)
                     Using F = Open()
                         Dim V = F.CrystalReportViewer1
                         F.BTN_Newadmission.PerformClick()
@@ -85,6 +85,8 @@ Public Class StudentReportTests
     Public Sub AdmissionReportsCountWhoPaidThatDay()
         Gui.Run(Sub()
                     Dim P As New ReportPupil
+                    ' P stands for a student promoted from the year before (frmClasschange clears AdmissionType).
+                    Exec("Update Master_Student Set AdmissionType='' Where ID=@P0", P.ID)
                     ' By Admission Date lists only the section named NEWADMISSION (made once, in a class of its own).
                     Dim NCls = AddClass(Gui.Unique("C"))
                     AddFee(NCls, Gui.Unique("F"), P.Feestype)
