@@ -114,15 +114,11 @@ Public MustInherit Class ClsColumnList
     Protected MustOverride Function TableName() As String
 
     Protected Overrides Function Values() As String()
-        Dim DT As New DataTable
         Try
-            Using DA As New SqlClient.SqlDataAdapter("SELECT COLUMN_NAME FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME=@Table ORDER BY ORDINAL_POSITION", General_Class.Con_Open)
-                DA.SelectCommand.Parameters.AddWithValue("@Table", TableName() & "")
-                DA.Fill(DT)
-            End Using
+            Return General_Class.Get_Columns(TableName() & "").Split(New Char() {","c}, StringSplitOptions.RemoveEmptyEntries)
         Catch ex As Exception
+            Return New String() {}
         End Try
-        Return (From R As DataRow In DT.Rows Select CStr(R(0))).ToArray
     End Function
 End Class
 

@@ -77,7 +77,7 @@ Public Module General_Class
         Return CMD
     End Function
 
-    Private Function ParamTable(ByVal Sql As String, ByVal ParamArray Values() As Object) As DataTable
+    Friend Function ParamTable(ByVal Sql As String, ByVal ParamArray Values() As Object) As DataTable
         Dim DT As New DataTable
         Using DA As New SqlDataAdapter(ParamCommand(Sql, Values))
             DA.Fill(DT)
@@ -86,7 +86,7 @@ Public Module General_Class
     End Function
 
     ''' <summary>Runs Sql; the first cell of its result, if it has one.</summary>
-    Private Function ParamExecute(ByVal Sql As String, ByVal ParamArray Values() As Object) As Object
+    Friend Function ParamExecute(ByVal Sql As String, ByVal ParamArray Values() As Object) As Object
         Using CMD As SqlCommand = ParamCommand(Sql, Values)
             Return CMD.ExecuteScalar()
         End Using

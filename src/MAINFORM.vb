@@ -1,5 +1,3 @@
-Imports System.Data.SqlClient
-
 Public Class MAINFORM
     Public Financialyear As String = ""
     ' The General_Settings rows by Description (SERIALNO_RECEIPT_BILL, DATEFIXED, MANUALDATE, Stop_TC_Show, ...).
@@ -8,12 +6,7 @@ Public Class MAINFORM
 
     ''' <summary>Checks the user against Master_User and loads the options; False on a wrong name or password.</summary>
     Public Function SignIn(ByVal Name As String, ByVal Password As String) As Boolean
-        Dim DT As New DataTable
-        Using DA As New SqlDataAdapter("Select ID,UserType From Master_User Where Username=@Name And Password=@Password", Con_Open)
-            DA.SelectCommand.Parameters.AddWithValue("@Name", Name)
-            DA.SelectCommand.Parameters.AddWithValue("@Password", Password)
-            DA.Fill(DT)
-        End Using
+        Dim DT As DataTable = ParamTable("Select ID,UserType From Master_User Where Username=@P0 And Password=@P1", Name, Password)
         If DT.Rows.Count = 0 Then Return False
         Username.Text = Name
         Username.Tag = DT.Rows(0).Item("ID")

@@ -155,12 +155,7 @@ Public Module Gui
 
     ''' <summary>Runs Sql on the program's connection with Values as @P0, @P1...; the first cell of its result.</summary>
     Public Function Exec(ByVal Sql As String, ByVal ParamArray Values() As Object) As Object
-        Using CMD As New SqlClient.SqlCommand(Sql, General_Class.Con_Open)
-            For I As Integer = 0 To Values.Length - 1
-                CMD.Parameters.AddWithValue("@P" & I, Values(I))
-            Next
-            Return CMD.ExecuteScalar()
-        End Using
+        Return General_Class.ParamExecute(Sql, Values)
     End Function
 
     ''' <summary>A name no earlier run used.</summary>
