@@ -92,11 +92,11 @@ CREATE VIEW TransferCertificate AS
 SELECT ISNULL(CONVERT(nvarchar(20), S.TCSerialNo), '') AS SNo, S.AdmissionNo, S.Permanentaddress AS Address, S.Father, S.Name,
   MC.Name AS Class, S.Gender AS GENDER, MS.Name AS Section, S.RollNo, C.Name AS School, C.District,
   ISNULL(S.Caste, '') + ' ' + ISNULL(S.Subcaste, '') AS Caste, S.Images,
-  CASE WHEN S.Caste IN ('SC', 'ST') THEN ISNULL(S.Subcaste, S.Caste) ELSE '' END AS SC,
-  CASE WHEN S.Caste IN ('BC', 'BCM', 'BCC') THEN ISNULL(S.Subcaste, S.Caste) ELSE '' END AS BC,
-  CASE WHEN S.Caste = 'MBC' THEN ISNULL(S.Subcaste, S.Caste) ELSE '' END AS MBC,
+  CASE WHEN S.Caste IN ('SC', 'ST') THEN ISNULL(NULLIF(S.Subcaste, ''), S.Caste) ELSE '' END AS SC,
+  CASE WHEN S.Caste IN ('BC', 'BCM', 'BCC') THEN ISNULL(NULLIF(S.Subcaste, ''), S.Caste) ELSE '' END AS BC,
+  CASE WHEN S.Caste = 'MBC' THEN ISNULL(NULLIF(S.Subcaste, ''), S.Caste) ELSE '' END AS MBC,
   CASE WHEN S.Caste = 'SC' AND S.Religion LIKE 'CHRIST%' THEN 'Yes' ELSE 'No' END AS CCTOSC,
-  CASE WHEN S.Caste = 'OC' THEN ISNULL(S.Subcaste, S.Caste) ELSE '' END AS OC, C.Logo, S.IdentityMarks AS IDentityMarks,
+  CASE WHEN S.Caste = 'OC' THEN ISNULL(NULLIF(S.Subcaste, ''), S.Caste) ELSE '' END AS OC, C.Logo, S.IdentityMarks AS IDentityMarks,
   S.IDentityMarks2, CONVERT(nvarchar(20), S.DOB, 103) + ' [' + ISNULL(S.DOBName, '') + ']' AS DOB,
   CONVERT(nvarchar(20), S.AdmissionDate, 103) + ' [' + ISNULL(S.AdmissionDatename, '') + '] ' + ISNULL(S.AdmissionClass, '')
     AS AdmissionDate,
@@ -107,7 +107,7 @@ SELECT ISNULL(CONVERT(nvarchar(20), S.TCSerialNo), '') AS SNo, S.AdmissionNo, S.
   ISNULL(S.Standardstudied, '') AS Studiedclass, ISNULL(S.Mothertongue, '') AS Firstlanguage, S.CertificateNo,
   ISNULL(S.MediumofInstruction, '') AS Medium, CONVERT(nvarchar(20), S.TCDate, 103) AS CertificateDate, S.RegisterNo AS Registerno,
   S.TMRCodeNo, S.Vocationalcourse AS VOCATIONALCOURSE, S.Generalcourse AS GENERALCOURSE, S.COURSEOFFER, S.Emis,
-  CASE WHEN S.Caste = 'DNC' THEN ISNULL(S.Subcaste, S.Caste) ELSE '' END AS DNC, C.RevenueDistrict, C.EducationDistrict,
+  CASE WHEN S.Caste = 'DNC' THEN ISNULL(NULLIF(S.Subcaste, ''), S.Caste) ELSE '' END AS DNC, C.RevenueDistrict, C.EducationDistrict,
   S.TCAdmittedYear, S.TCSerialNo, S.TCRegister
 FROM Master_Student S LEFT JOIN Master_Company C ON C.ID = 1 LEFT JOIN Master_Class MC ON MC.ID = S.Class
   LEFT JOIN Master_Section MS ON MS.ID = S.Section

@@ -213,7 +213,7 @@ Public Class StudentReportTests
     <Fact>
     Public Sub TransferCertificatesFindTheTCStudentByStudentSerialOrRegister()
         Gui.Run(Sub()
-                    Dim P As New ReportPupil
+                    Dim P As New ReportPupil(Caste:="BC")
                     Using T As New frmTCEntry
                         PickStudent(P.Adm) : Gui.AnswerMsgBox(DialogResult.Yes)
                         T.BTN_AddClass.PerformClick()
@@ -226,7 +226,7 @@ Public Class StudentReportTests
                         F.BTN_TCIssued.PerformClick()
                         Assert.Equal(SN, CInt(Shown(V, "Section_Data").Select("AdmissionNo='" & P.Adm & "'").Single()("SerialNo")))
                         PickStudent(P.Adm) : F.ByStudentToolStripMenuItem.PerformClick()
-                        Assert.Equal("P" & P.Adm, Shown(V, "TransferCertificate").Rows(0)("Name"))
+                        Assert.Equal({"P" & P.Adm, "BC"}, {Shown(V, "TransferCertificate").Rows(0)("Name"), Shown(V, "TransferCertificate").Rows(0)("BC")})
                         Gui.AnswerInputBox(SN & "-" & SN) : F.BySerialNoToolStripMenuItem.PerformClick()
                         Assert.Single(Listed(V, "TransferCertificate", P.Adm))
                         Gui.AnswerInputBox(900000 + P.ID & "-" & 900000 + P.ID) : F.ByRegisterToolStripMenuItem.PerformClick()
@@ -276,12 +276,12 @@ Friend Class ReportPupil
     Public Cls, Sec, Adm, Fee, Feestype As String
     Public ClsID, SecID, ID As Integer
 
-    Public Sub New(Optional ByVal Feestype As String = "Extracurricular Fees")
+    Public Sub New(Optional ByVal Feestype As String = "Extracurricular Fees", Optional ByVal Caste As String = "")
         Cls = Gui.Unique("C") : Adm = Gui.Unique("A") : Fee = Gui.Unique("F") : Me.Feestype = Feestype
         ClsID = AddClass(Cls)
         Sec = Gui.Unique("S") : SecID = AddSection(Sec, ClsID)
         AddFee(ClsID, Fee, Feestype)
-        ID = AddStudent(Adm, ClsID, SecID)
+        ID = AddStudent(Adm, ClsID, SecID, Caste)
         Pay(Adm, 300)
     End Sub
 End Class
@@ -328,12 +328,12 @@ Public Class ReportData
         Exec("Update Master_Classfees Set Feestype=@P0,Feesterm=@P1 Where Name=@P1", Feestype, Name)
     End Sub
 
-    ''' <summary>A girl named "P"+Adm, born 15 March 2015, caste "K"+Adm, father "F"+Adm (Student Master); she gets her class's fees.</summary>
-    Public Shared Function AddStudent(ByVal Adm As String, ByVal ClsID As Integer, ByVal SecID As Integer) As Integer
+    ''' <summary>A girl named "P"+Adm, born 15 March 2015, caste Caste or else "K"+Adm (no sub-caste), father "F"+Adm (Student Master); she gets her class's fees.</summary>
+    Public Shared Function AddStudent(ByVal Adm As String, ByVal ClsID As Integer, ByVal SecID As Integer, Optional ByVal Caste As String = "") As Integer
         Using F As New frmStudentmaster
             Gui.Answer(Of frmSTUDENTDATA)(Sub(D)
                                               D.Admissiontxt.Text = Adm : D.Nametxt.Text = "P" & Adm : D.Rollnotxt.Text = "1" : D.Gendertxt.Text = "female"
-                                              D.ADatetxt.Tag = "06/01/2026" : D.DOBTxt.Tag = "03/15/2015" : D.Castetxt.Text = "K" & Adm
+                                              D.ADatetxt.Tag = "06/01/2026" : D.DOBTxt.Tag = "03/15/2015" : D.Castetxt.Text = If(Caste = "", "K" & Adm, Caste)
                                               D.Conducttxt.Text = "GOOD" : D.Fathertxt.Text = "F" & Adm : D.LClass.Tag = ClsID : D.LSection.Tag = SecID
                                               Click(D.BTNOk)
                                           End Sub)
