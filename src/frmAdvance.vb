@@ -69,6 +69,11 @@ Public Class frmAdvance
             If PGRID.Columns(e.ColumnIndex).Name = Edit.Name Then
                 PGRID.Rows(e.RowIndex).DefaultCellStyle.BackColor = Color.White
                 PGRID.Rows(e.RowIndex).DefaultCellStyle.ForeColor = Color.Black
+                ' As .NET does when a cell of a read-only row is unlocked: the row is unlocked and its other cells stay locked.
+                If PGRID.Rows(e.RowIndex).ReadOnly Then
+                    PGRID.Rows(e.RowIndex).ReadOnly = False
+                    For Each C As DataGridViewCell In PGRID.Rows(e.RowIndex).Cells : C.ReadOnly = True : Next
+                End If
                 PGRID.Rows(e.RowIndex).Cells(Amount.Name).ReadOnly = False
                 PGRID.Rows(e.RowIndex).Cells(VDate.Name).ReadOnly = False
             End If

@@ -318,9 +318,21 @@ Public Class ReceiptTests
                     Type(F.PGRID, RowOf(F.PGRID, "AdmissionNo", Other), "Amount", "150")
                     Click(F.BTNSave)
                     Assert.True(F.PGRID.Rows(RowOf(F.PGRID, "AdmissionNo", P.AdmNo)).ReadOnly)
-                    F.Close()
                     Assert.Equal("250 01/06/2026", SingleString("Select Convert(nVarchar(10),AdvanceReceipt) + ' ' + Convert(nVarchar(10),AdvanceDate,103) From Master_Student Where ID=" & P.ID).Replace(".00", ""))
                     Assert.Equal(0, Stored("Select Count(*) From Master_Student Where AdmissionNo='" & Other & "' And (AdvanceReceipt<>0 Or AdvanceDate Is Not Null)"))
+                    ' The Edit cell of a saved row unlocks its Amount and Date only; 700 is stored, then 0 clears the advance.
+                    Dim EditAmount = Sub(Amount As String)
+                                         Dim Saved = RowOf(F.PGRID, "AdmissionNo", P.AdmNo)
+                                         Raise(F.PGRID, "OnCellClick", New DataGridViewCellEventArgs(F.Edit.Index, Saved))
+                                         Assert.True(F.PGRID.Rows(Saved).Cells(F.Student.Index).ReadOnly)
+                                         Type(F.PGRID, Saved, "Amount", Amount)
+                                         Click(F.BTNSave)
+                                     End Sub
+                    EditAmount("700")
+                    Assert.Equal(700, Stored("Select AdvanceReceipt From Master_Student Where ID=" & P.ID))
+                    EditAmount("0")
+                    Assert.Equal(0, Stored("Select Count(*) From Master_Student Where ID=" & P.ID & " And (AdvanceReceipt<>0 Or AdvanceDate Is Not Null)"))
+                    F.Close()
                 End Sub)
     End Sub
 End Class
