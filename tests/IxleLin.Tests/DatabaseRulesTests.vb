@@ -117,6 +117,9 @@ Public Class DatabaseRulesTests
                     Dim U = Gui.Unique("ERR")
                     ' Two class fees of one fee type make frmFeessettings.vb:75-76's sub-query return two rows.
                     Assert.True(Cmd_Execute("Insert Into Master_Classfees(Name,Feestype) Values('" & U & "','" & U & "'),('" & U & "','" & U & "')"))
+                    ' The sub-queries run only against a row, so on a new database this test writes a receipt line and a fee line of its own.
+                    Assert.True(Cmd_Execute("Insert Into Feesreceipt_Body(VNo) Values('" & U & "')"))
+                    Assert.True(Cmd_Execute("Insert Into Studentclassfees_Data(Description) Values('" & U & "')"))
                     Gui.AnswerMsgBox()
                     Assert.Equal(0, SingleInteger("SELECT COUNT(*) FROM FEESRECEIPT_BODY WHERE CLASSFEES=(SELECT ID FROM MASTER_CLASSFEES WHERE FEESTYPE='" & U & "')", True))
                     Assert.Single(Gui.Messages)

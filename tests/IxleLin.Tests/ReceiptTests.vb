@@ -82,10 +82,10 @@ Public Class Fees
                                     End Sub)
     End Sub
 
-    ''' <summary>Waits for a new PDF in /root/PDF (from Since on) whose text holds all of Words; its text.</summary>
+    ''' <summary>Waits for a new PDF in the printing user's ~/PDF (from Since on) whose text holds all of Words; its text.</summary>
     Public Shared Function PrintedBill(ByVal Since As DateTime, ByVal ParamArray Words() As String) As String
         For N As Integer = 1 To 60
-            For Each File In New IO.DirectoryInfo("/root/PDF").GetFiles("*.pdf").Where(Function(I) I.LastWriteTime >= Since.AddSeconds(-1))
+            For Each File In New IO.DirectoryInfo(IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")).GetFiles("*.pdf").Where(Function(I) I.LastWriteTime >= Since.AddSeconds(-1))
                 Dim P = Diagnostics.Process.Start(New Diagnostics.ProcessStartInfo("pdftotext", "-layout """ & File.FullName & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
                 Dim Text As String = P.StandardOutput.ReadToEnd()
                 P.WaitForExit()
