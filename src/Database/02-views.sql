@@ -89,7 +89,7 @@ SELECT ID, AdmissionNo, Class, Gender, Section, Schoolname, Address1, Address2, 
 FROM BONOFIDE B
 GO
 CREATE VIEW TransferCertificate AS
-SELECT ISNULL(CONVERT(nvarchar(20), S.TCSerialNo), '') AS SNo, S.AdmissionNo, S.Permanentaddress AS Address, S.Father, S.Name,
+SELECT CONVERT(nvarchar(20), S.ID) AS SNo, S.AdmissionNo, S.Permanentaddress AS Address, S.Father, S.Name,
   MC.Name AS Class, S.Gender AS GENDER, MS.Name AS Section, S.RollNo, C.Name AS School, C.District,
   ISNULL(S.Caste, '') + ' ' + ISNULL(S.Subcaste, '') AS Caste, S.Images,
   CASE WHEN S.Caste IN ('SC', 'ST') THEN ISNULL(NULLIF(S.Subcaste, ''), S.Caste) ELSE '' END AS SC,

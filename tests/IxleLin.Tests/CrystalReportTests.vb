@@ -137,28 +137,19 @@ Public Class CrystalReportTests
                 End Sub)
     End Sub
 
-    ''' <summary>By student the TC shows that one certificate; a register range adds the students numbered in it, on the register layout.</summary>
+    ''' <summary>By section the TC lists each student of the section, none with a TC entry; by student a register range adds the students numbered in it, on the register layout.</summary>
     <Fact>
     Public Sub TransferCertificate_ByStudentOrRegisterRange()
         Gui.Run(Sub()
                     Dim Sec = Gui.Unique("SEC"), Reg = New Random().Next(100000000, 900000000)
                     NewSection(Gui.Unique("CLS"), Sec)
                     Dim A1 = NewStudent(Sec, Sub(D) D.Registernotxt.Text = Reg), A2 = NewStudent(Sec, Sub(D) D.Registernotxt.Text = Reg + 1)
-                    ' Their TCs are entered first: the certificate's SNo (the TC serial) is one per student of a listing.
-                    Menu(Gui.Main().MNUStudents, "TC Entry")
-                    Dim Entry = Application.OpenForms.OfType(Of frmTCEntry).Single()
-                    For Each A In {A1, A2}
-                        AnswerSearch(A)
-                        Gui.AnswerMsgBox(DialogResult.Yes)
-                        Entry.BTN_AddClass.PerformClick()
-                    Next
-                    Entry.Close()
                     AnswerDate(#12/15/2026#)
-                    AnswerSearch(A1)
+                    AnswerSearch(Sec)
                     Gui.AnswerInputBox("")
                     Dim Doc = Report("Transfer Certificate (10th)")
                     Assert.IsType(Of CRTTransfercerticate)(Doc)
-                    Assert.Equal({A1, "15/12/2026"}, Rows(Doc, "TransferCertificate").Where(Function(R) R("Section") = Sec).Select(Function(R) {R("AdmissionNo"), R("CertificateDate")}).Single())
+                    Assert.Equal({A1, A2}.Select(Function(A) A & " 15/12/2026").OrderBy(Function(A) A), Rows(Doc, "TransferCertificate").Select(Function(R) CStr(R("AdmissionNo") & " " & R("CertificateDate"))).OrderBy(Function(A) A))
                     AnswerDate(#12/15/2026#)
                     AnswerSearch(A1)
                     Gui.AnswerInputBox(Reg + 1 & "-" & Reg + 1)

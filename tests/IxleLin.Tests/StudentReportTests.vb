@@ -233,7 +233,7 @@ Public Class StudentReportTests
                         Assert.Equal(P.Adm, Shown(V, "TransferCertificate").Rows.Cast(Of DataRow).Single()("AdmissionNo"))
                         PickStudent(P.Adm) : F.ToolStripMenuItem2.PerformClick()
                         Assert.IsType(Of CRTTransfercerticate12)(V.ReportSource)
-                        Assert.Equal(SN, CInt(Shown(V, "TransferCertificate").Rows(0)("SNo")))
+                        Assert.Equal(SN, CInt(Shown(V, "TransferCertificate").Rows(0)("TCSerialNo")))
                     End Using
                 End Sub)
     End Sub
