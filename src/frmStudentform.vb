@@ -384,7 +384,7 @@ Public Class frmStudentform
             ConOpen()
 
 
-            Query = "Select (Select Name from Master_Company where ID=1) as School,(Select City from Master_Company where ID=1) as Address,Class,Section,Sum(Female) as Female,Sum(Male) as Male,Sum(Total) as Total from (Select 1 as Total,(Case When Lower(Left(IsNull(Gender,''),1))='m' then 1 else 0 end) as Male,(Case When Lower(Left(IsNull(Gender,''),1))='f' then 1 else 0 end) as Female,(Select 'Code:'+IsNull(ControllerName,'')+' Class:'+Name  from Master_Class  Where M.Class =ID) as Class,(Select Name  from Master_Section Where M.Section =ID) as Section from Master_Student M)T Where Class<>'TC' Group By Class,Section"
+            Query = "Select (Select Name from Master_Company where ID=1) as School,(Select City from Master_Company where ID=1) as Address,Class,Section,Sum(Female) as Female,Sum(Male) as Male,Sum(Total) as Total from (Select 1 as Total,(Case When Lower(Left(IsNull(Gender,''),1))='m' then 1 else 0 end) as Male,(Case When Lower(Left(IsNull(Gender,''),1))='f' then 1 else 0 end) as Female,(Select 'Code:'+IsNull(ControllerName,'')+' Class:'+Name  from Master_Class  Where M.Class =ID) as Class,(Select Name  from Master_Section Where M.Section =ID) as Section from Master_Student M)T Where Class Not Like '%:TC' Group By Class,Section"
             Da = New SqlDataAdapter(Query, Con_Open)
             DT = New DataTable
             Da.Fill(DT)
@@ -403,7 +403,7 @@ Public Class frmStudentform
             ConOpen()
 
 
-            Query = "Select (Select Name from Master_Company where ID=1) as School,(Select City from Master_Company where ID=1) as Address,Class,Section,Sum(Female) as Female,Sum(Male) as Male,Sum(Total) as Total from (Select 1 as Total,(Case When Lower(Left(IsNull(Gender,''),1))='m' then 1 else 0 end) as Male,(Case When Lower(Left(IsNull(Gender,''),1))='f' then 1 else 0 end) as Female,(Select 'Code:'+IsNull(ControllerName,'')+' Class:'+Name  from Master_Class  Where M.Class =ID) as Class,(Select Name  from Master_Section Where M.Section =ID) as Section,IsNull(CurrentACYear,'') as CurrentACYear,IsNull(AdmissionType,'') as AdmissionType from Master_Student M)T Where AdmissionType='NEWADMISSION' AND CurrentACYear ='" + MAINFORM.Financialyear + "' And Class<>'TC' Group By Class,Section"
+            Query = "Select (Select Name from Master_Company where ID=1) as School,(Select City from Master_Company where ID=1) as Address,Class,Section,Sum(Female) as Female,Sum(Male) as Male,Sum(Total) as Total from (Select 1 as Total,(Case When Lower(Left(IsNull(Gender,''),1))='m' then 1 else 0 end) as Male,(Case When Lower(Left(IsNull(Gender,''),1))='f' then 1 else 0 end) as Female,(Select 'Code:'+IsNull(ControllerName,'')+' Class:'+Name  from Master_Class  Where M.Class =ID) as Class,(Select Name  from Master_Section Where M.Section =ID) as Section,IsNull(CurrentACYear,'') as CurrentACYear,IsNull(AdmissionType,'') as AdmissionType from Master_Student M)T Where AdmissionType='NEWADMISSION' AND CurrentACYear ='" + MAINFORM.Financialyear + "' And Class Not Like '%:TC' Group By Class,Section"
             Da = New SqlDataAdapter(Query, Con_Open)
             DT = New DataTable
             Da.Fill(DT)

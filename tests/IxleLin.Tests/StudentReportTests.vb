@@ -113,15 +113,22 @@ Public Class StudentReportTests
     <Fact>
     Public Sub StrengthAndCommunityCountsLeaveOutClassLeftOnlyByGender()
         Gui.Run(Sub()
+                    Gui.Main() ' signed in first, so that the students below are this year's new admissions
                     Dim P As New ReportPupil
                     Dim Left = AddSection(Gui.Unique("S"), AddClass("left"))
                     Dim Gone = Gui.Unique("A")
                     AddStudent(Gone, SingleInteger("Select Class From Master_Section Where ID=" & Left, False), Left)
+                    ' A student moved into class TC is counted by neither strength report.
+                    Dim TCSec = Gui.Unique("S"), TC = SingleInteger("Select ID From Master_Class Where Name='TC'", False)
+                    AddStudent(Gui.Unique("A"), TC, AddSection(TCSec, TC))
                     Using F = Open()
                         Dim V = F.CrystalReportViewer1
                         F.ByStrengthToolStripMenuItem.PerformClick()
                         Dim R = Shown(V, "Strength_Data").Select("Section='" & P.Sec & "'").Single()
                         Assert.Equal({1, 0, 1}, {R("Female"), R("Male"), R("Total")}.Select(Function(X) CInt(X)))
+                        Assert.Empty(Shown(V, "Strength_Data").Select("Section='" & TCSec & "'"))
+                        V.ReportSource = Nothing : F.BTN_AdmissionStrength.PerformClick()
+                        Assert.Empty(Shown(V, "Strength_Data").Select("Section='" & TCSec & "'"))
                         F.ByCoToolStripMenuItem.PerformClick()
                         Assert.Equal(" " & P.Cls, Shown(V, "AdmissionStudent").Select("G='K" & P.Adm & "'").Single()("Cls"))
                         Assert.Single(Shown(V, "AdmissionStudent").Select("G='K" & Gone & "'"))
