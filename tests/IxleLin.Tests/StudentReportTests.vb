@@ -153,10 +153,10 @@ Public Class StudentReportTests
                                                          End Sub)
                         X.BTN_addSubject.PerformClick()
                     End Using
-                    ' No screen writes exams, grade slabs or (outside the exam screen's grid) marks. Every total
-                    ' grade looks at all slabs, so this one slab, far above the usual marks, is written once.
+                    ' No screen writes exams, grade slabs or (outside the exam screen's grid) marks. The slab, far above
+                    ' the usual marks, and one of a second Type over the same range that the grades must not take, are written once.
                     Exec("Insert Into Master_Exam(Name) Values(@P0)", Exam)
-                    If SingleInteger("Select Count(*) From Marklist_Gradeslab Where Type='" & Code & "'", False) = 0 Then Exec("Insert Into Marklist_Gradeslab(Name,Type,Min,Max) Values('S9',@P0,900,999)", Code)
+                    If SingleInteger("Select Count(*) From Marklist_Gradeslab Where Type='" & Code & "'", False) = 0 Then Exec("Insert Into Marklist_Gradeslab(Name,Type,Min,Max) Values('S9',@P0,900,999),('S8','RPT8',900,999)", Code)
                     Exec("Insert Into Exams_Marklist(Exam,Student,Subject,Mark) Values((Select ID From Master_Exam Where Name=@P0),@P1,(Select ID From Master_Examsubject Where Class=@P2),950)", Exam, P.ID, P.ClsID)
                     Using F = Open()
                         Dim V = F.CrystalReportViewer1
