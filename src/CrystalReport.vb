@@ -119,15 +119,16 @@ Public Class CrystalReport
             cryRpt.SetDataSource(ds1)
             CrystalReportViewer1.ReportSource = cryRpt
         Catch ex As Exception
-            ' Any failure above ends here: the connection is closed, no message is shown, and the
+            ' Any failure above ends here: the connection is closed, the error message is shown, and the
             ' viewer keeps its previous source because ReportSource is assigned last.
             General_Class.ConClosed()
+            MsgBox(ex.Message)
         End Try
     End Sub
     Sub staffattendanceREPORT()
         Try
             Dim SqlStr As String
-            SqlStr = "SELECT (Select Name from Master_Account Where M.account=id ) as Staffname,(Select Name from Master_Company Where ID=1 ) as Companyname,(Select Address1  from Master_Company Where ID=1 ) as Address1,(Select Address2  from Master_Company Where ID=1 ) as Address2,'Salary Report for '+Datename(Month,'" & SqlText(Me.fromdate) & "') +'-'+Convert(NVarchar(20),Year('" & SqlText(Me.fromdate) & "')) as Reportdata,Account,Day,Present  FROM Staffattendance M Where Monthnames='" & SqlText(Me.frommonth) & "'"
+            SqlStr = "SELECT (Select Name from Master_Account Where M.account=id ) as Staffname,(Select Name from Master_Company Where ID=1 ) as Companyname,(Select Address1  from Master_Company Where ID=1 ) as Address1,(Select Address2  from Master_Company Where ID=1 ) as Address2,'Attendance Report for '+Datename(Month,'" & SqlText(Me.fromdate) & "') +'-'+Convert(NVarchar(20),Year('" & SqlText(Me.fromdate) & "')) as Reportdata,Account,Day,Present  FROM Staffattendance M Where Monthnames='" & SqlText(Me.frommonth) & "'"
             Da = New SqlDataAdapter(SqlStr, General_Class.Con_Open)
             DT = New DataTable
             Da.Fill(DT)
