@@ -102,7 +102,7 @@ Public Class CUI_Field_Propery
     ''' The grid compares DefaultValue with the current value to decide whether to show it in bold
     ''' and whether Reset applies. Keep the attribute's type in mind when changing the stored value.
     ''' </summary>
-    <Category("05.Border Info"), TypeConverter(GetType(Cls_CUS_BorderStyle)), DefaultValue(5)> Public Property F15_Borderstyle() As String
+    <Category("05.Border Info"), TypeConverter(GetType(Cls_CUS_BorderStyle)), DefaultValue("5")> Public Property F15_Borderstyle() As String
         Get
             Return CUI_Voucher._FBorderStyle
         End Get
