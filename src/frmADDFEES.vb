@@ -27,9 +27,9 @@ Public Class frmADDFEES
                 End Using
             End If
             If SNAME = Nametxt.Name Then
-                ' The form stays hidden while the lookup is open and is shown again whether or not
-                ' a name was picked.
-                Me.Hide()
+                ' When shown modeless, the form stays hidden while the lookup is open and is shown
+                ' again whether or not a name was picked.
+                If Not Me.Modal Then Me.Hide()
                 Using obj As New frmSEARCH
                     ' The lookup offers only names already used in the current group.
                     obj.Query = "With T as (SELECT Distinct(Name) as Name  FROM [Master_Classfees]  Where Name Like '#values#%' And Groupname='" & LGroupname.Text & "') Select 0 as ID,Name from T  Order By Name"
@@ -37,17 +37,17 @@ Public Class frmADDFEES
                         Nametxt.Text = obj.LName.Text
                     End If
                 End Using
-                Me.Show()
+                If Not Me.Modal Then Me.Show()
             End If
             If SNAME = Descriptiontxt.Name Then
-                Me.Hide()
+                If Not Me.Modal Then Me.Hide()
                 Using obj As New frmSEARCH
                     obj.Query = "With T as (SELECT Distinct(Description)   FROM [Master_Classfees]  Where Description Like '#values#%' And Groupname='" & LGroupname.Text & "') Select 0 as ID,Description from T  Order By Description"
                     If obj.ShowDialog = Windows.Forms.DialogResult.OK Then
                         Descriptiontxt.Text = obj.LName.Text
                     End If
                 End Using
-                Me.Show()
+                If Not Me.Modal Then Me.Show()
             End If
 
         End If
