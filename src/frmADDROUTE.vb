@@ -28,9 +28,9 @@ Public Class frmADDROUTE
                         End If
                     End Using
                 Case BusNotxt.Name
-                    ' The form stays hidden while the search is open and is shown again whether or
-                    ' not a bus was picked.
-                    Me.Hide()
+                    ' When shown modeless, the form stays hidden while the search is open and is
+                    ' shown again whether or not a bus was picked.
+                    If Not Me.Modal Then Me.Hide()
                     Using FRMFind As New frmSEARCH
                         FRMFind.Query = "SELECT ID,Name,Busfor,TotalSeat,BusNo  FROM [Master_Bus] " & _
                                             " Where Name Like '#values#%'  Order By Name"
@@ -39,7 +39,7 @@ Public Class frmADDROUTE
                             BusNotxt.Tag = FRMFind.LName.Tag
                         End If
                     End Using
-                    Me.Show()
+                    If Not Me.Modal Then Me.Show()
             End Select
         End If
     End Sub
