@@ -31,6 +31,7 @@ Public Class frmAdvance
             Next
 
         Catch ex As Exception
+            MsgBox(ex.Message)
 
         End Try
     End Sub
@@ -42,6 +43,7 @@ Public Class frmAdvance
             BTNStudent.Tag = dlg.QuotaID
             Studentinfo(dlg.QuotaID)
         End If
+        dlg.Dispose()
     End Sub
 
     Private Sub PGRID_CellBeginEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs) Handles PGRID.CellBeginEdit
@@ -53,6 +55,7 @@ Public Class frmAdvance
                     PGRID.Rows(e.RowIndex).Cells(VDate.Name).Value = Format(dlg.MCalender.SelectionStart.Date, "dd/MM/yyyy")
                     SendKeys.Send("{TAB}")
                 End If
+                dlg.Dispose()
             End If
             If PGRID.Columns(e.ColumnIndex).Name = VDate.Name Or PGRID.Columns(e.ColumnIndex).Name = Amount.Name Or PGRID.Columns(e.ColumnIndex).Name = Remarks.Name Then
                 PGRID.Rows(e.RowIndex).DefaultCellStyle.BackColor = Color.Orange
@@ -99,18 +102,19 @@ Public Class frmAdvance
             For i As Integer = 0 To PGRID.Rows.Count - 1
                 If PGRID.Rows(i).DefaultCellStyle.BackColor = Color.Orange Then
                     If Val(PGRID.Rows(i).Cells(Amount.Name).Value) = 0 Then
-                        Cmd_Execute("Update Master_Student Set AdvanceReceipt='0',AdvanceDate=NULL Where ID='" & Val(PGRID.Rows(i).Tag) & "'")
+                        Cmd_Execute("Update Master_Student Set AdvanceReceipt='0',AdvanceDate=NULL,AdvanceNotes='" & Replace(Convert.ToString(PGRID.Rows(i).Cells(Remarks.Name).Value), "'", "''") & "' Where ID='" & Val(PGRID.Rows(i).Tag) & "'")
                     Else
                         If PGRID.Rows(i).Cells(VDate.Name).Tag = "" Then
                             GoTo scmd
                         End If
-                        Cmd_Execute("Update Master_Student Set AdvanceReceipt='" & Val(PGRID.Rows(i).Cells(Amount.Name).Value) & "',AdvanceDate='" & PGRID.Rows(i).Cells(VDate.Name).Tag & "' Where ID='" & Val(PGRID.Rows(i).Tag) & "'")
+                        Cmd_Execute("Update Master_Student Set AdvanceReceipt='" & Val(PGRID.Rows(i).Cells(Amount.Name).Value) & "',AdvanceDate='" & PGRID.Rows(i).Cells(VDate.Name).Tag & "',AdvanceNotes='" & Replace(Convert.ToString(PGRID.Rows(i).Cells(Remarks.Name).Value), "'", "''") & "' Where ID='" & Val(PGRID.Rows(i).Tag) & "'")
                     End If
                 End If
 scmd:
             Next
             Studentinfo(Val(BTNStudent.Tag))
         Catch ex As Exception
+            MsgBox(ex.Message)
 
         End Try
     End Sub
