@@ -74,7 +74,7 @@ Public Class frmBusMembers
                 ' A route header row goes in when the route name changes, and always before the
                 ' first student. For example, routes A, A, B give rows: header A, student,
                 ' student, header B, student.
-                If temp <> DT.Rows(i).Item(Colname) Or i = 0 Then
+                If temp <> DT.Rows(i).Item(Colname).ToString Or i = 0 Then
                     Me.DGV.Rows.Add()
                     Me.DGV.Rows(j).DefaultCellStyle.BackColor = Color.Green
                     Me.DGV.Rows(j).DefaultCellStyle.ForeColor = Color.Orange
@@ -83,7 +83,7 @@ Public Class frmBusMembers
                     Me.DGV.Rows(j).Cells(SName.Name).Style.Alignment = DataGridViewContentAlignment.MiddleRight
                     j = j + 1
                 End If
-                temp = DT.Rows(i).Item(Colname)
+                temp = DT.Rows(i).Item(Colname).ToString
 
                 Me.DGV.Rows(j).Tag = DT.Rows(i).Item("Student")
                 Dim StudentID As Integer = DGV.Rows(j).Tag
