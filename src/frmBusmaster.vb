@@ -121,7 +121,7 @@ Public Class frmBusmaster
             Dim Description As String = DGV.CurrentRow.Cells(5).Value
             Dim Accountid As String = DGV.CurrentRow.Cells(6).Value
             Dim Billamount As String = DGV.CurrentRow.Cells(7).Value
-            Dim FCDATE As String = DGV.CurrentRow.Cells(8).Value
+            Dim FCDATE As String = CDate(DGV.CurrentRow.Cells(8).Value).ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture)
 
             Dim ID As Integer = DGV.CurrentRow.Cells(0).Value
             Using FRM As New frmADDBUS
@@ -136,13 +136,13 @@ Public Class frmBusmaster
                 ' only shows the formatted one.
                 FRM.FCDateTxt.Tag = FCDATE
                 If FRM.ShowDialog = Windows.Forms.DialogResult.OK Then
-                    Cmd_Execute("Update Master_Bus Set Name='" & SqlText(FRM.Nametxt.Text) & "',Driver='" & Val(FRM.Drivertxt.Text) & "',Conductor='" & Val(FRM.Conductortxt.Text) & "' ,BusNo='" & SqlText(FRM.BusNoTxt.Text) & "' ,FCDate='" & SqlText(FRM.FCDateTxt.Tag) & "' ,Totalseat='" & Val(FRM.TotalSeatTxt.Text) & "',Busfor='" & SqlText(FRM.Busfortxt.Text) & "' Where ID='" & ID & "'")
+                    If Not Cmd_Execute("Update Master_Bus Set Name='" & SqlText(FRM.Nametxt.Text) & "',Driver='" & Val(FRM.Drivertxt.Text) & "',Conductor='" & Val(FRM.Conductortxt.Text) & "' ,BusNo='" & SqlText(FRM.BusNoTxt.Text) & "' ,FCDate='" & SqlText(FRM.FCDateTxt.Tag) & "' ,Totalseat='" & Val(FRM.TotalSeatTxt.Text) & "',Busfor='" & SqlText(FRM.Busfortxt.Text) & "' Where ID='" & ID & "'") Then MsgBox("Stored failed")
                 End If
                 ' Reloads even when the dialog is cancelled.
                 LoadSUBPRODUCT()
             End Using
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
     End Sub
