@@ -46,22 +46,22 @@ Partial Public Class frmCASHRECEIPT
         Dim S As DataTable = Get_Datatable("Select Father,Mother,IsNull(Convert(nVarchar(20),DOB,103),'') as DOB,Phone,Convert(nVarchar(20),AdmissionDate,103) as AdmissionDate,RollNo,Name,AdmissionNo,Class,(Select Name From Master_Class Where ID=s.Class) as Name,Section,(Select Name From Master_Section Where ID=s.Section) as Name From Master_Student s Where ID='" & stuid & "' ")
         For I As Integer = 0 To S.Rows.Count - 1
             Try
-                Fathertxt.Text = S.Rows(I)(0)
-                Mothertxt.Text = S.Rows(I)(1)
+                Fathertxt.Text = S.Rows(I)(0).ToString
+                Mothertxt.Text = S.Rows(I)(1).ToString
                 DOBtxt.Text = S.Rows(I)(2)
-                Phonetxt.Text = S.Rows(I)(3)
+                Phonetxt.Text = S.Rows(I)(3).ToString
                 Try
                     AdmissionDatetxt.Text = S.Rows(I)(4)
                 Catch ex As Exception
 
                 End Try
-                RollNOtxt.Text = S.Rows(I)(5)
+                RollNOtxt.Text = S.Rows(I)(5).ToString
                 Nametxt.Text = S.Rows(I)(6)
                 Admissiontxt.Text = S.Rows(I)(7)
                 Classtxt.Tag = S.Rows(I)(8)
-                Classtxt.Text = S.Rows(I)(9)
+                Classtxt.Text = S.Rows(I)(9).ToString
                 SectionTXT.Tag = S.Rows(I)(10)
-                SectionTXT.Text = S.Rows(I)(11)
+                SectionTXT.Text = S.Rows(I)(11).ToString
             Catch ex As Exception
 
             End Try
@@ -214,7 +214,7 @@ Partial Public Class frmCASHRECEIPT
             DateValue = F.MCalender.SelectionStart.Date
             If Mode <> "EDIT" Then TVNo.Text = InvoiceID("FEESRECEIPT", "FEESRECEIPT_HEADER", "", "", 0, Format(DateValue, "dd/MM/yy"))
         End If
-
+        F.Dispose()
     End Sub
     Sub Clear()
         PGrid.Rows.Clear()
