@@ -27,6 +27,7 @@ Partial Public Class frmCASHRECEIPT
         If f.ShowDialog = DialogResult.OK Then
             Get_Info(f.SEARCHTXT.Text)
         End If
+        f.Dispose()
     End Sub
 
     Sub Get_Info(ByVal VNo As String)
@@ -202,12 +203,12 @@ Partial Public Class frmCASHRECEIPT
     End Sub
 
     Private Sub BTNSaveTemplate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTNSaveTemplate.Click
-        Dim Stored As Boolean = False, Gridname As String = "FEESRECEIPT"
+        Dim Stored As Boolean = PGrid.ColumnCount > 0, Gridname As String = "FEESRECEIPT"
         For I As Integer = 0 To PGrid.ColumnCount - 1
             If SingleInteger("Select Count(*) From GridAdjustment Where Field='" & PGrid.Columns(I).Name & "' And GridName='" & Gridname & "'", False) = 0 Then
-                Stored = Cmd_Execute("Insert Into GridAdjustment(GridName,Field,Width,LabelName,Visiblity,Display_at)Values('" & Gridname & "','" & PGrid.Columns(I).Name & "','" & PGrid.Columns(I).Width & "','" & PGrid.Columns(I).HeaderText & "','" & PGrid.Columns(I).Visible & "','" & PGrid.Columns(I).DisplayIndex & "')")
+                Stored = Cmd_Execute("Insert Into GridAdjustment(GridName,Field,Width,LabelName,Visiblity,Display_at)Values('" & Gridname & "','" & PGrid.Columns(I).Name & "','" & PGrid.Columns(I).Width & "','" & PGrid.Columns(I).HeaderText & "','" & PGrid.Columns(I).Visible & "','" & PGrid.Columns(I).DisplayIndex & "')") AndAlso Stored
             Else
-                Stored = Cmd_Execute("Update GridAdjustment Set Width='" & PGrid.Columns(I).Width & "' Where Field='" & PGrid.Columns(I).Name & "' And GridName='" & Gridname & "'")
+                Stored = Cmd_Execute("Update GridAdjustment Set Width='" & PGrid.Columns(I).Width & "' Where Field='" & PGrid.Columns(I).Name & "' And GridName='" & Gridname & "'") AndAlso Stored
             End If
         Next
         If Stored = True Then MsgBox("Stored successfully") Else MsgBox("Stored failed")
