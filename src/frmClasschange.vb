@@ -101,13 +101,15 @@ Public Class frmClasschange
 
             Next
         Catch ex As Exception
-
+            MsgBox("Unable to load the student list: " & ex.Message)
+            BTNSave.Enabled = False
         End Try
     End Sub
 #End Region
 
     Private Sub BTNSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTNSave.Click
         Dim IPresult As Boolean = False
+        Dim UpdateFailed As Boolean = False
         If CheckIn() = False Then
             Exit Sub
         End If
@@ -124,16 +126,20 @@ Public Class frmClasschange
             If Me.DGV.Rows(i).Cells("Promote").Value = CheckState.Checked Then
                 If [ON] <> 0 Then
                     IPresult = Cmd_Execute("Update Master_Student SET CurrentACYear='" & MAINFORM.Financialyear & "',Class='" & LClass.Tag & "',Section='" & [ON] & "',Promotedstatus='1',AdmissionType='',LastClass='" & Replace("" & Me.DGV.Rows(i).Cells("Oldclassname").Value, "'", "''") & "'  Where ID='" & Val(Me.DGV.Rows(i).Cells(1).Tag) & "'")
+                    If IPresult = False Then UpdateFailed = True
                 End If
             Else
                 ' Rows that are not promoted keep their class and section, but are still stamped
                 ' with the year.
                 IPresult = Cmd_Execute("Update Master_Student SET CurrentACYear='" & MAINFORM.Financialyear & "',Promotedstatus='0',LastClass='" & Replace("" & Me.DGV.Rows(i).Cells("Oldclassname").Value, "'", "''") & "',AdmissionType=''  Where ID='" & Val(Me.DGV.Rows(i).Cells(1).Tag) & "'")
+                If IPresult = False Then UpdateFailed = True
             End If
         Next
-        ' IPresult holds only the result of the last update run.
-        If IPresult = True Then
+        ' IPresult holds only the result of the last update run; UpdateFailed records any failure.
+        If IPresult = True And UpdateFailed = False Then
             MsgBox("Submitted successfully..")
+        ElseIf UpdateFailed = True Then
+            MsgBox("Some entries could not be updated.")
         End If
     End Sub
     Function CheckIn() As Boolean
