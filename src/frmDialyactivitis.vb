@@ -101,9 +101,9 @@ Public Class frmDialyactivitis
 
     Private Sub DGV_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles DGV.KeyPress
         Try
-            ' The range starts at the digit 1, so space, 0 and most punctuation never extend the
-            ' filter; Enter and Backspace fall below it and are handled in KeyDown.
-            If Asc(e.KeyChar) >= 49 And Asc(e.KeyChar) <= 128 Then
+            ' The range starts at the space, so printable characters extend the filter; Enter
+            ' and Backspace fall below it and are handled in KeyDown.
+            If Asc(e.KeyChar) >= 32 And Asc(e.KeyChar) <= 128 Then
                 TITLELabel.Text += e.KeyChar
                 LoadSUBPRODUCT()
 
@@ -138,7 +138,7 @@ Public Class frmDialyactivitis
                 FRM.Messagetxt.Text = FindDATA2
                 FRM.ID = CNT
                 If FRM.ShowDialog = Windows.Forms.DialogResult.OK Then
-                    Cmd_Execute("Update Master_DaIlyactivities Set Head='" & FRM.Headtxt.Text.Replace("'", "''") & "',Message='" & FRM.Messagetxt.Text.Replace("'", "''") & "',Remarks='' Where ID='" & FRM.ID & "'")
+                    If Not Cmd_Execute("Update Master_DaIlyactivities Set Head='" & FRM.Headtxt.Text.Replace("'", "''") & "',Message='" & FRM.Messagetxt.Text.Replace("'", "''") & "',Remarks='' Where ID='" & FRM.ID & "'") Then MsgBox("Stored failed")
                 End If
                 ' The reload runs on cancel too, keeping the current filter.
                 LoadSUBPRODUCT()
