@@ -102,6 +102,9 @@ Public Class frmExammaster
     Private Sub BTNSubject_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTNSubject.Click
         Try
             Dim ADDTask As New frmshowSubject With {.TopLevel = False}
+            For i As Integer = Me.BodyPNL.Controls.Count - 1 To 0 Step -1
+                Me.BodyPNL.Controls(i).Dispose()
+            Next
             Me.BodyPNL.Controls.Clear()
             Me.BodyPNL.Controls.Add(ADDTask)
             ADDTask.ClassID = LClass.Tag
@@ -119,6 +122,9 @@ Public Class frmExammaster
             ADDTask.LExamname = Val(LExamname.Tag)
             ADDTask.LClass = Val(LClass.Tag)
             ADDTask.LSection = Val(LSection.Tag)
+            For i As Integer = Me.BodyPNL.Controls.Count - 1 To 0 Step -1
+                Me.BodyPNL.Controls(i).Dispose()
+            Next
             Me.BodyPNL.Controls.Clear()
             Me.BodyPNL.Controls.Add(ADDTask)
             ADDTask.Show()
@@ -157,11 +163,11 @@ Public Class frmExammaster
 
     Private Sub BTN_addClassSubject_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTN_addClassSubject.Click
         Try
-            Dim ADD As New frmGeneralSubject
-            ADD.LType.Text = "Subject"
-            ADD.BTN_addFees.Text = "add Subject"
-            ADD.ShowDialog()
-
+            Using ADD As New frmGeneralSubject
+                ADD.LType.Text = "Subject"
+                ADD.BTN_addFees.Text = "add Subject"
+                ADD.ShowDialog()
+            End Using
         Catch ex As Exception
 
         End Try
@@ -183,11 +189,11 @@ Public Class frmExammaster
 
     Private Sub BTN_AddExam_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTN_AddExam.Click
         Try
-            Dim ADD As New frmaddExamInfo
-            ADD.LType.Text = "Exam"
-            ADD.BTN_addFees.Text = "add Exam"
-            ADD.ShowDialog()
-
+            Using ADD As New frmaddExamInfo
+                ADD.LType.Text = "Exam"
+                ADD.BTN_addFees.Text = "add Exam"
+                ADD.ShowDialog()
+            End Using
         Catch ex As Exception
 
         End Try
