@@ -21,7 +21,7 @@ Public Class frmFEESMASTER
         Dim CLASSHID As String = ""
         If LClass.Tag <> "NULL" Then CLASSHID = "And Class='" & Val(LClass.Tag) & "'"
         Dim DT As New DataTable
-        DT = Get_Datatable("SELECT ID,Name,Description,Convert(NVarchar(20),Startdate,103) as Startdate, Convert(NVarchar(20),LastDate,103) as LastDate,PenaltyRate,Amount,Remarks,Startdate,LastDate FROM Master_Classfees SH Where Name Like '" & TITLELabel.Text & "%' " & CLASSHID & " And Groupname='" & LGroupname.Text & "' And Financialyear='" & MAINFORM.Financialyear & "'   Order By ID")
+        DT = Get_Datatable("SELECT ID,Name,Description,Convert(NVarchar(20),Startdate,103) as Startdate, Convert(NVarchar(20),LastDate,103) as LastDate,PenaltyRate,Amount,Remarks,Startdate,LastDate FROM Master_Classfees SH Where Name Like '" & Replace(TITLELabel.Text, "'", "''") & "%' " & CLASSHID & " And Groupname='" & LGroupname.Text & "' And Financialyear='" & MAINFORM.Financialyear & "'   Order By ID")
         DGV.DataSource = DT
         Setcurrent("N")
         DGV.Focus()
@@ -70,7 +70,7 @@ Public Class frmFEESMASTER
 
     Private Sub DGV_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles DGV.KeyPress
         Try
-            If Asc(e.KeyChar) >= 49 And Asc(e.KeyChar) <= 128 Then
+            If Asc(e.KeyChar) >= 32 And Asc(e.KeyChar) <= 128 Then
                 TITLELabel.Text &= e.KeyChar
                 LoadSUBPRODUCT()
             End If
@@ -98,7 +98,7 @@ Public Class frmFEESMASTER
             ADD.LGroupname.Text = LGroupname.Text
             If ADD.ShowDialog = Windows.Forms.DialogResult.OK Then
                 TITLELabel.Text = ""
-                If SingleInteger("Select Count(*) From Master_Classfees Where Name='" & Replace(ADD.Nametxt.Text, "'", "''") & "' " & CLASSHID, False) = 0 Then
+                If SingleInteger("Select Count(*) From Master_Classfees Where Name='" & Replace(ADD.Nametxt.Text, "'", "''") & "' " & CLASSHID & " And Groupname='" & LGroupname.Text & "' And Financialyear='" & MAINFORM.Financialyear & "'", False) = 0 Then
                     Cmd_Execute("Insert Into Master_Classfees(Name,Class,Groupname,Startdate,LastDate,PenaltyRate,Amount,Remarks,Description,Financialyear)Values('" & Replace(ADD.Nametxt.Text, "'", "''") & "'," & LClass.Tag & ",'" & LGroupname.Text & "','" & ADD.Startdatetxt.Tag & "','" & ADD.LastDatetxt.Tag & "','" & Val(ADD.PenaltyRatetxt.Text) & "','" & Val(ADD.Amounttxt.Text) & "','" & Replace(ADD.Remarkstxt.Text, "'", "''") & "','" & Replace(ADD.Descriptiontxt.Text, "'", "''") & "','" & MAINFORM.Financialyear & "')")
                     CMD_CLASSFEES_INSERT(0)
                     LoadSUBPRODUCT()
@@ -109,12 +109,12 @@ Public Class frmFEESMASTER
     Sub EditData()
         Try
             Dim Str As String = Me.DGV.CurrentRow.Cells(1).Value
-            Dim Str2 As String = Me.DGV.CurrentRow.Cells(2).Value
+            Dim Str2 As String = Convert.ToString(Me.DGV.CurrentRow.Cells(2).Value)
             Dim Str3 As String = Me.DGV.CurrentRow.Cells(3).Value
             Dim Str4 As String = Me.DGV.CurrentRow.Cells(4).Value
             Dim Str5 As String = Me.DGV.CurrentRow.Cells(5).Value & ""
             Dim Str6 As String = Me.DGV.CurrentRow.Cells(6).Value
-            Dim Str7 As String = Me.DGV.CurrentRow.Cells(7).Value & ""
+            Dim Str7 As String = Convert.ToString(Me.DGV.CurrentRow.Cells(7).Value) & ""
             Dim Str8 As Date = Me.DGV.CurrentRow.Cells(8).Value
             Dim Str9 As Date = Me.DGV.CurrentRow.Cells(9).Value
             Dim Code As Integer = Me.DGV.CurrentRow.Cells(0).Value
@@ -136,7 +136,7 @@ Public Class frmFEESMASTER
 
                 If ADD.ShowDialog = Windows.Forms.DialogResult.OK Then
 
-                    Cmd_Execute("Update Master_Classfees Set Name='" & Replace(ADD.Nametxt.Text, "'", "''") & "',Description='" & Replace(ADD.Descriptiontxt.Text, "'", "''") & "',Class=" & LClass.Tag & ",Groupname='" & LGroupname.Text & "',Startdate='" & ADD.Startdatetxt.Tag & "',LastDate='" & ADD.LastDatetxt.Tag & "',PenaltyRate='" & Val(ADD.PenaltyRatetxt.Text) & "',Amount='" & Val(ADD.Amounttxt.Text) & "',Remarks='" & Replace(ADD.Remarkstxt.Text, "'", "''") & "' Where ID='" & Code & "'")
+                    If Not Cmd_Execute("Update Master_Classfees Set Name='" & Replace(ADD.Nametxt.Text, "'", "''") & "',Description='" & Replace(ADD.Descriptiontxt.Text, "'", "''") & "',Class=" & LClass.Tag & ",Groupname='" & LGroupname.Text & "',Startdate='" & ADD.Startdatetxt.Tag & "',LastDate='" & ADD.LastDatetxt.Tag & "',PenaltyRate='" & Val(ADD.PenaltyRatetxt.Text) & "',Amount='" & Val(ADD.Amounttxt.Text) & "',Remarks='" & Replace(ADD.Remarkstxt.Text, "'", "''") & "' Where ID='" & Code & "'") Then MsgBox("Stored failed")
 
 
                     If LGroupname.Text = "BUSFEES" Then CMD_BUSFEES_UPDATE("")
@@ -146,6 +146,7 @@ Public Class frmFEESMASTER
                 End If
             End Using
         Catch ex As Exception
+            MsgBox(ex.Message)
 
         End Try
 
