@@ -49,14 +49,15 @@ L0:             Dim NEWPAR As String = InputBox("Enter Fees", "Fees", par)
                 ' so Cancel also prompts again.
                 If NEWPAR.Replace(" ", "") = "" Then GoTo L0
                 ' The class fee name is the class name, a space, then the new head. For example,
-                ' class BSC and head Tuition give "BSC Tuition".
-                Dim mAMTN As String = " Name=(Select name from Master_Class Where ID=Master_Classfees.Class)+' " & SqlText(NEWPAR) & "',Description='" & SqlText(NEWPAR) & "' ,FeesTerm='" & SqlText(NEWPAR) & "'   "
+                ' class BSC and head Tuition give "BSC Tuition". A row with no class, as an INDIVIDUAL
+                ' head's, gets the bare head.
+                Dim mAMTN As String = " Name=IsNull((Select name from Master_Class Where ID=Master_Classfees.Class)+' ','')+'" & SqlText(NEWPAR) & "',Description='" & SqlText(NEWPAR) & "' ,FeesTerm='" & SqlText(NEWPAR) & "'   "
                 Dim mcAMTN As String = " Description='" & SqlText(NEWPAR) & "' ,FeesTerm='" & SqlText(NEWPAR) & "' "
                 If Me.Chk_Fixyear.CheckState = CheckState.Checked Then
                     ' With the academic year fixed, a space and the row's own year column are also
                     ' appended to the name and description. FeesTerm stays the bare head so later
                     ' renames still match it.
-                    mAMTN = " Name=(Select name from Master_Class Where ID=Master_Classfees.Class)+' " & SqlText(NEWPAR) & " '+Financialyear,Description='" & SqlText(NEWPAR) & " '+Financialyear ,FeesTerm='" & SqlText(NEWPAR) & "'   "
+                    mAMTN = " Name=IsNull((Select name from Master_Class Where ID=Master_Classfees.Class)+' ','')+'" & SqlText(NEWPAR) & " '+Financialyear,Description='" & SqlText(NEWPAR) & " '+Financialyear ,FeesTerm='" & SqlText(NEWPAR) & "'   "
                     mcAMTN = " Description='" & SqlText(NEWPAR) & " '+AcademicYear ,FeesTerm='" & SqlText(NEWPAR) & "' "
                 End If
                 General_Class.Cmd_Execute("Update Generalfees_Settings Set FeesName='" & SqlText(NEWPAR) & "' Where ID='" & Fid & "'")
@@ -72,9 +73,9 @@ L0:             Dim NEWPAR As String = InputBox("Enter Fees", "Fees", par)
                 ' Deleting is allowed only when no receipt line references the head. Student fee
                 ' rows go first, then class fee rows, then the settings row, and each step runs
                 ' only if the one before it succeeded.
-                If General_Class.SingleInteger("SELECT COUNT(*) FROM FEESRECEIPT_BODY WHERE CLASSFEES=(SELECT ID FROM MASTER_CLASSFEES WHERE FEESTYPE='" & SqlText(ft) & "')", False) = 0 Then
-                    If General_Class.Cmd_Execute("DELETE FROM Master_StudentClassfees WHERE CLASSFEES=(SELECT ID FROM MASTER_CLASSFEES WHERE FEESTYPE='" & SqlText(ft) & "')") Then
-                        If General_Class.Cmd_Execute("DELETE FROM Master_Classfees WHERE NAME='" & SqlText(ft) & "'") Then
+                If General_Class.SingleInteger("SELECT COUNT(*) FROM FEESRECEIPT_BODY WHERE CLASSFEES IN (SELECT ID FROM MASTER_CLASSFEES WHERE FEESTYPE='" & feestype.Text & "' AND FEESTERM='" & SqlText(ft) & "')", False) = 0 Then
+                    If General_Class.Cmd_Execute("DELETE FROM Master_StudentClassfees WHERE CLASSFEES IN (SELECT ID FROM MASTER_CLASSFEES WHERE FEESTYPE='" & feestype.Text & "' AND FEESTERM='" & SqlText(ft) & "')") Then
+                        If General_Class.Cmd_Execute("DELETE FROM Master_Classfees WHERE Feestype='" & feestype.Text & "' And Feesterm='" & SqlText(ft) & "'") Then
                             General_Class.Cmd_Execute("Delete From Generalfees_Settings Where ID='" & DelID & "'")
                         End If
                     End If
@@ -121,7 +122,7 @@ L0:             Dim NEWPAR As String = InputBox("Enter Fees", "Fees", par)
             Next
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -157,7 +158,7 @@ L0:             Dim NEWPAR As String = InputBox("Enter Fees", "Fees", par)
                                   "Values('" & SqlText(fees.Text) & "','INDIVIDUAL' ,'" & SqlText(fees.Text) & "' ,'" & _
                                   "" & Format(Now.Date, "MM/dd/yyyy") & "' ,'" & _
                                   "" & Format(Now.Date, "MM/dd/yyyy") & "' ,0 ," & _
-                                  "'" & MAINFORM.Financialyear & "' ,'" & SqlText(fees.Text) & "','INDIVIDUAL','PRIVATESTUDYFEES' )"
+                                  "'" & MAINFORM.Financialyear & "' ,'INDIVIDUAL','" & SqlText(fees.Text) & "','PRIVATESTUDYFEES' )"
                     General_Class.Cmd_Execute(CQ2)
                     General_Class.CMD_CLASSFEES_INSERT(0)
                 End If
