@@ -35,8 +35,10 @@ Public Class frmGeneralSubject
                 Dim Pkey As String = DGV.Rows(e.RowIndex).Tag
 Rena:
                 Dim NewGroupname As String = InputBox("Enter " & LType.Text, LType.Text, CurGroupname)
-                ' Blank or spaces-only input asks again.
+                ' Cancel or empty input ends the rename; spaces-only input asks again.
+                If NewGroupname = "" Then Exit Sub
                 If NewGroupname.Replace(" ", "") = "" Then GoTo Rena
+                If Val(General_Class.ParamExecute("Select Count(*) from Grouptable Where Type=@P0 and GroupName=@P1 and GroupName<>@P2", LType.Text, NewGroupname, Pkey)) <> 0 Then Exit Sub
                 General_Class.Cmd_Execute("Update Grouptable Set GroupName='" & NewGroupname.Replace("'", "''") & "' Where Type='" & LType.Text.Replace("'", "''") & "' And Groupname='" & Pkey.Replace("'", "''") & "'")
                 ' Matched on the old name alone, not on Type, so exam subjects follow every rename
                 ' of that name.
