@@ -21,7 +21,7 @@ Public Class frmMarklist
             DGV.Columns(0).ReadOnly = True
             ' Subjects share a fill weight of 70 beside the student column's 30; with 4 subjects,
             ' CInt(17.5) gives 18 each.
-            Dim Fillwidth As Integer = CInt(70 / DT.Rows.Count)
+            Dim Fillwidth As Integer = If(DT.Rows.Count > 0, CInt(70 / DT.Rows.Count), 0)
             For S As Integer = 0 To DT.Rows.Count - 1
                 DGV.Columns.Add(DT.Rows(S)(0), DT.Rows(S)(0))
                 ' The column Tag holds the subject ID used in every mark query.
@@ -58,6 +58,7 @@ Public Class frmMarklist
                 Next
             Next
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
     Private Sub DGV_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DGV.CellEndEdit
@@ -84,7 +85,7 @@ Public Class frmMarklist
             End If
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
 
     End Sub
