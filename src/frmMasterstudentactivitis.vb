@@ -25,14 +25,14 @@ Public Class frmMasterstudentactivitis
 
             Dim DT As New DataTable
             DT = General_Class.Get_Datatable("SELECT ID,Head,Message  FROM [Master_Studentactivities] Where " & _
-                               "Head Like '%" & TITLELabel.Text & "%' And Date='" & LDate.Tag & "' And Student='" & LStudent.Tag & "' Order By ID")
+                               "Head Like '%" & Replace(TITLELabel.Text, "'", "''") & "%' And Date='" & LDate.Tag & "' And Student='" & LStudent.Tag & "' Order By ID")
             DGV.DataSource = DT
             Setcurrent("N")
             DGV.Focus()
 
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -90,7 +90,7 @@ Public Class frmMasterstudentactivitis
 
     Private Sub DGV_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles DGV.KeyPress
         Try
-            If Asc(e.KeyChar) >= 49 And Asc(e.KeyChar) <= 128 Then
+            If Asc(e.KeyChar) >= 32 And Asc(e.KeyChar) <= 128 Then
                 TITLELabel.Text &= e.KeyChar
                 LoadSUBPRODUCT()
             End If
@@ -119,11 +119,12 @@ Public Class frmMasterstudentactivitis
                 frm.TITLELabel.Text = LStudent.Text
                 frm.ID = id
                 If frm.ShowDialog = Windows.Forms.DialogResult.OK Then
-                    General_Class.Cmd_Execute("Update Master_Studentactivities Set Student='" & LStudent.Tag & "', Head='" & frm.Headtxt.Text.Replace("'", "''") & "',Message='" & frm.Messagetxt.Text.Replace("'", "''") & "',Remarks='' Where ID='" & frm.ID & "'")
+                    If Not General_Class.Cmd_Execute("Update Master_Studentactivities Set Student='" & LStudent.Tag & "', Head='" & frm.Headtxt.Text.Replace("'", "''") & "',Message='" & frm.Messagetxt.Text.Replace("'", "''") & "',Remarks='' Where ID='" & frm.ID & "'") Then MsgBox("Stored failed")
                 End If
                 LoadSUBPRODUCT()
             End Using
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
