@@ -325,6 +325,7 @@ Partial Public Class frmSTUDENTDATA
     Private Sub LClass_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LClass.Click
         Dim IID As Integer = 0
         Dim CCName As String = ""
+        Dim MoveFees As Boolean = False
         Using Frm As New frmSEARCH
             Frm.Query = "SELECT  ID,Name as Class,Remarks,ControllerName " & _
             " FROM [Master_Class]" & _
@@ -344,11 +345,9 @@ Partial Public Class frmSTUDENTDATA
             ' from oldclass.
             If Val(LID.Text) <> 0 Then
                 If oldclass <> IID Then
-                    ' The fee move is written to the database here, before the section is chosen.
-                    ' Cancelling the section pick below does not undo it, and LClass keeps its old
-                    ' text.
-                    ChangeClass(oldclass, IID, Val(LID.Text))
-                    ClassChanged = True
+                    ' The fee move is only noted here. It is written to the database after a
+                    ' section is chosen below, so cancelling the section pick leaves it undone.
+                    MoveFees = True
                 End If
             End If
         End If
@@ -361,6 +360,10 @@ Partial Public Class frmSTUDENTDATA
             " Where Name Like '#values#%' and Class='" & IID & "' " & _
             " Order By ID"
             If Frm.ShowDialog = Windows.Forms.DialogResult.OK Then
+                If MoveFees Then
+                    ChangeClass(oldclass, IID, Val(LID.Text))
+                    ClassChanged = True
+                End If
                 LClass.Text = CCName
                 LClass.Tag = IID
                 LSection.Text = Frm.LName.Text
@@ -456,7 +459,7 @@ Partial Public Class frmSTUDENTDATA
 
 
     Private Sub TImage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TImage.Click
-        Dim OFD As New OpenFileDialog
+        Using OFD As New OpenFileDialog
         ' *.JPG is listed separately next to *.jpg in the pattern.
         OFD.Filter = "IMAGEFILES(*.jpg;*.gif;*.bmp;*.png;)|*.jpg;*.JPG;*.gif;*.bmp;*.png;"
         If OFD.ShowDialog = Windows.Forms.DialogResult.OK Then
@@ -468,5 +471,6 @@ Partial Public Class frmSTUDENTDATA
                 TImage.Tag = OFD.FileName
             End If
         End If
+        End Using
     End Sub
 End Class
