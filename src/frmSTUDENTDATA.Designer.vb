@@ -305,7 +305,7 @@ Partial Class frmSTUDENTDATA
         '
         Me.Studytxt.AutoCompleteCustomSource.AddRange(New String() {"ORDINARY", "BRILLIANT", "SLOW LEARNER", "SPORTS"})
         Me.Studytxt.AutoCompleteMode = System.Windows.Forms.AutoCompleteMode.SuggestAppend
-        Me.Studytxt.AutoCompleteSource = System.Windows.Forms.AutoCompleteSource.FileSystem
+        Me.Studytxt.AutoCompleteSource = System.Windows.Forms.AutoCompleteSource.CustomSource
         Me.Studytxt.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Studytxt.Dock = System.Windows.Forms.DockStyle.Left
         Me.Studytxt.Font = New System.Drawing.Font("Arial Rounded MT Bold", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
