@@ -102,6 +102,7 @@ Partial Class frmSectionchange
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(194, 94)
         Me.Button1.TabIndex = 1
+        Me.Button1.TabStop = False
         Me.Button1.UseVisualStyleBackColor = False
         '
         'Panel1
@@ -247,6 +248,7 @@ Partial Class frmSectionchange
         Me.Controls.Add(Me.BodyPNL)
         Me.Controls.Add(Me.Panel2)
         Me.Controls.Add(Me.Panel1)
+        Me.Controls.Add(Me.Button1)
         Me.DoubleBuffered = True
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.SizableToolWindow
         Me.MaximizeBox = False
