@@ -25,7 +25,7 @@ Public Class frmSectionmaster
     Public Sub LoadSUBPRODUCT()
 
         Dim DT As New DataTable
-        DT = Get_Datatable("SELECT  ID,Name,(Select Name From Master_Class Where ID=Sh.Class) as Class,Tutorname,RoomNo,RoomName,FloorName,Assert,Remarks,Class as ClassID FROM Master_Section sh Where Name Like '" & TITLELabel.Text & "%' and Class='" & Val(LClass.Tag) & "'  Order By ID")
+        DT = Get_Datatable("SELECT  ID,Name,(Select Name From Master_Class Where ID=Sh.Class) as Class,Tutorname,RoomNo,RoomName,FloorName,Assert,Remarks,Class as ClassID FROM Master_Section sh Where Name Like '" & Replace(TITLELabel.Text, "'", "''") & "%' and Class='" & Val(LClass.Tag) & "'  Order By ID")
         DGV.DataSource = DT
         Setcurrent("N")
         DGV.Focus()
@@ -68,7 +68,7 @@ Public Class frmSectionmaster
     End Sub
     Private Sub DGV_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles DGV.KeyPress
         Try
-            If Asc(e.KeyChar) >= Asc("1") And Asc(e.KeyChar) <= 128 Then
+            If Asc(e.KeyChar) >= Asc(" ") And Asc(e.KeyChar) <= 128 Then
                 TITLELabel.Text &= e.KeyChar
                 LoadSUBPRODUCT()
             End If
@@ -86,7 +86,7 @@ Public Class frmSectionmaster
                 TITLELabel.Text = ""
                 Dim COU As Integer = SingleInteger("Select Count(*) From Master_Section Where Name='" & Replace(OBJ.Nametxt.Text, "'", "''") & "'", False)
                 If COU = 0 Then
-                    Cmd_Execute("Insert Into Master_Section(Name,Tutorname,RoomNo,RoomName,FloorName,Assert,Remarks,Class )Values('" & Replace(OBJ.Nametxt.Text, "'", "''") & "','" & Val(OBJ.Tutortxt.Text) & "','" & Replace(OBJ.RoomNotxt.Text, "'", "''") & "','" & Replace(OBJ.RoomNametxt.Text, "'", "''") & "','" & Replace(OBJ.Floortxt.Text, "'", "''") & "','" & Replace(OBJ.Asserttxt.Text, "'", "''") & "','" & Replace(OBJ.Remarkstxt.Text, "'", "''") & "','" & OBJ.Classtxt.Tag & "')")
+                    Cmd_Execute("Insert Into Master_Section(Name,Tutorname,RoomNo,RoomName,FloorName,Assert,Remarks,Class )Values('" & Replace(OBJ.Nametxt.Text, "'", "''") & "','" & Replace(OBJ.Tutortxt.Text, "'", "''") & "','" & Replace(OBJ.RoomNotxt.Text, "'", "''") & "','" & Replace(OBJ.RoomNametxt.Text, "'", "''") & "','" & Replace(OBJ.Floortxt.Text, "'", "''") & "','" & Replace(OBJ.Asserttxt.Text, "'", "''") & "','" & Replace(OBJ.Remarkstxt.Text, "'", "''") & "','" & OBJ.Classtxt.Tag & "')")
                     LoadSUBPRODUCT()
                 End If
             End If
@@ -94,15 +94,15 @@ Public Class frmSectionmaster
     End Sub
     Public Sub EditData()
         Try
-            Dim SectionName As String = DGV.CurrentRow.Cells(1).Value
-            Dim [Class] As String = DGV.CurrentRow.Cells(2).Value
-            Dim Tutor As String = DGV.CurrentRow.Cells(3).Value
-            Dim RoomNo As String = DGV.CurrentRow.Cells(4).Value
-            Dim RoomName As String = DGV.CurrentRow.Cells(5).Value
-            Dim Floor As String = DGV.CurrentRow.Cells(6).Value
-            Dim ASSERT As String = DGV.CurrentRow.Cells(7).Value
-            Dim REMARKS As String = DGV.CurrentRow.Cells(8).Value
-            Dim ClassID As String = DGV.CurrentRow.Cells(9).Value
+            Dim SectionName As String = Convert.ToString(DGV.CurrentRow.Cells(1).Value)
+            Dim [Class] As String = Convert.ToString(DGV.CurrentRow.Cells(2).Value)
+            Dim Tutor As String = Convert.ToString(DGV.CurrentRow.Cells(3).Value)
+            Dim RoomNo As String = Convert.ToString(DGV.CurrentRow.Cells(4).Value)
+            Dim RoomName As String = Convert.ToString(DGV.CurrentRow.Cells(5).Value)
+            Dim Floor As String = Convert.ToString(DGV.CurrentRow.Cells(6).Value)
+            Dim ASSERT As String = Convert.ToString(DGV.CurrentRow.Cells(7).Value)
+            Dim REMARKS As String = Convert.ToString(DGV.CurrentRow.Cells(8).Value)
+            Dim ClassID As String = Convert.ToString(DGV.CurrentRow.Cells(9).Value)
             Dim ID As Integer = DGV.CurrentRow.Cells(0).Value
             Using OBJ As New frmADDSECTION
                 OBJ.Nametxt.Text = SectionName
@@ -116,12 +116,12 @@ Public Class frmSectionmaster
                 OBJ.Classtxt.Tag = Val(ClassID)
                 If OBJ.ShowDialog = Windows.Forms.DialogResult.OK Then
 
-                    Cmd_Execute("Update Master_Section Set Name='" & Replace(OBJ.Nametxt.Text, "'", "''") & "',Tutorname='" & Replace(OBJ.Tutortxt.Text, "'", "''") & "',RoomNo='" & Replace(OBJ.RoomNotxt.Text, "'", "''") & "' ,RoomName='" & Replace(OBJ.RoomNametxt.Text, "'", "''") & "' ,Assert='" & Replace(OBJ.Asserttxt.Text, "'", "''") & "' ,FloorName='" & Replace(OBJ.Floortxt.Text, "'", "''") & "',Remarks='" & Replace(OBJ.Remarkstxt.Text, "'", "''") & "' Where ID='" & ID & "'")
+                    If Not Cmd_Execute("Update Master_Section Set Name='" & Replace(OBJ.Nametxt.Text, "'", "''") & "',Tutorname='" & Replace(OBJ.Tutortxt.Text, "'", "''") & "',RoomNo='" & Replace(OBJ.RoomNotxt.Text, "'", "''") & "' ,RoomName='" & Replace(OBJ.RoomNametxt.Text, "'", "''") & "' ,Assert='" & Replace(OBJ.Asserttxt.Text, "'", "''") & "' ,FloorName='" & Replace(OBJ.Floortxt.Text, "'", "''") & "',Remarks='" & Replace(OBJ.Remarkstxt.Text, "'", "''") & "' Where ID='" & ID & "'") Then MsgBox("Stored failed")
                 End If
                 LoadSUBPRODUCT()
             End Using
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
