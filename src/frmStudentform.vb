@@ -209,7 +209,7 @@ Public Class frmStudentform
             Rpt.SetDataSource(DS)
             CrystalReportViewer1.ReportSource = Rpt
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
     Sub ByDiscountSection()
@@ -642,8 +642,11 @@ Public Class frmStudentform
             Value3 = General_Class.SingleString("Select Value3  from General_Settings Where Description='CUSTOM_SCHOOL'")
 
             School = InputBox("Enter School", "", Value1)
+            If School = "" And Value1 <> "" Then Exit Sub
             Address = InputBox("Enter Address", "", Value2)
+            If Address = "" And Value2 <> "" Then Exit Sub
             District = InputBox("Enter District", "", Value3)
+            If District = "" And Value3 <> "" Then Exit Sub
 
             If General_Class.SingleInteger("Select COUNT(*) from General_Settings Where Description='CUSTOM_SCHOOL' ", False) = 0 Then
                 General_Class.Cmd_Execute("Insert Into General_Settings (Description ,Value1,Value2,Value3 ,Value4 )" +
@@ -920,12 +923,12 @@ Public Class frmStudentform
             If SectionObject = "'NO SECTION'" Or SectionObject = "" Then Exit Sub
             Dim SectionStr As String = SectionObject.ToString.Replace("'", "")
             Dim Str As String = " "
-            Dim Count As Integer = General_Class.SingleInteger("SELECT COUNT(*) FROM (Select dISTINCT(nAME) from Master_ExamSubject Where Class =(Select cLASS from Master_Section Where Name='" + SectionStr + "'))t", False)
+            Dim Count As Integer = General_Class.SingleInteger("SELECT COUNT(*) FROM (Select dISTINCT(nAME) from Master_ExamSubject Where Class In (Select cLASS from Master_Section Where Name In (" + SectionObject + ")))t", False)
 
             Str += " Select  (Select Name from Master_Company Where ID=1) as School,(Select Address1 +', '+Address2+' '+City  from Master_Company Where ID=1) as Address,(Select Name +' ('+AdmissionNo+')' From Master_Student Where ID=E.Student ) as Student,'Class:" + SectionStr + "' as Class, (Select Name  from Master_Exam Where ID=E.Exam ) as Exam ,(Select Name from Master_Examsubject Where ID=E.Subject ) as Subject ,(Select Subjectcode from Master_Examsubject Where ID=E.Subject )+'/G' as Type ,(Select Name from Marklist_Gradeslab Where Type=(Select Subjectcode from Master_Examsubject Where ID=E.Subject ) And E.Mark Between Min And Max  ) as Grade  from Exams_MarkList E Where   (Select Name from Master_Section Where ID=(Select Section From Master_Student Where ID=E.Student ) ) In (" + SectionObject + ") And (Select Name  from Master_Exam Where ID=E.Exam ) In ( " + ExamObject + ")"
             Str += " Union All   Select (Select Name from Master_Company Where ID=1) as School,(Select Address1 +', '+Address2+' '+City  from Master_Company Where ID=1) as Address,Student ,Class ,Exam ,Subject,'T/G' as Type ,(Select Name from Marklist_Gradeslab Where Type=Max(SCode) And Sum(Mark) Between Min And Max ) as Mark from (Select  (Select Name +' ('+AdmissionNo+')' From Master_Student Where ID=E.Student ) as Student,'Class:" + SectionStr + "' as Class, (Select Name  from Master_Exam Where ID=E.Exam ) as Exam ,(Select Name from Master_Examsubject Where ID=E.Subject ) as Subject,(Select Subjectcode from Master_Examsubject Where ID=E.Subject ) as SCode ,E.Mark    from Exams_MarkList E Where  (Select Name from Master_Section Where ID=(Select Section From Master_Student Where ID=E.Student ) ) In (" + SectionObject + ") And (Select Name  from Master_Exam Where ID=E.Exam ) In ( " + ExamObject + ") )T Where SCode <>'' Group By Student,Subject  ,Exam ,Class"
 
-            Str += " Union All   Select (Select Name from Master_Company Where ID=1) as School,(Select Address1 +', '+Address2+' '+City  from Master_Company Where ID=1) as Address,Student ,'Class:" + SectionStr + "' as Class ,Exam ,'Total' as Subject,'Grade' as Type ,(Select Name from Marklist_Gradeslab Where Type='' And Sum(Mark)/" & Count & " Between Min And Max ) as Mark from (Select  (Select Name +' ('+AdmissionNo+')' From Master_Student Where ID=E.Student ) as Student, (Select Name  from Master_Exam Where ID=E.Exam ) as Exam ,E.Mark    from Exams_MarkList E Where  (Select Name from Master_Section Where ID=(Select Section From Master_Student Where ID=E.Student ) ) In (" + SectionObject + ") And (Select Name  from Master_Exam Where ID=E.Exam ) In ( " + ExamObject + ") )T Group By Student  ,Exam "
+            Str += " Union All   Select (Select Name from Master_Company Where ID=1) as School,(Select Address1 +', '+Address2+' '+City  from Master_Company Where ID=1) as Address,Student ,'Class:" + SectionStr + "' as Class ,Exam ,'Total' as Subject,'Grade' as Type ,(Select Name from Marklist_Gradeslab Where Type='' And Sum(Mark)/NULLIF(" & Count & ",0) Between Min And Max ) as Mark from (Select  (Select Name +' ('+AdmissionNo+')' From Master_Student Where ID=E.Student ) as Student, (Select Name  from Master_Exam Where ID=E.Exam ) as Exam ,E.Mark    from Exams_MarkList E Where  (Select Name from Master_Section Where ID=(Select Section From Master_Student Where ID=E.Student ) ) In (" + SectionObject + ") And (Select Name  from Master_Exam Where ID=E.Exam ) In ( " + ExamObject + ") )T Group By Student  ,Exam "
 
             Query = Str
 
