@@ -202,6 +202,8 @@ Public Class frmTCEntry
 
     Private Sub DGV_CellEndEdit(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DGV.CellEndEdit
         Try
+            ' Only student rows hold "Remove", so header rows are skipped.
+            If DGV.Rows(e.RowIndex).Cells(GEdit.Name).Value & "" <> "Remove" Then Exit Sub
             If DGV.Columns(e.ColumnIndex).Name = Attendance.Name Then
                 ' Attendance is stored through Val, so non-numeric text is saved as 0.
                 Cmd_Execute("Update Master_Student Set Attendance='" & Val(DGV.Rows(e.RowIndex).Cells(Attendance.Name).Value) & "' Where ID='" & Val(DGV.Rows(e.RowIndex).Tag) & "'")
