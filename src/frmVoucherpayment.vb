@@ -110,7 +110,9 @@ Public Class frmVoucherpayment
                     Studentfeesassign(Val(BTNStudent.Tag))
                 End If
             End Using
-        Catch ex As Exception : End Try
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
     End Sub
     Private Sub BTNStudent_Click(sender As System.Object, e As System.EventArgs) Handles BTNStudent.Click
         Datainfo()
@@ -250,6 +252,7 @@ Public Class frmVoucherpayment
         If F.ShowDialog() = Windows.Forms.DialogResult.OK Then
             Get_Voucherinfo(F.SEARCHTXT.Text)
         End If
+        F.Dispose()
     End Sub
 
     Private Sub BTNDelete_Click(sender As System.Object, e As System.EventArgs) Handles BTNDelete.Click
