@@ -95,6 +95,7 @@ Public Class frmfeesbalancereport
             cryRpt.SetDataSource(ds)
             CrystalReportViewer1.ReportSource = cryRpt
         Catch Ex As Exception
+            MsgBox(Ex.Message)
         End Try
     End Sub
     'FEES TYPE Class wise ByCustom
@@ -122,6 +123,7 @@ Public Class frmfeesbalancereport
             cryRpt.SetDataSource(ds)
             CrystalReportViewer1.ReportSource = cryRpt
         Catch Ex As Exception
+            MsgBox(Ex.Message)
         End Try
     End Sub
     'Total Fees Balance
@@ -141,6 +143,7 @@ Public Class frmfeesbalancereport
             cryRpt.SetDataSource(ds)
             CrystalReportViewer1.ReportSource = cryRpt
         Catch Ex As Exception
+            MsgBox(Ex.Message)
         End Try
     End Sub
     Private Sub FeesClick_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem1.Click, ToolStripMenuItem2.Click, ToolStripMenuItem3.Click, ToolStripMenuItem4.Click, ToolStripMenuItem5.Click, ToolStripMenuItem6.Click, ToolStripMenuItem7.Click, ToolStripMenuItem8.Click, ToolStripMenuItem9.Click, BTN_addSection.Click, ToolStripMenuItem10.Click
@@ -201,6 +204,7 @@ Public Class frmfeesbalancereport
             CryRpt.SetDataSource(ds)
             CrystalReportViewer1.ReportSource = CryRpt
         Catch Ex As Exception
+            MsgBox(Ex.Message)
         End Try
     End Sub
 
@@ -232,6 +236,7 @@ Public Class frmfeesbalancereport
             CryRpt.SetDataSource(ds)
             CrystalReportViewer1.ReportSource = CryRpt
         Catch Ex As Exception
+            MsgBox(Ex.Message)
         End Try
     End Sub
 End Class
