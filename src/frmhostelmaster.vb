@@ -65,9 +65,9 @@ Public Class frmhostelmaster
 
     Private Sub DGV_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles DGV.KeyPress
         Try
-            ' Only character codes 49 to 128 extend the filter, so space, "0", Enter and Backspace
+            ' Only character codes 32 to 128 extend the filter, so Enter and Backspace
             ' never reach it.
-            If Asc(e.KeyChar) >= 49 And Asc(e.KeyChar) <= 128 Then
+            If Asc(e.KeyChar) >= 32 And Asc(e.KeyChar) <= 128 Then
                 TITLELabel.Text += e.KeyChar
                 LoadSUBPRODUCT()
             End If
@@ -139,12 +139,13 @@ Public Class frmhostelmaster
 
                 ADDNEW.Wardentxt.Tag = wardentag
                 If ADDNEW.ShowDialog() = Windows.Forms.DialogResult.OK Then
-                    Cmd_Execute("Update Master_Hostelroom Set Name='" & SqlText(ADDNEW.Nametxt.Text) & "',Warden='" & Val(ADDNEW.Wardentxt.Tag) & "',Amount='" & Val(ADDNEW.Amounttxt.Text) & "' ,MaxPersons='" & Val(ADDNEW.MaxPersonsTxt.Text) & "' ,Assert='" & SqlText(ADDNEW.AssertTxt.Text) & "' ,RoomSize='" & SqlText(ADDNEW.RoomSizeTxt.Text) & "',Remarks='" & SqlText(ADDNEW.Remarkstxt.Text) & "' Where ID='" & ID & "'")
+                    If Not Cmd_Execute("Update Master_Hostelroom Set Name='" & SqlText(ADDNEW.Nametxt.Text) & "',Warden='" & Val(ADDNEW.Wardentxt.Tag) & "',Amount='" & Val(ADDNEW.Amounttxt.Text) & "' ,MaxPersons='" & Val(ADDNEW.MaxPersonsTxt.Text) & "' ,Assert='" & SqlText(ADDNEW.AssertTxt.Text) & "' ,RoomSize='" & SqlText(ADDNEW.RoomSizeTxt.Text) & "',Remarks='" & SqlText(ADDNEW.Remarkstxt.Text) & "' Where ID='" & ID & "'") Then MsgBox("Stored failed")
                 End If
                 ' The grid reloads even when the dialog is cancelled.
                 LoadSUBPRODUCT()
             End Using
         Catch ex As Exception
+            MsgBox(ex.Message)
 
         End Try
     End Sub
