@@ -101,8 +101,8 @@ Public Class frmshowSubject
             Using EGI As New frmAddClass
                 With EGI
                     EGI.Nametxt.Text = DT.Rows(0)("Name")
-                    EGI.Remarkstxt.Text = DT.Rows(0)("Remarks")
-                    EGI.Controllertxt.Text = DT.Rows(0)("ControllerName")
+                    EGI.Remarkstxt.Text = DT.Rows(0)("Remarks").ToString()
+                    EGI.Controllertxt.Text = DT.Rows(0)("ControllerName").ToString()
                     If .ShowDialog() = Windows.Forms.DialogResult.OK Then
                         General_Class.Cmd_Execute("Update Master_Class Set Name='" & .Nametxt.Text.Replace("'", "''") & "',ControllerName='" & .Controllertxt.Text.Replace("'", "''") & "',Remarks='" & .Remarkstxt.Text.Replace("'", "''") & "' Where ID='" & ID & "'")
                     End If
@@ -117,14 +117,14 @@ Public Class frmshowSubject
 
     Sub EditSection(ByVal ID As Integer)
         Try
-            ' If no row matches, or a column is NULL, the String conversions throw and the dialog
+            ' If no row matches, the row lookup throws and the dialog
             ' is never shown.
             Dim DT As DataTable = General_Class.Get_Datatable("SELECT  ID,Name,SubjectCode,Min,Max,Remarks FROM Master_Examsubject sh Where ID='" & ID & "'")
-            Dim Name As String = DT.Rows(0)(1)
-            Dim SubjectCode As String = DT.Rows(0)(2)
-            Dim Min As String = DT.Rows(0)(3)
-            Dim Max As String = DT.Rows(0)(4)
-            Dim Remakrs As String = DT.Rows(0)(5)
+            Dim Name As String = DT.Rows(0)(1).ToString()
+            Dim SubjectCode As String = DT.Rows(0)(2).ToString()
+            Dim Min As String = DT.Rows(0)(3).ToString()
+            Dim Max As String = DT.Rows(0)(4).ToString()
+            Dim Remakrs As String = DT.Rows(0)(5).ToString()
 
             Using EGI As New frmADDExamsubject
                 With EGI
