@@ -39,9 +39,9 @@ Public Class frmADDHOSTEL
 
             End If
             If TestStr = Wardentxt.Name Then
-                ' The form stays hidden while the lookup is open and is shown again whether or not
-                ' a row was picked.
-                Me.Hide()
+                ' When shown modeless, the form stays hidden while the lookup is open and is shown
+                ' again whether or not a row was picked.
+                If Not Me.Modal Then Me.Hide()
                 Using srch As New frmSEARCH
                     srch.Query = "SELECT ID,Name,Busfor,TotalSeat,BusNo  FROM [Master_Bus] " & _
                    " Where Name Like '" & "#values#" & "%' " & _
@@ -52,7 +52,7 @@ Public Class frmADDHOSTEL
                         Wardentxt.Tag = srch.LName.Tag
                     End If
                 End Using
-                Me.Show()
+                If Not Me.Modal Then Me.Show()
             End If
 
 
