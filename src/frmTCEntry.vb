@@ -171,7 +171,7 @@ Public Class frmTCEntry
                 .Classtxt.Tag = ClassID
                 If .ShowDialog = Windows.Forms.DialogResult.OK Then
                     If SingleInteger("Select Count(*) From Master_Section Where Name='" & SqlText(.Nametxt.Text) & "'", False) = 0 Then
-                        Cmd_Execute("Insert Into Master_Section(Name,Tutorname,RoomNo,RoomName,FloorName,Assert,Remarks,Class )Values('" & SqlText(.Nametxt.Text) & "','" & Val(.Tutortxt.Text) & "','" & SqlText(.RoomNotxt.Text) & "','" & SqlText(.RoomNametxt.Text) & "','" & SqlText(.Floortxt.Text) & "','" & SqlText(.Asserttxt.Text) & "','" & SqlText(.Remarkstxt.Text) & "','" & SqlText(.Classtxt.Tag) & "')")
+                        Cmd_Execute("Insert Into Master_Section(Name,Tutorname,RoomNo,RoomName,FloorName,Assert,Remarks,Class )Values('" & SqlText(.Nametxt.Text) & "','" & SqlText(.Tutortxt.Text) & "','" & SqlText(.RoomNotxt.Text) & "','" & SqlText(.RoomNametxt.Text) & "','" & SqlText(.Floortxt.Text) & "','" & SqlText(.Asserttxt.Text) & "','" & SqlText(.Remarkstxt.Text) & "','" & SqlText(.Classtxt.Tag) & "')")
                         LoadSUBPRODUCT("")
                     End If
                 End If
