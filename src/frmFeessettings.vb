@@ -45,9 +45,10 @@ Public Class frmFeessettings
                 Dim Fid As String = CStr(Val(Me.DGV.Rows(e.RowIndex).Tag))
 L0:             Dim NEWPAR As String = InputBox("Enter Fees", "Fees", par)
 
-                ' Whitespace-only input prompts again. InputBox returns an empty string on Cancel,
-                ' so Cancel also prompts again.
+                ' Cancel or empty input ends the rename; whitespace-only input prompts again.
+                If NEWPAR = "" Then Exit Sub
                 If NEWPAR.Replace(" ", "") = "" Then GoTo L0
+                If Val(General_Class.ParamExecute("Select Count(*) from Generalfees_Settings Where Feestype=@P0 and Feesname=@P1 and ID<>@P2", feestype.Text, NEWPAR, CInt(Fid))) <> 0 Then Exit Sub
                 ' The class fee name is the class name, a space, then the new head. For example,
                 ' class BSC and head Tuition give "BSC Tuition". A row with no class, as an INDIVIDUAL
                 ' head's, gets the bare head.
