@@ -40,7 +40,7 @@ Public Class frmaddExamInfo
             If DGV.Columns(e.ColumnIndex).Name = Edit.Name Then
                 Dim CurName As String = DGV.Rows(e.RowIndex).Cells(Particular.Name).Value
                 Dim NewName As String = InputBox("Enter " & LType.Text, LType.Text, CurName)
-                If NewName.Replace(" ", "") <> "" Then
+                If NewName.Replace(" ", "") <> "" AndAlso Val(ExamCmd("Select Count(*) From Master_Exam Where Name=@P0 And ID<>@P1", NewName, DGV.Rows(e.RowIndex).Tag)) = 0 Then
                     ExamCmd("Update Master_Exam Set Name=@P0 Where ID=@P1", NewName, DGV.Rows(e.RowIndex).Tag)
                     LoadData()
                 End If
