@@ -75,9 +75,8 @@ Public Class frmClassmaster
     End Sub
     Private Sub DGV_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles DGV.KeyPress
         Try
-            ' Only character codes 49 to 128 extend the filter. Space, '0' and punctuation below
-            ' '1' are ignored.
-            If Asc(e.KeyChar) >= 49 And Asc(e.KeyChar) <= 128 Then
+            ' Only character codes 32 to 128 extend the filter; Enter and Backspace fall below it.
+            If Asc(e.KeyChar) >= 32 And Asc(e.KeyChar) <= 128 Then
                 TITLELabel.Text &= e.KeyChar
                 LoadSUBPRODUCT()
             End If

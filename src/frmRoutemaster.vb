@@ -57,8 +57,8 @@ Public Class frmRoutemaster
     End Sub
 
     Private Sub DGV_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles DGV.KeyPress
-        ' Codes below 49, such as space and '0', are not added to the filter.
-        If Asc(e.KeyChar) >= 49 And Asc(e.KeyChar) <= 128 Then
+        ' Codes below 32, such as Enter and Backspace, are not added to the filter.
+        If Asc(e.KeyChar) >= 32 And Asc(e.KeyChar) <= 128 Then
             TITLELabel.Text &= e.KeyChar
             LoadSUBPRODUCT()
         End If
