@@ -102,8 +102,8 @@ Public Class frmClassmaster
             Dim Name, remarks, ctrivt As String
             Dim ID As Integer
             Name = Me.DGV.CurrentRow.Cells(1).Value
-            remarks = Me.DGV.CurrentRow.Cells(2).Value
-            ctrivt = Me.DGV.CurrentRow.Cells(3).Value
+            remarks = Me.DGV.CurrentRow.Cells(2).Value & ""
+            ctrivt = Me.DGV.CurrentRow.Cells(3).Value & ""
             ' Column 0 is hidden by Setcurrent but still bound, so the ID stays readable.
             ID = Me.DGV.CurrentRow.Cells(0).Value
             Using frm As New frmAddClass
