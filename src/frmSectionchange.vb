@@ -83,7 +83,8 @@ Public Class frmSectionchange
             Next
 
         Catch ex As Exception
-
+            MsgBox("Unable to load the student list: " & ex.Message)
+            BTNSave.Enabled = False
         End Try
     End Sub
 
@@ -91,6 +92,7 @@ Public Class frmSectionchange
     Private Sub BTNSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTNSave.Click
         If (CheckIn() = False) Then Exit Sub
         Dim answerislessedit As Boolean = False
+        Dim UpdateFailed As Boolean = False
         For i1 As Integer = 0 To DGV.Rows.Count - 1
             Dim NEWSTITEMID As Integer = 0
             For i As Integer = 3 To DGV.Columns.Count - 1
@@ -101,12 +103,14 @@ Public Class frmSectionchange
                 End If
             Next
             If NEWSTITEMID <> 0 Then
-                ' Only the last update's result is kept, so the message reflects that row alone.
+                ' answerislessedit holds only the last update's result; UpdateFailed records any failure.
                 answerislessedit = General_Class.Cmd_Execute("Update Master_Student SET Section='" & NEWSTITEMID & "'  Where ID='" & Val(DGV.Rows(i1).Cells(1).Tag) & "'")
+                If answerislessedit = False Then UpdateFailed = True
             End If
 
         Next
-        If answerislessedit = True Then MsgBox("Submitted successfully..")
+        If answerislessedit = True And UpdateFailed = False Then MsgBox("Submitted successfully..")
+        If UpdateFailed = True Then MsgBox("Some entries could not be updated.")
 
     End Sub
 
