@@ -139,6 +139,7 @@ Public Class CrystalReport
             CrystalReportViewer1.ReportSource = cryRpt
         Catch ex As Exception
             General_Class.ConClosed()
+            MsgBox(ex.Message)
         End Try
     End Sub
     ''' <summary>
@@ -192,6 +193,7 @@ Public Class CrystalReport
             CrystalReportViewer1.ReportSource = cryrpt
         Catch ex As Exception
             General_Class.ConClosed()
+            MsgBox(ex.Message)
         End Try
     End Sub
     Sub Incomebalance()
@@ -247,6 +249,7 @@ Public Class CrystalReport
             CrystalReportViewer1.ReportSource = cryrpt
         Catch ex As Exception
             General_Class.ConClosed()
+            MsgBox(ex.Message)
         End Try
     End Sub
     Sub Incomesummary()
@@ -293,6 +296,7 @@ Public Class CrystalReport
             CrystalReportViewer1.ReportSource = cryrpt
         Catch ex As Exception
             General_Class.ConClosed()
+            MsgBox(ex.Message)
         End Try
     End Sub
     Sub Transfercertificate(ByVal STR As String)
@@ -343,6 +347,7 @@ Public Class CrystalReport
             CrystalReportViewer1.ReportSource = cryrpt
         Catch ex As Exception
             General_Class.ConClosed()
+            MsgBox(ex.Message)
         End Try
     End Sub
     Sub AdmissionLedger()
@@ -363,6 +368,7 @@ Public Class CrystalReport
             CrystalReportViewer1.ReportSource = cryrpt
         Catch ex As Exception
             General_Class.ConClosed()
+            MsgBox(ex.Message)
         End Try
     End Sub
     Sub Attendancereport()
@@ -385,6 +391,7 @@ Public Class CrystalReport
             CrystalReportViewer1.ReportSource = cryrpt
         Catch ex As Exception
             General_Class.ConClosed()
+            MsgBox(ex.Message)
         End Try
     End Sub
     Sub Studentlist()
@@ -403,6 +410,7 @@ Public Class CrystalReport
             CrystalReportViewer1.ReportSource = cryrpt
         Catch ex As Exception
             General_Class.ConClosed()
+            MsgBox(ex.Message)
         End Try
     End Sub
     Sub Feespendingreport()
@@ -421,6 +429,7 @@ Public Class CrystalReport
             CrystalReportViewer1.ReportSource = cryrpt
         Catch ex As Exception
             General_Class.ConClosed()
+            MsgBox(ex.Message)
         End Try
     End Sub
     Sub Bonofidecertificate()
@@ -458,6 +467,7 @@ Public Class CrystalReport
             CrystalReportViewer1.ReportSource = cryrpt
         Catch ex As Exception
             General_Class.ConClosed()
+            MsgBox(ex.Message)
         End Try
     End Sub
     Sub Attendace_Certificate()
@@ -491,6 +501,7 @@ Public Class CrystalReport
             CrystalReportViewer1.ReportSource = cryrpt
         Catch ex As Exception
             General_Class.ConClosed()
+            MsgBox(ex.Message)
         End Try
     End Sub
     Sub Conduct_Certificate()
@@ -526,6 +537,7 @@ Public Class CrystalReport
             CrystalReportViewer1.ReportSource = cryrpt
         Catch ex As Exception
             General_Class.ConClosed()
+            MsgBox(ex.Message)
         End Try
     End Sub
     Sub Dailyactivities()
@@ -548,6 +560,7 @@ Public Class CrystalReport
             CrystalReportViewer1.ReportSource = cryrpt
         Catch ex As Exception
             General_Class.ConClosed()
+            MsgBox(ex.Message)
         End Try
     End Sub
     Sub Extraactivities()
@@ -571,6 +584,7 @@ Public Class CrystalReport
             CrystalReportViewer1.ReportSource = cryrpt
         Catch ex As Exception
             General_Class.ConClosed()
+            MsgBox(ex.Message)
         End Try
     End Sub
     Sub Marklist()
@@ -593,6 +607,7 @@ Public Class CrystalReport
             CrystalReportViewer1.ReportSource = cryrpt
         Catch ex As Exception
             General_Class.ConClosed()
+            MsgBox(ex.Message)
         End Try
     End Sub
     Sub studentMarklist()
@@ -618,6 +633,7 @@ Public Class CrystalReport
             CrystalReportViewer1.ReportSource = cryrpt
         Catch ex As Exception
             General_Class.ConClosed()
+            MsgBox(ex.Message)
         End Try
     End Sub
     Sub IN_Attendancereport()
@@ -638,6 +654,7 @@ Public Class CrystalReport
             CrystalReportViewer1.ReportSource = cryrpt
         Catch ex As Exception
             General_Class.ConClosed()
+            MsgBox(ex.Message)
         End Try
     End Sub
 

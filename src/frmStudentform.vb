@@ -488,6 +488,7 @@ Public Class frmStudentform
             CrystalReportViewer1.ReportSource = Rpt
         Catch ex As Exception
             ConClosed()
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -834,6 +835,7 @@ Public Class frmStudentform
             CrystalReportViewer1.ReportSource = Rpt
         Catch ex As Exception
             ConClosed()
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -879,6 +881,7 @@ Public Class frmStudentform
             CrystalReportViewer1.ReportSource = Rpt
         Catch ex As Exception
             ConClosed()
+            MsgBox(ex.Message)
         End Try
     End Sub
     Sub Class_Marklist_Grade()
@@ -908,6 +911,7 @@ Public Class frmStudentform
             CrystalReportViewer1.ReportSource = Rpt
         Catch ex As Exception
             ConClosed()
+            MsgBox(ex.Message)
         End Try
     End Sub
     Sub Class_Gradelist()
@@ -942,6 +946,7 @@ Public Class frmStudentform
             CrystalReportViewer1.ReportSource = Rpt
         Catch ex As Exception
             ConClosed()
+            MsgBox(ex.Message)
         End Try
     End Sub
 
