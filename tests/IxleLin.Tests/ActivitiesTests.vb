@@ -45,19 +45,19 @@ Public Class ActivitiesTests
     <Fact>
     Public Sub DailyActivities_TypedKeysFilterTheHeads()
         Gui.Run(Sub()
-                    ' Keys below "1" (space, 0) do not extend the filter, so the names avoid them.
-                    Dim P = Gui.Unique("H").Replace("0", "Q"), Day = Date.Today.AddDays(4), Listed = ""
-                    For Each H In {P & "X", P & "Y"}
+                    ' Space and 0 extend the filter too.
+                    Dim P = Gui.Unique("H"), Day = Date.Today.AddDays(4), Listed = ""
+                    For Each H In {P & " 0X", P & " 0Y"}
                         Cmd_Execute("Insert Into Master_DaIlyactivities(Date,Head,Message,Remarks)Values('" & Format(Day, "MM/dd/yyyy") & "','" & H & "','m','')")
                     Next
                     AnswerDate(Day)
                     Gui.Answer(Of frmDialyactivitis)(Sub(L)
-                                                         Type(L.DGV, P & "Y")
+                                                         Type(L.DGV, P & " 0Y")
                                                          Listed = String.Join(",", From R In L.DGV.Rows.Cast(Of DataGridViewRow) Select R.Cells("Head").Value)
                                                          L.DialogResult = DialogResult.Cancel
                                                      End Sub)
                     Menu(Gui.Main().MNUActivities, "Daily Activities")
-                    Assert.Equal(P & "Y", Listed)
+                    Assert.Equal(P & " 0Y", Listed)
                 End Sub)
     End Sub
 

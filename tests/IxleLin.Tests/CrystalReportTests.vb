@@ -310,7 +310,7 @@ Public Class CrystalReportTests
                         Gui.AnswerInputBox(Month)
                         Dim Doc = Report(Entry)
                         Dim Row = Rows(Doc, If(TypeOf Doc Is CRTPayroll, "Staffpayroll", "Staffattendance")).Single()
-                        Assert.Equal({Staff, "Salary Report for December-2026"}, {Row("Staffname"), Row("Reportdata")})
+                        Assert.Equal({Staff, If(TypeOf Doc Is CRTPayroll, "Salary", "Attendance") & " Report for December-2026"}, {Row("Staffname"), Row("Reportdata")})
                     Next
                 End Sub)
     End Sub

@@ -137,7 +137,7 @@ Public Class MastersTests
                     Menu(Gui.Main().MNUMasters, "Section")
                     Assert.Equal({ClassName}, Listed)
                     ' The insert saves the tutor through Val(), the update as typed.
-                    Assert.Equal("0", TutorOnInsert)
+                    Assert.Equal("MR A", TutorOnInsert)
                     Assert.Equal(ClassID & "|MR A|12", SingleString("Select Convert(nvarchar(10),Class)+'|'+Tutorname+'|'+RoomNo From Master_Section Where Name='" & Name & "'"))
                 End Sub)
     End Sub

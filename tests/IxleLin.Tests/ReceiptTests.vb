@@ -226,6 +226,8 @@ Public Class ReceiptTests
                     VNo = Collect(F, P, "300")
                     AnswerNumber(VNo)
                     Click(F.BTNSearch)
+                    ' The student has no father or mother stored; the labels are filled all the same.
+                    Assert.Equal(P.AdmNo, F.Admissiontxt.Text)
                     Dim R = RowOf(F.PGrid, "Particular", P.Fee)
                     Assert.Equal(1000, Val(F.PGrid.Rows(R).Cells("Balance").Value))
                     Assert.Equal(300, Val(F.PGrid.Rows(R).Cells("Receipt").Value))
@@ -315,11 +317,13 @@ Public Class ReceiptTests
                                            End Sub)
                     Type(F.PGRID, RowOf(F.PGRID, "AdmissionNo", P.AdmNo), "VDate", "01/06/2026")
                     Type(F.PGRID, RowOf(F.PGRID, "AdmissionNo", P.AdmNo), "Amount", "250")
+                    Type(F.PGRID, RowOf(F.PGRID, "AdmissionNo", P.AdmNo), "Remarks", "BY CHEQUE")
                     Type(F.PGRID, RowOf(F.PGRID, "AdmissionNo", Other), "Amount", "150")
                     Click(F.BTNSave)
                     Assert.True(F.PGRID.Rows(RowOf(F.PGRID, "AdmissionNo", P.AdmNo)).ReadOnly)
                     Assert.Equal("250 01/06/2026", SingleString("Select Convert(nVarchar(10),AdvanceReceipt) + ' ' + Convert(nVarchar(10),AdvanceDate,103) From Master_Student Where ID=" & P.ID).Replace(".00", ""))
                     Assert.Equal(0, Stored("Select Count(*) From Master_Student Where AdmissionNo='" & Other & "' And (AdvanceReceipt<>0 Or AdvanceDate Is Not Null)"))
+                    Assert.Equal("BY CHEQUE", SingleString("Select AdvanceNotes From Master_Student Where ID=" & P.ID))
                     ' The Edit cell of a saved row unlocks its Amount and Date only; 700 is stored, then 0 clears the advance.
                     Dim EditAmount = Sub(Amount As String)
                                          Dim Saved = RowOf(F.PGRID, "AdmissionNo", P.AdmNo)

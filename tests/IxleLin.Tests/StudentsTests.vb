@@ -237,7 +237,7 @@ Public Class StudentsTests
                         Cmd_Execute("Delete From Master_Classfees Where ID=" & FT)
                     End Try
                     Assert.Equal(FA, AfterTC)
-                    Assert.Equal(FB, SingleInteger("Select Classfees From Studentclassfees_Data Where ID=" & SF, False))
+                    Assert.Equal(FA, SingleInteger("Select Classfees From Studentclassfees_Data Where ID=" & SF, False))
                 End Sub)
     End Sub
 
