@@ -91,7 +91,7 @@ Public Class FeesSettingsTests
                                  S.feestype.SelectedItem = "INDIVIDUAL"
                                  AddHead(S, Head)
                              End Sub)
-                    Assert.Equal("INDIVIDUAL|0.00|" & Gui.Main().Financialyear, SingleString("Select Groupname+'|'+Convert(nvarchar(20),Amount)+'|'+Financialyear From Master_Classfees Where Name='" & Head & "'"))
+                    Assert.Equal("INDIVIDUAL|0.00|" & Gui.Main().Financialyear & "|INDIVIDUAL|" & Head, SingleString("Select Groupname+'|'+Convert(nvarchar(20),Amount)+'|'+Financialyear+'|'+Feestype+'|'+Feesterm From Master_Classfees Where Name='" & Head & "'"))
                     Assert.Equal("0.00", StudentFee(Student, Head))
                     ' The head's row has no penalty rate or remarks; the fee master still edits it.
                     Dim F = FeesMaster("INDIVIDUAL")
@@ -168,6 +168,17 @@ Public Class FeesSettingsTests
                     Assert.Equal({"CANT DELETE ALREADY,USED IN FEESRECEIPT"}, Gui.Messages)
                     Assert.Equal(Head, Setting(Head, "Feesname"))
                     Assert.Equal("0.00", StudentFee(Student, Head))
+                    ' A School Fees head whose class fee, kept by type and term, a receipt line uses.
+                    Dim ClassHead = NewHead(), ClassName = Gui.Unique("CLS")
+                    Exec("Insert Into Master_Classfees(Name,Class,Groupname,Description,Amount,Financialyear,Feestype,Feesterm)Values(@P0,@P1,'CLASSFEES',@P2,100,@P3,'School Fees',@P2)", ClassName & " " & ClassHead, NewClass(ClassName), ClassHead, Gui.Main().Financialyear)
+                    Exec("Insert Into Feesreceipt_Body(VNo,Date,Amount,Classfees)Values(@P0,'2026-06-01',0,(Select ID From Master_Classfees Where Feesterm=@P1))", Gui.Unique("R"), ClassHead)
+                    Settings(Sub(S)
+                                 S.feestype.SelectedItem = "School Fees"
+                                 AddHead(S, ClassHead)
+                                 Gui.AnswerMsgBox()
+                                 CellClick(S, S.Delete, ClassHead)
+                             End Sub)
+                    Assert.Equal(ClassHead, Setting(ClassHead, "Feesname"))
                 End Sub)
     End Sub
 

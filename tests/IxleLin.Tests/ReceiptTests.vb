@@ -227,7 +227,7 @@ Public Class ReceiptTests
                     AnswerNumber(VNo)
                     Click(F.BTNSearch)
                     ' The student has no father or mother stored; the labels are filled all the same.
-                    Assert.Equal(P.AdmNo, F.Admissiontxt.Text)
+                    Assert.Equal(P.AdmNo, Find(Of Label)(F, "Admissiontxt").Text)
                     Dim R = RowOf(F.PGrid, "Particular", P.Fee)
                     Assert.Equal(1000, Val(F.PGrid.Rows(R).Cells("Balance").Value))
                     Assert.Equal(300, Val(F.PGrid.Rows(R).Cells("Receipt").Value))
