@@ -114,7 +114,7 @@ Public Class frmFEESMASTER
             Dim Str4 As String = Me.DGV.CurrentRow.Cells(4).Value
             Dim Str5 As String = Me.DGV.CurrentRow.Cells(5).Value & ""
             Dim Str6 As String = Me.DGV.CurrentRow.Cells(6).Value
-            Dim Str7 As String = Convert.ToString(Me.DGV.CurrentRow.Cells(7).Value) & ""
+            Dim Str7 As String = Me.DGV.CurrentRow.Cells(7).Value & ""
             Dim Str8 As Date = Me.DGV.CurrentRow.Cells(8).Value
             Dim Str9 As Date = Me.DGV.CurrentRow.Cells(9).Value
             Dim Code As Integer = Me.DGV.CurrentRow.Cells(0).Value
