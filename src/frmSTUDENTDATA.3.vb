@@ -393,7 +393,7 @@ Partial Public Class frmSTUDENTDATA
                     ' and both IDs are positive. Any other fee rows stay on the old fee ID.
                     If NewID > 0 And oldID > 0 Then
 
-                        Cmd_Execute("UPDATE  Master_StudentClassfees SET Classfees  =" & NewID & ",GroupName='" & Convert.ToString(Dt.Rows(K)("Groupname")).Replace("'", "''") & "' ,Description='" & Convert.ToString(Dt.Rows(K)("Description")).Replace("'", "''") & "',Amount='" & Val(Dt.Rows(K)("Amount")) & "' WHERE Student =" & StudID & " AND Classfees=" & oldID)
+                        Cmd_Execute("UPDATE  Master_StudentClassfees SET Classfees  =" & NewID & ",GroupName=(Select GroupName From Master_Classfees Where ID=" & NewID & ") ,Description='" & Convert.ToString(Dt.Rows(K)("Description")).Replace("'", "''") & "',Amount=(Select Amount From Master_Classfees Where ID=" & NewID & ") WHERE Student =" & StudID & " AND Classfees=" & oldID)
                         ' Receipt lines are moved to the new fee ID together with the student's
                         ' fee row, so both keep pointing at the same fee.
                         Cmd_Execute("UPDATE  Feesreceipt_Body SET Classfees =" & NewID & " WHERE Student =" & StudID & " AND Classfees =" & oldID)

@@ -107,7 +107,7 @@ Partial Public Class frmSTUDENTDATA
                     If NewFeesID > 0 And OLDFeesID > 0 Then
                         ' The student's entry is moved before the receipts, and both look up
                         ' OLDFeesID, so each row's pair is finished before the next row starts.
-                        Cmd_Execute("UPDATE  Master_StudentClassfees SET RouteID  =" & NewRouteID & ",Classfees  =" & NewFeesID & ",GroupName='" & Replace(dTable.Rows(i).Item("Groupname").ToString(), "'", "''") & "' ,Description='" & Replace(dTable.Rows(i).Item("Description").ToString(), "'", "''") & "',Amount='" & Val(dTable.Rows(i).Item("Amount")) & "' WHERE Student =" & StudID & " AND Classfees=" & OLDFeesID)
+                        Cmd_Execute("UPDATE  Master_StudentClassfees SET RouteID  =" & NewRouteID & ",Classfees  =" & NewFeesID & ",GroupName=(Select GroupName From Master_Classfees Where ID=" & NewFeesID & ") ,Description='" & Replace(dTable.Rows(i).Item("Description").ToString(), "'", "''") & "',Amount=(Select Amount From Master_Classfees Where ID=" & NewFeesID & ") WHERE Student =" & StudID & " AND Classfees=" & OLDFeesID)
                         Cmd_Execute("UPDATE  Feesreceipt_Body SET Classfees =" & NewFeesID & " WHERE Student =" & StudID & " AND Classfees =" & OLDFeesID)
                         B_IsInsert = True
                     End If

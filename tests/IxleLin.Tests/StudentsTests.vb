@@ -197,9 +197,9 @@ Public Class StudentsTests
                                        Click(D.BTNOk)
                                    End Sub)
                     Assert.Equal({CB & "", SB & ""}, {Field(ID, "Class") & "", Field(ID, "Section") & ""})
-                    Dim F = Get_Datatable("Select Classfees,Class From Studentclassfees_Data Where Student=" & ID & " And Classfees In (" & FA & "," & FB & ")")
+                    Dim F = Get_Datatable("Select Classfees,Class,Amount From Studentclassfees_Data Where Student=" & ID & " And Classfees In (" & FA & "," & FB & ")")
                     Assert.Equal(1, F.Rows.Count)
-                    Assert.Equal({FB, CB}, {CInt(F.Rows(0)(0)), CInt(F.Rows(0)(1))})
+                    Assert.Equal({FB, CB, 300}, {CInt(F.Rows(0)(0)), CInt(F.Rows(0)(1)), CInt(F.Rows(0)(2))})
                     Assert.Equal(FB, SingleInteger("Select Classfees From Feesreceipt_Body Where ID=" & RB, False))
                 End Sub)
     End Sub
@@ -263,9 +263,9 @@ Public Class StudentsTests
                                        Click(D.BTNOk)
                                    End Sub)
                     Assert.Equal(R2, CInt(Field(ID, "BusRoute")))
-                    Dim F = Get_Datatable("Select Classfees,RouteID From Studentclassfees_Data Where Student=" & ID & " And Classfees In (Select ID From Master_Classfees Where RouteID In (" & R1 & "," & R2 & "))")
+                    Dim F = Get_Datatable("Select Classfees,RouteID,Amount From Studentclassfees_Data Where Student=" & ID & " And Classfees In (Select ID From Master_Classfees Where RouteID In (" & R1 & "," & R2 & "))")
                     Assert.Equal(1, F.Rows.Count)
-                    Assert.Equal({F2, R2}, {CInt(F.Rows(0)(0)), CInt(F.Rows(0)(1))})
+                    Assert.Equal({F2, R2, 1500}, {CInt(F.Rows(0)(0)), CInt(F.Rows(0)(1)), CInt(F.Rows(0)(2))})
                     Assert.Equal(F2, SingleInteger("Select Classfees From Feesreceipt_Body Where ID=" & RB, False))
                 End Sub)
     End Sub
