@@ -56,7 +56,7 @@ Public Class frmADDROUTE
         If MODE = "EDIT" Then
             ' Quotes are doubled so the name stays one SQL literal. Any match keeps the dialog
             ' open, and only MODE exactly "EDIT" runs this check.
-            If General_Class.SingleInteger("Select Count(*) From Master_Bus Where Name='" & Replace(Nametxt.Text, "'", "''") & "' ", False) <> 0 Then
+            If General_Class.SingleInteger("Select Count(*) From Master_BusRoute Where Name='" & Replace(Nametxt.Text, "'", "''") & "' ", False) <> 0 Then
                 MsgBox("Name Already Exist")
                 Exit Sub
             End If
