@@ -169,9 +169,11 @@ Partial Public Class frmCASHRECEIPT
         Str = SingleString("SELECT root FROM MASTER_ACCOUNT WHERE ID='" & LMode.Tag & "'").ToUpper
         Dim CmdExc As Boolean
         Dim VNo As String = TVNo.Text.Replace("'", "''")
+        ' The header and its lines are stored together or not at all: a failure rolls back the whole save.
+        Cmd_Execute("BEGIN TRANSACTION")
         If SingleInteger("Select Count(*) From Feesreceipt_Header Where VNo='" & VNo & "'", False) = 0 Then
             CmdExc = Cmd_Execute("INSERT INTO Feesreceipt_Header(VNo , Date , Time , Student , Amount , Cashreceipt , Cashrefund , Payerdetails,Username,Type,Mode,Contra,Total,Advance) Values('" & VNo & "','" & Format(DateValue, "MM/dd/yyyy") & "','" & Format(Now, "hh:mm tt") & "','" & Val(Nametxt.Tag) & "','" & Val(LAmount.Text) & "','" & Val(TCashreceipt.Text) & "','" & Val(LRefund.Text) & "','" & LDDInfo.Text.Replace("'", "''") & "','" & MAINFORM.Username.Tag & "','','" & Str & "','" & Val(LMode.Tag) & "','" & Val(LAmount.Text) & "','" & Val(LAmount.Text) & "')")
-            If CmdExc = False Then MsgBox(TVNo.Text & " storing failed, please check the error") : Return False
+            If CmdExc = False Then Cmd_Execute("ROLLBACK TRANSACTION") : MsgBox(TVNo.Text & " storing failed, please check the error") : Return False
             Action = "insert"
         Else
             CmdExc = Cmd_Execute("UPDATE Feesreceipt_Header SET  Advance='" & Val(LAmount.Text) & "', Total='" & Val(LAmount.Text) & "',Payerdetails='" & LDDInfo.Text.Replace("'", "''") & "',Date='" & Format(DateValue, "MM/dd/yyyy") & "',Time='" & Format(Now, "hh:mm tt") & "',Student='" & Val(Nametxt.Tag) & "',Amount='" & Val(LAmount.Text) & "',Cashreceipt='" & Val(TCashreceipt.Text) & "',Cashrefund='" & Val(LRefund.Text) & "',Username='" & Val(MAINFORM.Username.Tag) & "',Type='',Mode='" & Str & "',Contra='" & Val(LMode.Tag) & "' Where VNo='" & VNo & "'")
@@ -185,11 +187,13 @@ Partial Public Class frmCASHRECEIPT
                 CmdExc = Cmd_Execute("INSERT INTO Feesreceipt_Body ( VNo , Date , Studentfees , Amount ,  Time , Username , Type,Student,Classfees )VALUES('" & VNo & "','" & Format(DateValue, "MM/dd/yyyy") & "','" & Val(PGrid.Rows(I).Tag) & "','" & Val(PGrid.Rows(I).Cells("Receipt").Value) & "','" & Format(Now, "hh:mm tt") & "'," & Val(MAINFORM.Username.Tag) & ",'','" & Val(Nametxt.Tag) & "','" & PGrid.Rows(I).Cells("Particular").Tag & "' )")
                 If CmdExc = False Then
                     CmdExc = Cmd_Execute("Delete from Feesreceipt_header where vno='" & VNo & "'")
+                    Cmd_Execute("ROLLBACK TRANSACTION")
                     MsgBox(TVNo.Text & " failed, please check the error") : LStatus.Text = "Please Check Line No " & I + 1 : Return False
                 End If
             Next
             If CmdExc = True Then
                 Cmd_Execute("Update Master_Student Set AdvancePayment =(Select SUM(Advance) from Feesreceipt_Header Where Master_Student.ID=Student) Where ID='" & Val(Nametxt.Tag) & "'")
+                Cmd_Execute("COMMIT TRANSACTION")
                 Return True
             Else
                 MsgBox(TVNo.Text & " failed, please check the error")
@@ -197,6 +201,7 @@ Partial Public Class frmCASHRECEIPT
             End If
 
         Else
+            Cmd_Execute("ROLLBACK TRANSACTION")
             MsgBox(TVNo.Text & " failed, please check the error")
             Return False
         End If

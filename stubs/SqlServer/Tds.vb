@@ -210,9 +210,16 @@ Public Class TdsSession
         Dim failed As String = Nothing
         Try
             For Each st In SplitStatements(SqlRewriter.Rewrite(tsql), params)
-                If InTran Then Exec("SAVEPOINT tds")
+                ' BEGIN/COMMIT/ROLLBACK TRANSACTION in a batch: as with the transaction requests, a failed
+                ' statement inside is undone alone and the transaction goes on, as SQL Server does.
+                Dim tran = Regex.Match(st.Text, "^\s*(BEGIN|COMMIT|ROLLBACK)\s+TRANSACTION\s*;?\s*$", RegexOptions.IgnoreCase)
+                If InTran AndAlso Not tran.Success Then Exec("SAVEPOINT tds")
                 RunStatement(st.Text, st.Values, tsql, If(rpc, &HFF, &HFD))
-                If InTran Then Exec("RELEASE SAVEPOINT tds")
+                If tran.Success Then
+                    InTran = tran.Groups(1).Value.ToUpperInvariant() = "BEGIN"
+                ElseIf InTran Then
+                    Exec("RELEASE SAVEPOINT tds")
+                End If
             Next
         Catch ex As Exception When Not TypeOf ex Is IOException
             failed = If(TypeOf ex Is PostgresException, DirectCast(ex, PostgresException).MessageText, ex.Message)

@@ -236,6 +236,19 @@ Public Class ReceiptTests
                     Type(F.PGrid, R, "Receipt", "450")
                     F.TCashreceipt.Text = "450"
                     Click(Find(Of Label)(F, "BTNSave"))
+                    ' A line the server refuses on the next edit leaves the stored receipt as it was.
+                    AnswerNumber(VNo)
+                    Click(F.BTNSearch)
+                    Type(F.PGrid, R, "Receipt", "777")
+                    F.TCashreceipt.Text = "777"
+                    Assert.True(Cmd_Execute("Alter Table Feesreceipt_Body Add Constraint Refused777 Check (Amount<>777)"))
+                    Try
+                        Gui.AnswerMsgBox(DialogResult.OK)
+                        Click(Find(Of Label)(F, "BTNSave"))
+                    Finally
+                        Cmd_Execute("Alter Table Feesreceipt_Body Drop Constraint Refused777")
+                    End Try
+                    Assert.Equal({VNo & " failed, please check the error"}, Gui.Messages.ToArray)
                     F.Close()
                     Assert.Equal(450, Stored("Select Sum(Amount) From Feesreceipt_Header Where VNo='" & VNo & "'"))
                     Assert.Equal(450, Stored("Select Sum(Amount) From Feesreceipt_Body Where VNo='" & VNo & "'"))
